@@ -1,0 +1,509 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class CBSDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblExtensionCallCapPlanDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Public Event tblExtensionCallCapPlanRowDeleted As tblExtensionCallCapPlanRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblExtensionCallCapPlanRow(ByVal row As tblExtensionCallCapPlanRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblExtensionCallCapPlanRow( _
+                    ByVal LocationCode As String,  _
+                    ByVal SiteID As String,  _
+                    ByVal ClientID As String,  _
+                    ByVal Extension As String,  _
+                    ByVal FreeAmount As Decimal,  _
+                    ByVal ChargeAmount As Decimal,  _
+                    ByVal IsActive As Boolean,  _
+                    ByVal CreatedBy As String,  _
+                    ByVal DateCreated As Date,  _
+                    ByVal UpdatedBy As String,  _
+                    ByVal LastUpdated As Date) As tblExtensionCallCapPlanRow
+            Dim rowtblExtensionCallCapPlanRow As tblExtensionCallCapPlanRow = CType(Me.NewRow,tblExtensionCallCapPlanRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, SiteID, ClientID, Extension, FreeAmount, ChargeAmount, IsActive, CreatedBy, DateCreated, UpdatedBy, LastUpdated}
+            rowtblExtensionCallCapPlanRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblExtensionCallCapPlanRow)
+            Return rowtblExtensionCallCapPlanRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByLocationCodeSiteIDClientIDExtension(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal Extension As String) As tblExtensionCallCapPlanRow
+            Return CType(Me.Rows.Find(New Object() {LocationCode, SiteID, ClientID, Extension}),tblExtensionCallCapPlanRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblExtensionCallCapPlanDataTable = CType(MyBase.Clone,tblExtensionCallCapPlanDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblExtensionCallCapPlanDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnSiteID = MyBase.Columns("SiteID")
+            Me.columnClientID = MyBase.Columns("ClientID")
+            Me.columnExtension = MyBase.Columns("Extension")
+            Me.columnFreeAmount = MyBase.Columns("FreeAmount")
+            Me.columnChargeAmount = MyBase.Columns("ChargeAmount")
+            Me.columnIsActive = MyBase.Columns("IsActive")
+            Me.columnCreatedBy = MyBase.Columns("CreatedBy")
+            Me.columnDateCreated = MyBase.Columns("DateCreated")
+            Me.columnUpdatedBy = MyBase.Columns("UpdatedBy")
+            Me.columnLastUpdated = MyBase.Columns("LastUpdated")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnSiteID = New Global.System.Data.DataColumn("SiteID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteID)
+            Me.columnClientID = New Global.System.Data.DataColumn("ClientID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientID)
+            Me.columnExtension = New Global.System.Data.DataColumn("Extension", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtension)
+            Me.columnFreeAmount = New Global.System.Data.DataColumn("FreeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFreeAmount)
+            Me.columnChargeAmount = New Global.System.Data.DataColumn("ChargeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChargeAmount)
+            Me.columnIsActive = New Global.System.Data.DataColumn("IsActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsActive)
+            Me.columnCreatedBy = New Global.System.Data.DataColumn("CreatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreatedBy)
+            Me.columnDateCreated = New Global.System.Data.DataColumn("DateCreated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateCreated)
+            Me.columnUpdatedBy = New Global.System.Data.DataColumn("UpdatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUpdatedBy)
+            Me.columnLastUpdated = New Global.System.Data.DataColumn("LastUpdated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdated)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnSiteID, Me.columnClientID, Me.columnExtension}, true))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnSiteID.AllowDBNull = false
+            Me.columnSiteID.MaxLength = 5
+            Me.columnClientID.AllowDBNull = false
+            Me.columnClientID.MaxLength = 20
+            Me.columnExtension.AllowDBNull = false
+            Me.columnExtension.MaxLength = 4
+            Me.columnFreeAmount.AllowDBNull = false
+            Me.columnChargeAmount.AllowDBNull = false
+            Me.columnIsActive.AllowDBNull = false
+            Me.columnCreatedBy.AllowDBNull = false
+            Me.columnCreatedBy.MaxLength = 50
+            Me.columnDateCreated.AllowDBNull = false
+            Me.columnUpdatedBy.AllowDBNull = false
+            Me.columnUpdatedBy.MaxLength = 50
+            Me.columnLastUpdated.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblExtensionCallCapPlanRow() As tblExtensionCallCapPlanRow
+            Return CType(Me.NewRow,tblExtensionCallCapPlanRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblExtensionCallCapPlanRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblExtensionCallCapPlanRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.tblExtensionCallCapPlanRowChangedEvent) Is Nothing) Then
+                RaiseEvent tblExtensionCallCapPlanRowChanged(Me, New tblExtensionCallCapPlanRowChangeEvent(CType(e.Row,tblExtensionCallCapPlanRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.tblExtensionCallCapPlanRowChangingEvent) Is Nothing) Then
+                RaiseEvent tblExtensionCallCapPlanRowChanging(Me, New tblExtensionCallCapPlanRowChangeEvent(CType(e.Row,tblExtensionCallCapPlanRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tblExtensionCallCapPlanRowDeletedEvent) Is Nothing) Then
+                RaiseEvent tblExtensionCallCapPlanRowDeleted(Me, New tblExtensionCallCapPlanRowChangeEvent(CType(e.Row,tblExtensionCallCapPlanRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tblExtensionCallCapPlanRowDeletingEvent) Is Nothing) Then
+                RaiseEvent tblExtensionCallCapPlanRowDeleting(Me, New tblExtensionCallCapPlanRowChangeEvent(CType(e.Row,tblExtensionCallCapPlanRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblExtensionCallCapPlanRow(ByVal row As tblExtensionCallCapPlanRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As CBSDataSet = New CBSDataSet
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblExtensionCallCapPlanDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tblExtensionLocationServiceCustomRateDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnSiteID As Global.System.Data.DataColumn
+        
+        Private columnClientID As Global.System.Data.DataColumn
+        
+        Private columnExtension As Global.System.Data.DataColumn
+        
+        Private columnDialNumber As Global.System.Data.DataColumn
+        
+        Private columnTimeBandTypeID As Global.System.Data.DataColumn
+        
+        Private columnObretroPrefix As Global.System.Data.DataColumn
+        
+        Private columnSequence As Global.System.Data.DataColumn
+        
+        Private columnUnit As Global.System.Data.DataColumn
+        
+        Private columnRate As Global.System.Data.DataColumn
+        
+        Private columnInterval As Global.System.Data.DataColumn
+        
+        Private columnCreatedBy As Global.System.Data.DataColumn
+        
+        Private columnDateCreated As Global.System.Data.DataColumn
+        
+        Private columnUpdatedBy As Global.System.Data.DataColumn
+        
+        Private columnLastUpdated As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblExtensionLocationServiceCustomRate"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocationCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SiteIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ClientIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ExtensionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtension
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DialNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDialNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TimeBandTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeBandTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SequenceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSequence
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IntervalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInterval
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CreatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateCreatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateCreated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UpdatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUpdatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastUpdatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblExtensionLocationServiceCustomRateRow
+            Get
+                Return CType(Me.Rows(index),tblExtensionLocationServiceCustomRateRow)
+            End Get
+        End Property
+        
+        Public Event tblExtensionLocationServiceCustomRateRowChanging As tblExtensionLocationServiceCustomRateRowChangeEventHandler
+        
+        Public Event tblExtensionLocationServiceCustomRateRowChanged As tblExtensionLocationServiceCustomRateRowChangeEventHandler
+        
+        Public Event tblExtensionLocationServiceCustomRateRowDeleting As tblExtensionLocationServiceCustomRateRowChangeEventHandler
+        
+        Public Event tblExtensionLocationServiceCustomRateRowDeleted As tblExtensionLocationServiceCustomRateRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblExtensionLocationServiceCustomRateRow(ByVal row As tblExtensionLocationServiceCustomRateRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblExtensionLocationServiceCustomRateRow( _
+                    ByVal LocationCode As String,  _
+                    ByVal SiteID As String,  _
+                    ByVal ClientID As String,  _
+                    ByVal Extension As String,  _
+                    ByVal DialNumber As String,  _
+                    ByVal TimeBandTypeID As Integer,  _
+                    ByVal ObretroPrefix As String,  _
+                    ByVal Sequence As Integer,  _
+                    ByVal Unit As Integer,  _
+                    ByVal Rate As Decimal,  _
+                    ByVal Interval As Integer,  _
+                    ByVal CreatedBy As String,  _
+                    ByVal DateCreated As Date,  _
+                    ByVal UpdatedBy As String,  _
+                    ByVal LastUpdated As Date) As tblExtensionLocationServiceCustomRateRow
+            Dim rowtblExtensionLocationServiceCustomRateRow As tblExtensionLocationServiceCustomRateRow = CType(Me.NewRow,tblExtensionLocationServiceCustomRateRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, SiteID, ClientID, Extension, DialNumber, TimeBandTypeID, ObretroPrefix, Sequence, Unit, Rate, Interval, CreatedBy, DateCreated, UpdatedBy, LastUpdated}
+            rowtblExtensionLocationServiceCustomRateRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblExtensionLocationServiceCustomRateRow)
+            Return rowtblExtensionLocationServiceCustomRateRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByLocationCodeSiteIDClientIDExtensionDialNumberTimeBandTypeIDObretroPrefixSequence(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal Extension As String, ByVal DialNumber As String, ByVal TimeBandTypeID As Integer, ByVal ObretroPrefix As String, ByVal Sequence As Integer) As tblExtensionLocationServiceCustomRateRow
+            Return CType(Me.Rows.Find(New Object() {LocationCode, SiteID, ClientID, Extension, DialNumber, TimeBandTypeID, ObretroPrefix, Sequence}),tblExtensionLocationServiceCustomRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblExtensionLocationServiceCustomRateDataTable = CType(MyBase.Clone,tblExtensionLocationServiceCustomRateDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblExtensionLocationServiceCustomRateDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnSiteID = MyBase.Columns("SiteID")
+            Me.columnClientID = MyBase.Columns("ClientID")
+            Me.columnExtension = MyBase.Columns("Extension")
+            Me.columnDialNumber = MyBase.Columns("DialNumber")
+            Me.columnTimeBandTypeID = MyBase.Columns("TimeBandTypeID")
+            Me.columnObretroPrefix = MyBase.Columns("ObretroPrefix")
+            Me.columnSequence = MyBase.Columns("Sequence")
+            Me.columnUnit = MyBase.Columns("Unit")
+            Me.columnRate = MyBase.Columns("Rate")
+            Me.columnInterval = MyBase.Columns("Interval")
+            Me.columnCreatedBy = MyBase.Columns("CreatedBy")
+            Me.columnDateCreated = MyBase.Columns("DateCreated")
+            Me.columnUpdatedBy = MyBase.Columns("UpdatedBy")
+            Me.columnLastUpdated = MyBase.Columns("LastUpdated")
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,482 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class CBSDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblPackageMultiCallPlanDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnPackageID As Global.System.Data.DataColumn
+        
+        Private columnDuration As Global.System.Data.DataColumn
+        
+        Private columnChargeAmount As Global.System.Data.DataColumn
+        
+        Private columnIsActive As Global.System.Data.DataColumn
+        
+        Private columnCreatedBy As Global.System.Data.DataColumn
+        
+        Private columnDateCreated As Global.System.Data.DataColumn
+        
+        Private columnUpdatedBy As Global.System.Data.DataColumn
+        
+        Private columnLastUpdated As Global.System.Data.DataColumn
+        
+        Public Event tblPackageMultiCallPlanRowChanging As tblPackageMultiCallPlanRowChangeEventHandler
+        
+        Public Event tblPackageMultiCallPlanRowChanged As tblPackageMultiCallPlanRowChangeEventHandler
+        
+        Public Event tblPackageMultiCallPlanRowDeleting As tblPackageMultiCallPlanRowChangeEventHandler
+        
+        Public Event tblPackageMultiCallPlanRowDeleted As tblPackageMultiCallPlanRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblPackageMultiCallPlanRow(ByVal row As tblPackageMultiCallPlanRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblPackageMultiCallPlanRow(ByVal parentview_CYRETRAStblLocationRowByview_CYRETRAStblLocation_tblPackageMultiCallPlan As view_CYRETRAStblLocationRow, ByVal parenttblPackageRowByFK_tblPackage_tblPackageMultiCallPlan As tblPackageRow, ByVal Duration As Integer, ByVal ChargeAmount As Decimal, ByVal IsActive As Boolean, ByVal CreatedBy As String, ByVal DateCreated As Date, ByVal UpdatedBy As String, ByVal LastUpdated As Date) As tblPackageMultiCallPlanRow
+            Dim rowtblPackageMultiCallPlanRow As tblPackageMultiCallPlanRow = CType(Me.NewRow,tblPackageMultiCallPlanRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Duration, ChargeAmount, IsActive, CreatedBy, DateCreated, UpdatedBy, LastUpdated}
+            If (Not (parentview_CYRETRAStblLocationRowByview_CYRETRAStblLocation_tblPackageMultiCallPlan) Is Nothing) Then
+                columnValuesArray(0) = parentview_CYRETRAStblLocationRowByview_CYRETRAStblLocation_tblPackageMultiCallPlan(0)
+            End If
+            If (Not (parenttblPackageRowByFK_tblPackage_tblPackageMultiCallPlan) Is Nothing) Then
+                columnValuesArray(1) = parenttblPackageRowByFK_tblPackage_tblPackageMultiCallPlan(0)
+            End If
+            rowtblPackageMultiCallPlanRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblPackageMultiCallPlanRow)
+            Return rowtblPackageMultiCallPlanRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByLocationCodePackageID(ByVal LocationCode As String, ByVal PackageID As Integer) As tblPackageMultiCallPlanRow
+            Return CType(Me.Rows.Find(New Object() {LocationCode, PackageID}),tblPackageMultiCallPlanRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblPackageMultiCallPlanDataTable = CType(MyBase.Clone,tblPackageMultiCallPlanDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblPackageMultiCallPlanDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnPackageID = MyBase.Columns("PackageID")
+            Me.columnDuration = MyBase.Columns("Duration")
+            Me.columnChargeAmount = MyBase.Columns("ChargeAmount")
+            Me.columnIsActive = MyBase.Columns("IsActive")
+            Me.columnCreatedBy = MyBase.Columns("CreatedBy")
+            Me.columnDateCreated = MyBase.Columns("DateCreated")
+            Me.columnUpdatedBy = MyBase.Columns("UpdatedBy")
+            Me.columnLastUpdated = MyBase.Columns("LastUpdated")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnPackageID = New Global.System.Data.DataColumn("PackageID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackageID)
+            Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDuration)
+            Me.columnChargeAmount = New Global.System.Data.DataColumn("ChargeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChargeAmount)
+            Me.columnIsActive = New Global.System.Data.DataColumn("IsActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsActive)
+            Me.columnCreatedBy = New Global.System.Data.DataColumn("CreatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreatedBy)
+            Me.columnDateCreated = New Global.System.Data.DataColumn("DateCreated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateCreated)
+            Me.columnUpdatedBy = New Global.System.Data.DataColumn("UpdatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUpdatedBy)
+            Me.columnLastUpdated = New Global.System.Data.DataColumn("LastUpdated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdated)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnPackageID}, true))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnPackageID.AllowDBNull = false
+            Me.columnDuration.AllowDBNull = false
+            Me.columnChargeAmount.AllowDBNull = false
+            Me.columnIsActive.AllowDBNull = false
+            Me.columnCreatedBy.AllowDBNull = false
+            Me.columnCreatedBy.MaxLength = 50
+            Me.columnDateCreated.AllowDBNull = false
+            Me.columnUpdatedBy.AllowDBNull = false
+            Me.columnUpdatedBy.MaxLength = 50
+            Me.columnLastUpdated.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblPackageMultiCallPlanRow() As tblPackageMultiCallPlanRow
+            Return CType(Me.NewRow,tblPackageMultiCallPlanRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblPackageMultiCallPlanRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblPackageMultiCallPlanRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.tblPackageMultiCallPlanRowChangedEvent) Is Nothing) Then
+                RaiseEvent tblPackageMultiCallPlanRowChanged(Me, New tblPackageMultiCallPlanRowChangeEvent(CType(e.Row,tblPackageMultiCallPlanRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.tblPackageMultiCallPlanRowChangingEvent) Is Nothing) Then
+                RaiseEvent tblPackageMultiCallPlanRowChanging(Me, New tblPackageMultiCallPlanRowChangeEvent(CType(e.Row,tblPackageMultiCallPlanRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tblPackageMultiCallPlanRowDeletedEvent) Is Nothing) Then
+                RaiseEvent tblPackageMultiCallPlanRowDeleted(Me, New tblPackageMultiCallPlanRowChangeEvent(CType(e.Row,tblPackageMultiCallPlanRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tblPackageMultiCallPlanRowDeletingEvent) Is Nothing) Then
+                RaiseEvent tblPackageMultiCallPlanRowDeleting(Me, New tblPackageMultiCallPlanRowChangeEvent(CType(e.Row,tblPackageMultiCallPlanRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblPackageMultiCallPlanRow(ByVal row As tblPackageMultiCallPlanRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As CBSDataSet = New CBSDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblPackageMultiCallPlanDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblPackageMultiCallPlanBillingTypeDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnPackageID As Global.System.Data.DataColumn
+        
+        Private columnBillingTypeID As Global.System.Data.DataColumn
+        
+        Private columnIsActive As Global.System.Data.DataColumn
+        
+        Private columnCreatedBy As Global.System.Data.DataColumn
+        
+        Private columnDateCreated As Global.System.Data.DataColumn
+        
+        Private columnUpdatedBy As Global.System.Data.DataColumn
+        
+        Private columnLastUpdated As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblPackageMultiCallPlanBillingType"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocationCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PackageIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPackageID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillingTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillingTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IsActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsActive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CreatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateCreatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateCreated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UpdatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUpdatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastUpdatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblPackageMultiCallPlanBillingTypeRow
+            Get
+                Return CType(Me.Rows(index),tblPackageMultiCallPlanBillingTypeRow)
+            End Get
+        End Property
+        
+        Public Event tblPackageMultiCallPlanBillingTypeRowChanging As tblPackageMultiCallPlanBillingTypeRowChangeEventHandler
+        
+        Public Event tblPackageMultiCallPlanBillingTypeRowChanged As tblPackageMultiCallPlanBillingTypeRowChangeEventHandler
+        
+        Public Event tblPackageMultiCallPlanBillingTypeRowDeleting As tblPackageMultiCallPlanBillingTypeRowChangeEventHandler
+        
+        Public Event tblPackageMultiCallPlanBillingTypeRowDeleted As tblPackageMultiCallPlanBillingTypeRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblPackageMultiCallPlanBillingTypeRow(ByVal row As tblPackageMultiCallPlanBillingTypeRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblPackageMultiCallPlanBillingTypeRow(ByVal LocationCode As String, ByVal PackageID As Integer, ByVal parenttblBillingTypeRowByFK_tblBillingType_tblPackageMultiCallPlanBillingType As tblBillingTypeRow, ByVal IsActive As Boolean, ByVal CreatedBy As String, ByVal DateCreated As Date, ByVal UpdatedBy As String, ByVal LastUpdated As Date) As tblPackageMultiCallPlanBillingTypeRow
+            Dim rowtblPackageMultiCallPlanBillingTypeRow As tblPackageMultiCallPlanBillingTypeRow = CType(Me.NewRow,tblPackageMultiCallPlanBillingTypeRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, PackageID, Nothing, IsActive, CreatedBy, DateCreated, UpdatedBy, LastUpdated}
+            If (Not (parenttblBillingTypeRowByFK_tblBillingType_tblPackageMultiCallPlanBillingType) Is Nothing) Then
+                columnValuesArray(2) = parenttblBillingTypeRowByFK_tblBillingType_tblPackageMultiCallPlanBillingType(0)
+            End If
+            rowtblPackageMultiCallPlanBillingTypeRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblPackageMultiCallPlanBillingTypeRow)
+            Return rowtblPackageMultiCallPlanBillingTypeRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByLocationCodePackageIDBillingTypeID(ByVal LocationCode As String, ByVal PackageID As Integer, ByVal BillingTypeID As Integer) As tblPackageMultiCallPlanBillingTypeRow
+            Return CType(Me.Rows.Find(New Object() {LocationCode, PackageID, BillingTypeID}),tblPackageMultiCallPlanBillingTypeRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblPackageMultiCallPlanBillingTypeDataTable = CType(MyBase.Clone,tblPackageMultiCallPlanBillingTypeDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblPackageMultiCallPlanBillingTypeDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnPackageID = MyBase.Columns("PackageID")
+            Me.columnBillingTypeID = MyBase.Columns("BillingTypeID")
+            Me.columnIsActive = MyBase.Columns("IsActive")
+            Me.columnCreatedBy = MyBase.Columns("CreatedBy")
+            Me.columnDateCreated = MyBase.Columns("DateCreated")
+            Me.columnUpdatedBy = MyBase.Columns("UpdatedBy")
+            Me.columnLastUpdated = MyBase.Columns("LastUpdated")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnPackageID = New Global.System.Data.DataColumn("PackageID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackageID)
+            Me.columnBillingTypeID = New Global.System.Data.DataColumn("BillingTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillingTypeID)
+            Me.columnIsActive = New Global.System.Data.DataColumn("IsActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsActive)
+            Me.columnCreatedBy = New Global.System.Data.DataColumn("CreatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreatedBy)
+            Me.columnDateCreated = New Global.System.Data.DataColumn("DateCreated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateCreated)
+            Me.columnUpdatedBy = New Global.System.Data.DataColumn("UpdatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUpdatedBy)
+            Me.columnLastUpdated = New Global.System.Data.DataColumn("LastUpdated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdated)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnPackageID, Me.columnBillingTypeID}, true))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnPackageID.AllowDBNull = false
+            Me.columnBillingTypeID.AllowDBNull = false
+            Me.columnIsActive.AllowDBNull = false
+            Me.columnCreatedBy.AllowDBNull = false
+            Me.columnCreatedBy.MaxLength = 50
+            Me.columnDateCreated.AllowDBNull = false
+            Me.columnUpdatedBy.AllowDBNull = false
+            Me.columnUpdatedBy.MaxLength = 50
+            Me.columnLastUpdated.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblPackageMultiCallPlanBillingTypeRow() As tblPackageMultiCallPlanBillingTypeRow
+            Return CType(Me.NewRow,tblPackageMultiCallPlanBillingTypeRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblPackageMultiCallPlanBillingTypeRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblPackageMultiCallPlanBillingTypeRow)
+        End Function
+        
+    End Class
+    
+End Class

@@ -1,0 +1,526 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class CBSDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblClientNationalCustomRateDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NationalCallTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNationalCallTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TimeBandTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeBandTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SequenceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSequence
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IntervalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInterval
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CreatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateCreatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateCreated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UpdatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUpdatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastUpdatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblClientNationalCustomRateRow
+            Get
+                Return CType(Me.Rows(index),tblClientNationalCustomRateRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblClientNationalCustomRateRow(ByVal row As tblClientNationalCustomRateRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblClientNationalCustomRateRow(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal NationalCallTypeID As Integer, ByVal TimeBandTypeID As Integer, ByVal ObretroPrefix As String, ByVal Sequence As Integer, ByVal Unit As Integer, ByVal Rate As Decimal, ByVal Interval As Integer, ByVal CreatedBy As String, ByVal DateCreated As Date, ByVal UpdatedBy As String, ByVal LastUpdated As Date) As tblClientNationalCustomRateRow
+            Dim rowtblClientNationalCustomRateRow As tblClientNationalCustomRateRow = CType(Me.NewRow,tblClientNationalCustomRateRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, SiteID, ClientID, NationalCallTypeID, TimeBandTypeID, ObretroPrefix, Sequence, Unit, Rate, Interval, CreatedBy, DateCreated, UpdatedBy, LastUpdated}
+            rowtblClientNationalCustomRateRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblClientNationalCustomRateRow)
+            Return rowtblClientNationalCustomRateRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByLocationCodeSiteIDClientIDNationalCallTypeIDTimeBandTypeIDObretroPrefixSequence(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal NationalCallTypeID As Integer, ByVal TimeBandTypeID As Integer, ByVal ObretroPrefix As String, ByVal Sequence As Integer) As tblClientNationalCustomRateRow
+            Return CType(Me.Rows.Find(New Object() {LocationCode, SiteID, ClientID, NationalCallTypeID, TimeBandTypeID, ObretroPrefix, Sequence}),tblClientNationalCustomRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblClientNationalCustomRateDataTable = CType(MyBase.Clone,tblClientNationalCustomRateDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblClientNationalCustomRateDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = CType(Me.Columns("LocationCode"),Global.System.Data.DataColumn)
+            Me.columnSiteID = CType(Me.Columns("SiteID"),Global.System.Data.DataColumn)
+            Me.columnClientID = CType(Me.Columns("ClientID"),Global.System.Data.DataColumn)
+            Me.columnNationalCallTypeID = CType(Me.Columns("NationalCallTypeID"),Global.System.Data.DataColumn)
+            Me.columnTimeBandTypeID = CType(Me.Columns("TimeBandTypeID"),Global.System.Data.DataColumn)
+            Me.columnObretroPrefix = CType(Me.Columns("ObretroPrefix"),Global.System.Data.DataColumn)
+            Me.columnSequence = CType(Me.Columns("Sequence"),Global.System.Data.DataColumn)
+            Me.columnUnit = CType(Me.Columns("Unit"),Global.System.Data.DataColumn)
+            Me.columnRate = CType(Me.Columns("Rate"),Global.System.Data.DataColumn)
+            Me.columnInterval = CType(Me.Columns("Interval"),Global.System.Data.DataColumn)
+            Me.columnCreatedBy = CType(Me.Columns("CreatedBy"),Global.System.Data.DataColumn)
+            Me.columnDateCreated = CType(Me.Columns("DateCreated"),Global.System.Data.DataColumn)
+            Me.columnUpdatedBy = CType(Me.Columns("UpdatedBy"),Global.System.Data.DataColumn)
+            Me.columnLastUpdated = CType(Me.Columns("LastUpdated"),Global.System.Data.DataColumn)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnSiteID = New Global.System.Data.DataColumn("SiteID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteID)
+            Me.columnClientID = New Global.System.Data.DataColumn("ClientID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientID)
+            Me.columnNationalCallTypeID = New Global.System.Data.DataColumn("NationalCallTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNationalCallTypeID)
+            Me.columnTimeBandTypeID = New Global.System.Data.DataColumn("TimeBandTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimeBandTypeID)
+            Me.columnObretroPrefix = New Global.System.Data.DataColumn("ObretroPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObretroPrefix)
+            Me.columnSequence = New Global.System.Data.DataColumn("Sequence", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSequence)
+            Me.columnUnit = New Global.System.Data.DataColumn("Unit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnit)
+            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRate)
+            Me.columnInterval = New Global.System.Data.DataColumn("Interval", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInterval)
+            Me.columnCreatedBy = New Global.System.Data.DataColumn("CreatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreatedBy)
+            Me.columnDateCreated = New Global.System.Data.DataColumn("DateCreated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateCreated)
+            Me.columnUpdatedBy = New Global.System.Data.DataColumn("UpdatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUpdatedBy)
+            Me.columnLastUpdated = New Global.System.Data.DataColumn("LastUpdated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdated)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnSiteID, Me.columnClientID, Me.columnNationalCallTypeID, Me.columnTimeBandTypeID, Me.columnObretroPrefix, Me.columnSequence}, true))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnSiteID.AllowDBNull = false
+            Me.columnSiteID.MaxLength = 5
+            Me.columnClientID.AllowDBNull = false
+            Me.columnClientID.MaxLength = 20
+            Me.columnNationalCallTypeID.AllowDBNull = false
+            Me.columnTimeBandTypeID.AllowDBNull = false
+            Me.columnObretroPrefix.AllowDBNull = false
+            Me.columnObretroPrefix.MaxLength = 5
+            Me.columnSequence.AllowDBNull = false
+            Me.columnUnit.AllowDBNull = false
+            Me.columnRate.AllowDBNull = false
+            Me.columnCreatedBy.AllowDBNull = false
+            Me.columnCreatedBy.MaxLength = 50
+            Me.columnDateCreated.AllowDBNull = false
+            Me.columnUpdatedBy.AllowDBNull = false
+            Me.columnUpdatedBy.MaxLength = 50
+            Me.columnLastUpdated.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblClientNationalCustomRateRow() As tblClientNationalCustomRateRow
+            Return CType(Me.NewRow,tblClientNationalCustomRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblClientNationalCustomRateRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblClientNationalCustomRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tblClientNationalCustomRateRowChanged(Me, New tblClientNationalCustomRateRowChangeEvent(CType(e.Row,tblClientNationalCustomRateRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tblClientNationalCustomRateRowChanging(Me, New tblClientNationalCustomRateRowChangeEvent(CType(e.Row,tblClientNationalCustomRateRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tblClientNationalCustomRateRowDeleted(Me, New tblClientNationalCustomRateRowChangeEvent(CType(e.Row,tblClientNationalCustomRateRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tblClientNationalCustomRateRowDeleting(Me, New tblClientNationalCustomRateRowChangeEvent(CType(e.Row,tblClientNationalCustomRateRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblClientNationalCustomRateRow(ByVal row As tblClientNationalCustomRateRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As CBSDataSet = New CBSDataSet
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblClientNationalCustomRateDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tblClientNationalServiceCustomRateDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnSiteID As Global.System.Data.DataColumn
+        
+        Private columnClientID As Global.System.Data.DataColumn
+        
+        Private columnTimeBandTypeID As Global.System.Data.DataColumn
+        
+        Private columnObretroPrefix As Global.System.Data.DataColumn
+        
+        Private columnSequence As Global.System.Data.DataColumn
+        
+        Private columnUnit As Global.System.Data.DataColumn
+        
+        Private columnRate As Global.System.Data.DataColumn
+        
+        Private columnInterval As Global.System.Data.DataColumn
+        
+        Private columnCreatedBy As Global.System.Data.DataColumn
+        
+        Private columnDateCreated As Global.System.Data.DataColumn
+        
+        Private columnUpdatedBy As Global.System.Data.DataColumn
+        
+        Private columnLastUpdated As Global.System.Data.DataColumn
+        
+        Private columnNationalServiceID As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblClientNationalServiceCustomRate"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocationCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SiteIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ClientIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TimeBandTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeBandTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SequenceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSequence
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IntervalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInterval
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CreatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateCreatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateCreated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UpdatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUpdatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastUpdatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NationalServiceIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNationalServiceID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblClientNationalServiceCustomRateRow
+            Get
+                Return CType(Me.Rows(index),tblClientNationalServiceCustomRateRow)
+            End Get
+        End Property
+        
+        Public Event tblClientNationalServiceCustomRateRowChanging As tblClientNationalServiceCustomRateRowChangeEventHandler
+        
+        Public Event tblClientNationalServiceCustomRateRowChanged As tblClientNationalServiceCustomRateRowChangeEventHandler
+        
+        Public Event tblClientNationalServiceCustomRateRowDeleting As tblClientNationalServiceCustomRateRowChangeEventHandler
+        
+        Public Event tblClientNationalServiceCustomRateRowDeleted As tblClientNationalServiceCustomRateRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblClientNationalServiceCustomRateRow(ByVal row As tblClientNationalServiceCustomRateRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblClientNationalServiceCustomRateRow(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal TimeBandTypeID As Integer, ByVal ObretroPrefix As String, ByVal Sequence As Integer, ByVal Unit As Integer, ByVal Rate As Decimal, ByVal Interval As Integer, ByVal CreatedBy As String, ByVal DateCreated As Date, ByVal UpdatedBy As String, ByVal LastUpdated As Date, ByVal NationalServiceID As Integer) As tblClientNationalServiceCustomRateRow
+            Dim rowtblClientNationalServiceCustomRateRow As tblClientNationalServiceCustomRateRow = CType(Me.NewRow,tblClientNationalServiceCustomRateRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, SiteID, ClientID, TimeBandTypeID, ObretroPrefix, Sequence, Unit, Rate, Interval, CreatedBy, DateCreated, UpdatedBy, LastUpdated, NationalServiceID}
+            rowtblClientNationalServiceCustomRateRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblClientNationalServiceCustomRateRow)
+            Return rowtblClientNationalServiceCustomRateRow
+        End Function
+        
+    End Class
+    
+End Class

@@ -1,0 +1,442 @@
+Partial Public Class CBSDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblPackageBillingTypeMarkupDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnPackageID = New Global.System.Data.DataColumn("PackageID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackageID)
+            Me.columnBillingTypeID = New Global.System.Data.DataColumn("BillingTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillingTypeID)
+            Me.columnObretroPrefix = New Global.System.Data.DataColumn("ObretroPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObretroPrefix)
+            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRate)
+            Me.columnIsActive = New Global.System.Data.DataColumn("IsActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsActive)
+            Me.columnCreatedBy = New Global.System.Data.DataColumn("CreatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreatedBy)
+            Me.columnDateCreated = New Global.System.Data.DataColumn("DateCreated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateCreated)
+            Me.columnUpdatedBy = New Global.System.Data.DataColumn("UpdatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUpdatedBy)
+            Me.columnLastUpdated = New Global.System.Data.DataColumn("LastUpdated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdated)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnPackageID, Me.columnBillingTypeID, Me.columnObretroPrefix}, true))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnPackageID.AllowDBNull = false
+            Me.columnBillingTypeID.AllowDBNull = false
+            Me.columnObretroPrefix.AllowDBNull = false
+            Me.columnObretroPrefix.MaxLength = 5
+            Me.columnRate.AllowDBNull = false
+            Me.columnIsActive.AllowDBNull = false
+            Me.columnCreatedBy.AllowDBNull = false
+            Me.columnCreatedBy.MaxLength = 50
+            Me.columnDateCreated.AllowDBNull = false
+            Me.columnUpdatedBy.AllowDBNull = false
+            Me.columnUpdatedBy.MaxLength = 50
+            Me.columnLastUpdated.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblPackageBillingTypeMarkupRow() As tblPackageBillingTypeMarkupRow
+            Return CType(Me.NewRow,tblPackageBillingTypeMarkupRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblPackageBillingTypeMarkupRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblPackageBillingTypeMarkupRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tblPackageBillingTypeMarkupRowChanged(Me, New tblPackageBillingTypeMarkupRowChangeEvent(CType(e.Row,tblPackageBillingTypeMarkupRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tblPackageBillingTypeMarkupRowChanging(Me, New tblPackageBillingTypeMarkupRowChangeEvent(CType(e.Row,tblPackageBillingTypeMarkupRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tblPackageBillingTypeMarkupRowDeleted(Me, New tblPackageBillingTypeMarkupRowChangeEvent(CType(e.Row,tblPackageBillingTypeMarkupRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tblPackageBillingTypeMarkupRowDeleting(Me, New tblPackageBillingTypeMarkupRowChangeEvent(CType(e.Row,tblPackageBillingTypeMarkupRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblPackageBillingTypeMarkupRow(ByVal row As tblPackageBillingTypeMarkupRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As CBSDataSet = New CBSDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblPackageBillingTypeMarkupDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblLocationBillingTypeMarkupDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnBillingTypeID As Global.System.Data.DataColumn
+        
+        Private columnObretroPrefix As Global.System.Data.DataColumn
+        
+        Private columnRate As Global.System.Data.DataColumn
+        
+        Private columnIsActive As Global.System.Data.DataColumn
+        
+        Private columnCreatedBy As Global.System.Data.DataColumn
+        
+        Private columnDateCreated As Global.System.Data.DataColumn
+        
+        Private columnUpdatedBy As Global.System.Data.DataColumn
+        
+        Private columnLastUpdated As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblLocationBillingTypeMarkup"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocationCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillingTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillingTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IsActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsActive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CreatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateCreatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateCreated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UpdatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUpdatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastUpdatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblLocationBillingTypeMarkupRow
+            Get
+                Return CType(Me.Rows(index),tblLocationBillingTypeMarkupRow)
+            End Get
+        End Property
+        
+        Public Event tblLocationBillingTypeMarkupRowChanging As tblLocationBillingTypeMarkupRowChangeEventHandler
+        
+        Public Event tblLocationBillingTypeMarkupRowChanged As tblLocationBillingTypeMarkupRowChangeEventHandler
+        
+        Public Event tblLocationBillingTypeMarkupRowDeleting As tblLocationBillingTypeMarkupRowChangeEventHandler
+        
+        Public Event tblLocationBillingTypeMarkupRowDeleted As tblLocationBillingTypeMarkupRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblLocationBillingTypeMarkupRow(ByVal row As tblLocationBillingTypeMarkupRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblLocationBillingTypeMarkupRow(ByVal parentview_CYRETRAStblLocationRowByview_CYRETRAStblLocation_tblLocationBillingTypeMarkup As view_CYRETRAStblLocationRow, ByVal parenttblBillingTypeRowByFK_tblBillingType_tblLocationBillingTypeMarkup As tblBillingTypeRow, ByVal parenttblObretroPrefixRowByFK_tblObretroPrefix_tblLocationBillingTypeMarkup As tblObretroPrefixRow, ByVal Rate As Decimal, ByVal IsActive As Boolean, ByVal CreatedBy As String, ByVal DateCreated As Date, ByVal UpdatedBy As String, ByVal LastUpdated As Date) As tblLocationBillingTypeMarkupRow
+            Dim rowtblLocationBillingTypeMarkupRow As tblLocationBillingTypeMarkupRow = CType(Me.NewRow,tblLocationBillingTypeMarkupRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, Rate, IsActive, CreatedBy, DateCreated, UpdatedBy, LastUpdated}
+            If (Not (parentview_CYRETRAStblLocationRowByview_CYRETRAStblLocation_tblLocationBillingTypeMarkup) Is Nothing) Then
+                columnValuesArray(0) = parentview_CYRETRAStblLocationRowByview_CYRETRAStblLocation_tblLocationBillingTypeMarkup(0)
+            End If
+            If (Not (parenttblBillingTypeRowByFK_tblBillingType_tblLocationBillingTypeMarkup) Is Nothing) Then
+                columnValuesArray(1) = parenttblBillingTypeRowByFK_tblBillingType_tblLocationBillingTypeMarkup(0)
+            End If
+            If (Not (parenttblObretroPrefixRowByFK_tblObretroPrefix_tblLocationBillingTypeMarkup) Is Nothing) Then
+                columnValuesArray(2) = parenttblObretroPrefixRowByFK_tblObretroPrefix_tblLocationBillingTypeMarkup(0)
+            End If
+            rowtblLocationBillingTypeMarkupRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblLocationBillingTypeMarkupRow)
+            Return rowtblLocationBillingTypeMarkupRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByLocationCodeBillingTypeIDObretroPrefix(ByVal LocationCode As String, ByVal BillingTypeID As Integer, ByVal ObretroPrefix As String) As tblLocationBillingTypeMarkupRow
+            Return CType(Me.Rows.Find(New Object() {LocationCode, BillingTypeID, ObretroPrefix}),tblLocationBillingTypeMarkupRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblLocationBillingTypeMarkupDataTable = CType(MyBase.Clone,tblLocationBillingTypeMarkupDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblLocationBillingTypeMarkupDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnBillingTypeID = MyBase.Columns("BillingTypeID")
+            Me.columnObretroPrefix = MyBase.Columns("ObretroPrefix")
+            Me.columnRate = MyBase.Columns("Rate")
+            Me.columnIsActive = MyBase.Columns("IsActive")
+            Me.columnCreatedBy = MyBase.Columns("CreatedBy")
+            Me.columnDateCreated = MyBase.Columns("DateCreated")
+            Me.columnUpdatedBy = MyBase.Columns("UpdatedBy")
+            Me.columnLastUpdated = MyBase.Columns("LastUpdated")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnBillingTypeID = New Global.System.Data.DataColumn("BillingTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillingTypeID)
+            Me.columnObretroPrefix = New Global.System.Data.DataColumn("ObretroPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObretroPrefix)
+            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRate)
+            Me.columnIsActive = New Global.System.Data.DataColumn("IsActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsActive)
+            Me.columnCreatedBy = New Global.System.Data.DataColumn("CreatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreatedBy)
+            Me.columnDateCreated = New Global.System.Data.DataColumn("DateCreated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateCreated)
+            Me.columnUpdatedBy = New Global.System.Data.DataColumn("UpdatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUpdatedBy)
+            Me.columnLastUpdated = New Global.System.Data.DataColumn("LastUpdated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdated)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnBillingTypeID, Me.columnObretroPrefix}, true))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnBillingTypeID.AllowDBNull = false
+            Me.columnObretroPrefix.AllowDBNull = false
+            Me.columnObretroPrefix.MaxLength = 5
+            Me.columnRate.AllowDBNull = false
+            Me.columnIsActive.AllowDBNull = false
+            Me.columnCreatedBy.AllowDBNull = false
+            Me.columnCreatedBy.MaxLength = 50
+            Me.columnDateCreated.AllowDBNull = false
+            Me.columnUpdatedBy.AllowDBNull = false
+            Me.columnUpdatedBy.MaxLength = 50
+            Me.columnLastUpdated.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblLocationBillingTypeMarkupRow() As tblLocationBillingTypeMarkupRow
+            Return CType(Me.NewRow,tblLocationBillingTypeMarkupRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblLocationBillingTypeMarkupRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblLocationBillingTypeMarkupRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tblLocationBillingTypeMarkupRowChanged(Me, New tblLocationBillingTypeMarkupRowChangeEvent(CType(e.Row,tblLocationBillingTypeMarkupRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tblLocationBillingTypeMarkupRowChanging(Me, New tblLocationBillingTypeMarkupRowChangeEvent(CType(e.Row,tblLocationBillingTypeMarkupRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tblLocationBillingTypeMarkupRowDeleted(Me, New tblLocationBillingTypeMarkupRowChangeEvent(CType(e.Row,tblLocationBillingTypeMarkupRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tblLocationBillingTypeMarkupRowDeleting(Me, New tblLocationBillingTypeMarkupRowChangeEvent(CType(e.Row,tblLocationBillingTypeMarkupRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblLocationBillingTypeMarkupRow(ByVal row As tblLocationBillingTypeMarkupRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class

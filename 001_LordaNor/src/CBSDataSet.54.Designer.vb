@@ -1,0 +1,594 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class CBSDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblClientCountryRateDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tblClientCountryRateRowDeletedEvent) Is Nothing) Then
+                RaiseEvent tblClientCountryRateRowDeleted(Me, New tblClientCountryRateRowChangeEvent(CType(e.Row,tblClientCountryRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tblClientCountryRateRowDeletingEvent) Is Nothing) Then
+                RaiseEvent tblClientCountryRateRowDeleting(Me, New tblClientCountryRateRowChangeEvent(CType(e.Row,tblClientCountryRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblClientCountryRateRow(ByVal row As tblClientCountryRateRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As CBSDataSet = New CBSDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblClientCountryRateDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblClientCountryCustomRateDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnSiteID As Global.System.Data.DataColumn
+        
+        Private columnClientID As Global.System.Data.DataColumn
+        
+        Private columnISOCountryCode As Global.System.Data.DataColumn
+        
+        Private columnTimeBandTypeID As Global.System.Data.DataColumn
+        
+        Private columnObretroPrefix As Global.System.Data.DataColumn
+        
+        Private columnSequence As Global.System.Data.DataColumn
+        
+        Private columnUnit As Global.System.Data.DataColumn
+        
+        Private columnRate As Global.System.Data.DataColumn
+        
+        Private columnInterval As Global.System.Data.DataColumn
+        
+        Private columnCreatedBy As Global.System.Data.DataColumn
+        
+        Private columnDateCreated As Global.System.Data.DataColumn
+        
+        Private columnUpdatedBy As Global.System.Data.DataColumn
+        
+        Private columnLastUpdated As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblClientCountryCustomRate"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocationCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SiteIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ClientIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ISOCountryCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnISOCountryCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TimeBandTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeBandTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SequenceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSequence
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IntervalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInterval
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CreatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateCreatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateCreated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UpdatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUpdatedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastUpdatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblClientCountryCustomRateRow
+            Get
+                Return CType(Me.Rows(index),tblClientCountryCustomRateRow)
+            End Get
+        End Property
+        
+        Public Event tblClientCountryCustomRateRowChanging As tblClientCountryCustomRateRowChangeEventHandler
+        
+        Public Event tblClientCountryCustomRateRowChanged As tblClientCountryCustomRateRowChangeEventHandler
+        
+        Public Event tblClientCountryCustomRateRowDeleting As tblClientCountryCustomRateRowChangeEventHandler
+        
+        Public Event tblClientCountryCustomRateRowDeleted As tblClientCountryCustomRateRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblClientCountryCustomRateRow(ByVal row As tblClientCountryCustomRateRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblClientCountryCustomRateRow( _
+                    ByVal LocationCode As String,  _
+                    ByVal SiteID As String,  _
+                    ByVal ClientID As String,  _
+                    ByVal ISOCountryCode As String,  _
+                    ByVal TimeBandTypeID As Integer,  _
+                    ByVal ObretroPrefix As String,  _
+                    ByVal Sequence As Integer,  _
+                    ByVal Unit As Integer,  _
+                    ByVal Rate As Decimal,  _
+                    ByVal Interval As Integer,  _
+                    ByVal CreatedBy As String,  _
+                    ByVal DateCreated As Date,  _
+                    ByVal UpdatedBy As String,  _
+                    ByVal LastUpdated As Date) As tblClientCountryCustomRateRow
+            Dim rowtblClientCountryCustomRateRow As tblClientCountryCustomRateRow = CType(Me.NewRow,tblClientCountryCustomRateRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, SiteID, ClientID, ISOCountryCode, TimeBandTypeID, ObretroPrefix, Sequence, Unit, Rate, Interval, CreatedBy, DateCreated, UpdatedBy, LastUpdated}
+            rowtblClientCountryCustomRateRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblClientCountryCustomRateRow)
+            Return rowtblClientCountryCustomRateRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByLocationCodeSiteIDClientIDISOCountryCodeTimeBandTypeIDObretroPrefixSequence( _
+                    ByVal LocationCode As String,  _
+                    ByVal SiteID As String,  _
+                    ByVal ClientID As String,  _
+                    ByVal ISOCountryCode As String,  _
+                    ByVal TimeBandTypeID As Integer,  _
+                    ByVal ObretroPrefix As String,  _
+                    ByVal Sequence As Integer) As tblClientCountryCustomRateRow
+            Return CType(Me.Rows.Find(New Object() {LocationCode, SiteID, ClientID, ISOCountryCode, TimeBandTypeID, ObretroPrefix, Sequence}),tblClientCountryCustomRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblClientCountryCustomRateDataTable = CType(MyBase.Clone,tblClientCountryCustomRateDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblClientCountryCustomRateDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnSiteID = MyBase.Columns("SiteID")
+            Me.columnClientID = MyBase.Columns("ClientID")
+            Me.columnISOCountryCode = MyBase.Columns("ISOCountryCode")
+            Me.columnTimeBandTypeID = MyBase.Columns("TimeBandTypeID")
+            Me.columnObretroPrefix = MyBase.Columns("ObretroPrefix")
+            Me.columnSequence = MyBase.Columns("Sequence")
+            Me.columnUnit = MyBase.Columns("Unit")
+            Me.columnRate = MyBase.Columns("Rate")
+            Me.columnInterval = MyBase.Columns("Interval")
+            Me.columnCreatedBy = MyBase.Columns("CreatedBy")
+            Me.columnDateCreated = MyBase.Columns("DateCreated")
+            Me.columnUpdatedBy = MyBase.Columns("UpdatedBy")
+            Me.columnLastUpdated = MyBase.Columns("LastUpdated")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType (String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnSiteID = New Global.System.Data.DataColumn("SiteID", GetType (String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteID)
+            Me.columnClientID = New Global.System.Data.DataColumn("ClientID", GetType (String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientID)
+            Me.columnISOCountryCode = New Global.System.Data.DataColumn("ISOCountryCode", GetType (String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISOCountryCode)
+            Me.columnTimeBandTypeID = New Global.System.Data.DataColumn("TimeBandTypeID", GetType (Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimeBandTypeID)
+            Me.columnObretroPrefix = New Global.System.Data.DataColumn("ObretroPrefix", GetType (String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObretroPrefix)
+            Me.columnSequence = New Global.System.Data.DataColumn("Sequence", GetType (Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSequence)
+            Me.columnUnit = New Global.System.Data.DataColumn("Unit", GetType (Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnit)
+            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType (Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRate)
+            Me.columnInterval = New Global.System.Data.DataColumn("Interval", GetType (Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInterval)
+            Me.columnCreatedBy = New Global.System.Data.DataColumn("CreatedBy", GetType (String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreatedBy)
+            Me.columnDateCreated = New Global.System.Data.DataColumn("DateCreated", GetType (Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateCreated)
+            Me.columnUpdatedBy = New Global.System.Data.DataColumn("UpdatedBy", GetType (String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUpdatedBy)
+            Me.columnLastUpdated = New Global.System.Data.DataColumn("LastUpdated", GetType (Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdated)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnSiteID, Me.columnClientID, Me.columnISOCountryCode, Me.columnTimeBandTypeID, Me.columnObretroPrefix, Me.columnSequence}, true))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnSiteID.AllowDBNull = false
+            Me.columnSiteID.MaxLength = 5
+            Me.columnClientID.AllowDBNull = false
+            Me.columnClientID.MaxLength = 20
+            Me.columnISOCountryCode.AllowDBNull = false
+            Me.columnISOCountryCode.MaxLength = 2
+            Me.columnTimeBandTypeID.AllowDBNull = false
+            Me.columnObretroPrefix.AllowDBNull = false
+            Me.columnObretroPrefix.MaxLength = 5
+            Me.columnSequence.AllowDBNull = false
+            Me.columnUnit.AllowDBNull = false
+            Me.columnRate.AllowDBNull = false
+            Me.columnCreatedBy.AllowDBNull = false
+            Me.columnCreatedBy.MaxLength = 50
+            Me.columnDateCreated.AllowDBNull = false
+            Me.columnUpdatedBy.AllowDBNull = false
+            Me.columnUpdatedBy.MaxLength = 50
+            Me.columnLastUpdated.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblClientCountryCustomRateRow() As tblClientCountryCustomRateRow
+            Return CType(Me.NewRow,tblClientCountryCustomRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblClientCountryCustomRateRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblClientCountryCustomRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.tblClientCountryCustomRateRowChangedEvent) Is Nothing) Then
+                RaiseEvent tblClientCountryCustomRateRowChanged(Me, New tblClientCountryCustomRateRowChangeEvent(CType(e.Row,tblClientCountryCustomRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.tblClientCountryCustomRateRowChangingEvent) Is Nothing) Then
+                RaiseEvent tblClientCountryCustomRateRowChanging(Me, New tblClientCountryCustomRateRowChangeEvent(CType(e.Row,tblClientCountryCustomRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tblClientCountryCustomRateRowDeletedEvent) Is Nothing) Then
+                RaiseEvent tblClientCountryCustomRateRowDeleted(Me, New tblClientCountryCustomRateRowChangeEvent(CType(e.Row,tblClientCountryCustomRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tblClientCountryCustomRateRowDeletingEvent) Is Nothing) Then
+                RaiseEvent tblClientCountryCustomRateRowDeleting(Me, New tblClientCountryCustomRateRowChangeEvent(CType(e.Row,tblClientCountryCustomRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblClientCountryCustomRateRow(ByVal row As tblClientCountryCustomRateRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As CBSDataSet = New CBSDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblClientCountryCustomRateDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblClientAreaRateDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnSiteID As Global.System.Data.DataColumn
+        
+        Private columnClientID As Global.System.Data.DataColumn
+        
+        Private columnAreaID As Global.System.Data.DataColumn
+        
+        Private columnTimeBandTypeID As Global.System.Data.DataColumn
+        
+        Private columnObretroPrefix As Global.System.Data.DataColumn
+        
+        Private columnCapAmount As Global.System.Data.DataColumn
+        
+        Private columnUnit As Global.System.Data.DataColumn
+        
+        Private columnRate As Global.System.Data.DataColumn
+        
+        Private columnConnectionFee As Global.System.Data.DataColumn
+        
+        Private columnIsActive As Global.System.Data.DataColumn
+        
+        Private columnCreatedBy As Global.System.Data.DataColumn
+        
+        Private columnDateCreated As Global.System.Data.DataColumn
+        
+        Private columnUpdatedBy As Global.System.Data.DataColumn
+        
+        Private columnLastUpdated As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblClientAreaRate"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Event tblClientAreaRateRowChanging As tblClientAreaRateRowChangeEventHandler
+        
+        Public Event tblClientAreaRateRowChanged As tblClientAreaRateRowChangeEventHandler
+        
+        Public Event tblClientAreaRateRowDeleting As tblClientAreaRateRowChangeEventHandler
+        
+        Public Event tblClientAreaRateRowDeleted As tblClientAreaRateRowChangeEventHandler
+        
+    End Class
+    
+End Class

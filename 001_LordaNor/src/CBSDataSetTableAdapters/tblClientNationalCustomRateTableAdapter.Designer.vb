@@ -1,0 +1,496 @@
+Option Strict Off
+Option Explicit On
+
+Namespace CBSDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=8.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class tblClientNationalCustomRateTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "tblClientNationalCustomRate"
+            tableMapping.ColumnMappings.Add("LocationCode", "LocationCode")
+            tableMapping.ColumnMappings.Add("SiteID", "SiteID")
+            tableMapping.ColumnMappings.Add("ClientID", "ClientID")
+            tableMapping.ColumnMappings.Add("NationalCallTypeID", "NationalCallTypeID")
+            tableMapping.ColumnMappings.Add("TimeBandTypeID", "TimeBandTypeID")
+            tableMapping.ColumnMappings.Add("ObretroPrefix", "ObretroPrefix")
+            tableMapping.ColumnMappings.Add("Sequence", "Sequence")
+            tableMapping.ColumnMappings.Add("Unit", "Unit")
+            tableMapping.ColumnMappings.Add("Rate", "Rate")
+            tableMapping.ColumnMappings.Add("Interval", "Interval")
+            tableMapping.ColumnMappings.Add("CreatedBy", "CreatedBy")
+            tableMapping.ColumnMappings.Add("DateCreated", "DateCreated")
+            tableMapping.ColumnMappings.Add("UpdatedBy", "UpdatedBy")
+            tableMapping.ColumnMappings.Add("LastUpdated", "LastUpdated")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[tblClientNationalCustomRate] WHERE (([LocationCode] = @Origina"& _ 
+                "l_LocationCode) AND ([SiteID] = @Original_SiteID) AND ([ClientID] = @Original_Cl"& _ 
+                "ientID) AND ([NationalCallTypeID] = @Original_NationalCallTypeID) AND ([TimeBand"& _ 
+                "TypeID] = @Original_TimeBandTypeID) AND ([ObretroPrefix] = @Original_ObretroPr"& _ 
+                "efix) AND ([Sequence] = @Original_Sequence))"
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_LocationCode", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LocationCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_SiteID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SiteID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ClientID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ClientID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_NationalCallTypeID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NationalCallTypeID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TimeBandTypeID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TimeBandTypeID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ObretroPrefix", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ObretroPrefix", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Sequence", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Sequence", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[tblClientNationalCustomRate] ([LocationCode], [SiteID], [Clien"& _ 
+                "tID], [NationalCallTypeID], [TimeBandTypeID], [ObretroPrefix], [Sequence], [Uni"& _ 
+                "t], [Rate], [Interval], [CreatedBy], [DateCreated], [UpdatedBy], [LastUpdated]) "& _ 
+                "VALUES (@LocationCode, @SiteID, @ClientID, @NationalCallTypeID, @TimeBandTypeID,"& _ 
+                " @ObretroPrefix, @Sequence, @Unit, @Rate, @Interval, @CreatedBy, @DateCreated, "& _ 
+                "@UpdatedBy, @LastUpdated);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LocationCode, SiteID, ClientID,"& _ 
+                " NationalCallTypeID, TimeBandTypeID, ObretroPrefix, Sequence, Unit, Rate, Inter"& _ 
+                "val, CreatedBy, DateCreated, UpdatedBy, LastUpdated FROM tblClientNationalCustom"& _ 
+                "Rate WHERE (ClientID = @ClientID) AND (LocationCode = @LocationCode) AND (Nation"& _ 
+                "alCallTypeID = @NationalCallTypeID) AND (Sequence = @Sequence) AND (ObretroPref"& _ 
+                "ix = @ObretroPrefix) AND (SiteID = @SiteID) AND (TimeBandTypeID = @TimeBandType"& _ 
+                "ID)"
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LocationCode", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LocationCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SiteID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SiteID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ClientID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ClientID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@NationalCallTypeID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NationalCallTypeID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TimeBandTypeID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TimeBandTypeID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ObretroPrefix", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ObretroPrefix", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Sequence", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Sequence", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Unit", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Unit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Rate", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Rate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Interval", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Interval", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CreatedBy", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CreatedBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DateCreated", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DateCreated", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UpdatedBy", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "UpdatedBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LastUpdated", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LastUpdated", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[tblClientNationalCustomRate] SET [LocationCode] = @LocationCode, [S"& _ 
+                "iteID] = @SiteID, [ClientID] = @ClientID, [NationalCallTypeID] = @NationalCallTyp"& _ 
+                "eID, [TimeBandTypeID] = @TimeBandTypeID, [ObretroPrefix] = @ObretroPrefix, [Seq"& _ 
+                "uence] = @Sequence, [Unit] = @Unit, [Rate] = @Rate, [Interval] = @Interval, [Crea"& _ 
+                "tedBy] = @CreatedBy, [DateCreated] = @DateCreated, [UpdatedBy] = @UpdatedBy, [La"& _ 
+                "stUpdated] = @LastUpdated WHERE (([LocationCode] = @Original_LocationCode) AND (["& _ 
+                "SiteID] = @Original_SiteID) AND ([ClientID] = @Original_ClientID) AND ([NationalC"& _ 
+                "allTypeID] = @Original_NationalCallTypeID) AND ([TimeBandTypeID] = @Original_Tim"& _ 
+                "eBandTypeID) AND ([ObretroPrefix] = @Original_ObretroPrefix) AND ([Sequence] ="& _ 
+                " @Original_Sequence));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LocationCode, SiteID, ClientID,"& _ 
+                " NationalCallTypeID, TimeBandTypeID, ObretroPrefix, Sequence, Unit, Rate, Inter"& _ 
+                "val, CreatedBy, DateCreated, UpdatedBy, LastUpdated FROM tblClientNationalCustom"& _ 
+                "Rate WHERE (ClientID = @ClientID) AND (LocationCode = @LocationCode) AND (Nation"& _ 
+                "alCallTypeID = @NationalCallTypeID) AND (Sequence = @Sequence) AND (ObretroPref"& _ 
+                "ix = @ObretroPrefix) AND (SiteID = @SiteID) AND (TimeBandTypeID = @TimeBandType"& _ 
+                "ID)"
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LocationCode", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LocationCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SiteID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SiteID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ClientID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ClientID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@NationalCallTypeID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NationalCallTypeID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TimeBandTypeID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TimeBandTypeID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ObretroPrefix", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ObretroPrefix", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Sequence", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Sequence", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Unit", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Unit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Rate", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Rate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Interval", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Interval", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CreatedBy", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CreatedBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DateCreated", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DateCreated", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UpdatedBy", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "UpdatedBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LastUpdated", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LastUpdated", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_LocationCode", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LocationCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_SiteID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SiteID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ClientID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ClientID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_NationalCallTypeID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NationalCallTypeID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TimeBandTypeID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TimeBandTypeID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ObretroPrefix", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ObretroPrefix", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Sequence", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Sequence", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = Global.LordaNor.My.MySettings.Default.SRV_CBSConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT LocationCode, SiteID, ClientID, NationalCallTypeID, TimeBandTypeID, Servco"& _ 
+                "rpPrefix, Sequence, Unit, Rate, Interval, CreatedBy, DateCreated, UpdatedBy, Las"& _ 
+                "tUpdated FROM dbo.tblClientNationalCustomRate"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT LocationCode, SiteID, ClientID, NationalCallTypeID, TimeBandTypeID, Servco"& _ 
+                "rpPrefix, Sequence, Unit, Rate, Interval, CreatedBy, DateCreated, UpdatedBy, Las"& _ 
+                "tUpdated FROM dbo.tblClientNationalCustomRate"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"where LocationCod"& _ 
+                "e = @LocationCode"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LocationCode", Global.System.Data.SqlDbType.VarChar, 3, Global.System.Data.ParameterDirection.Input, 0, 0, "LocationCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As CBSDataSet.tblClientNationalCustomRateDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As CBSDataSet.tblClientNationalCustomRateDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As CBSDataSet.tblClientNationalCustomRateDataTable = New CBSDataSet.tblClientNationalCustomRateDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByLocation(ByVal dataTable As CBSDataSet.tblClientNationalCustomRateDataTable, ByVal LocationCode As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (LocationCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("LocationCode")
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(LocationCode,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByLocation(ByVal LocationCode As String) As CBSDataSet.tblClientNationalCustomRateDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (LocationCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("LocationCode")
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(LocationCode,String)
+            End If
+            Dim dataTable As CBSDataSet.tblClientNationalCustomRateDataTable = New CBSDataSet.tblClientNationalCustomRateDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As CBSDataSet.tblClientNationalCustomRateDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As CBSDataSet) As Integer
+            Return Me.Adapter.Update(dataSet, "tblClientNationalCustomRate")
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+        Public Overloads Overridable Function Delete(ByVal Original_LocationCode As String, ByVal Original_SiteID As String, ByVal Original_ClientID As String, ByVal Original_NationalCallTypeID As Integer, ByVal Original_TimeBandTypeID As Integer, ByVal Original_ObretroPrefix As String, ByVal Original_Sequence As Integer) As Integer
+            If (Original_LocationCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_LocationCode")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_LocationCode,String)
+            End If
+            If (Original_SiteID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_SiteID")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_SiteID,String)
+            End If
+            If (Original_ClientID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_ClientID")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_ClientID,String)
+            End If
+            Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_NationalCallTypeID,Integer)
+            Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_TimeBandTypeID,Integer)
+            If (Original_ObretroPrefix Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_ObretroPrefix")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_ObretroPrefix,String)
+            End If
+            Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_Sequence,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal NationalCallTypeID As Integer, ByVal TimeBandTypeID As Integer, ByVal ObretroPrefix As String, ByVal Sequence As Integer, ByVal Unit As Integer, ByVal Rate As Decimal, ByVal Interval As Global.System.Nullable(Of Integer), ByVal CreatedBy As String, ByVal DateCreated As Date, ByVal UpdatedBy As String, ByVal LastUpdated As Date) As Integer
+            If (LocationCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("LocationCode")
+            Else
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(LocationCode,String)
+            End If
+            If (SiteID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("SiteID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(SiteID,String)
+            End If
+            If (ClientID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("ClientID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(ClientID,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(3).Value = CType(NationalCallTypeID,Integer)
+            Me.Adapter.InsertCommand.Parameters(4).Value = CType(TimeBandTypeID,Integer)
+            If (ObretroPrefix Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("ObretroPrefix")
+            Else
+                Me.Adapter.InsertCommand.Parameters(5).Value = CType(ObretroPrefix,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(6).Value = CType(Sequence,Integer)
+            Me.Adapter.InsertCommand.Parameters(7).Value = CType(Unit,Integer)
+            Me.Adapter.InsertCommand.Parameters(8).Value = CType(Rate,Decimal)
+            If (Interval.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(9).Value = CType(Interval.Value,Integer)
+            Else
+                Me.Adapter.InsertCommand.Parameters(9).Value = Global.System.DBNull.Value
+            End If
+            If (CreatedBy Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("CreatedBy")
+            Else
+                Me.Adapter.InsertCommand.Parameters(10).Value = CType(CreatedBy,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(11).Value = CType(DateCreated,Date)
+            If (UpdatedBy Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("UpdatedBy")
+            Else
+                Me.Adapter.InsertCommand.Parameters(12).Value = CType(UpdatedBy,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(13).Value = CType(LastUpdated,Date)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal NationalCallTypeID As Integer, ByVal TimeBandTypeID As Integer, ByVal ObretroPrefix As String, ByVal Sequence As Integer, ByVal Unit As Integer, ByVal Rate As Decimal, ByVal Interval As Global.System.Nullable(Of Integer), ByVal CreatedBy As String, ByVal DateCreated As Date, ByVal UpdatedBy As String, ByVal LastUpdated As Date, ByVal Original_LocationCode As String, ByVal Original_SiteID As String, ByVal Original_ClientID As String, ByVal Original_NationalCallTypeID As Integer, ByVal Original_TimeBandTypeID As Integer, ByVal Original_ObretroPrefix As String, ByVal Original_Sequence As Integer) As Integer
+            If (LocationCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("LocationCode")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(LocationCode,String)
+            End If
+            If (SiteID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("SiteID")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(SiteID,String)
+            End If
+            If (ClientID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("ClientID")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(ClientID,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(NationalCallTypeID,Integer)
+            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(TimeBandTypeID,Integer)
+            If (ObretroPrefix Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("ObretroPrefix")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(ObretroPrefix,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Sequence,Integer)
+            Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Unit,Integer)
+            Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Rate,Decimal)
+            If (Interval.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(9).Value = CType(Interval.Value,Integer)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(9).Value = Global.System.DBNull.Value
+            End If
+            If (CreatedBy Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("CreatedBy")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(10).Value = CType(CreatedBy,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(DateCreated,Date)
+            If (UpdatedBy Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("UpdatedBy")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(12).Value = CType(UpdatedBy,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(13).Value = CType(LastUpdated,Date)
+            If (Original_LocationCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_LocationCode")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Original_LocationCode,String)
+            End If
+            If (Original_SiteID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_SiteID")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(15).Value = CType(Original_SiteID,String)
+            End If
+            If (Original_ClientID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_ClientID")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(16).Value = CType(Original_ClientID,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(17).Value = CType(Original_NationalCallTypeID,Integer)
+            Me.Adapter.UpdateCommand.Parameters(18).Value = CType(Original_TimeBandTypeID,Integer)
+            If (Original_ObretroPrefix Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_ObretroPrefix")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(19).Value = CType(Original_ObretroPrefix,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_Sequence,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal Unit As Integer, ByVal Rate As Decimal, ByVal Interval As Global.System.Nullable(Of Integer), ByVal CreatedBy As String, ByVal DateCreated As Date, ByVal UpdatedBy As String, ByVal LastUpdated As Date, ByVal Original_LocationCode As String, ByVal Original_SiteID As String, ByVal Original_ClientID As String, ByVal Original_NationalCallTypeID As Integer, ByVal Original_TimeBandTypeID As Integer, ByVal Original_ObretroPrefix As String, ByVal Original_Sequence As Integer) As Integer
+            Return Me.Update(Original_LocationCode, Original_SiteID, Original_ClientID, Original_NationalCallTypeID, Original_TimeBandTypeID, Original_ObretroPrefix, Original_Sequence, Unit, Rate, Interval, CreatedBy, DateCreated, UpdatedBy, LastUpdated, Original_LocationCode, Original_SiteID, Original_ClientID, Original_NationalCallTypeID, Original_TimeBandTypeID, Original_ObretroPrefix, Original_Sequence)
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,435 @@
+Partial Public Class CBSDataSetView
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblPackageMultiCallPlanBillingTypeViewDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblPackageMultiCallPlanBillingTypeViewRow(ByVal row As tblPackageMultiCallPlanBillingTypeViewRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblPackageMultiCallPlanBillingTypeViewRow(ByVal LocationCode As String, ByVal BillingTypeID As Integer, ByVal PackageID As Integer, ByVal LocationDesc As String, ByVal BillingTypeName As String, ByVal PackageName As String) As tblPackageMultiCallPlanBillingTypeViewRow
+            Dim rowtblPackageMultiCallPlanBillingTypeViewRow As tblPackageMultiCallPlanBillingTypeViewRow = CType(Me.NewRow,tblPackageMultiCallPlanBillingTypeViewRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, BillingTypeID, PackageID, LocationDesc, BillingTypeName, PackageName}
+            rowtblPackageMultiCallPlanBillingTypeViewRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblPackageMultiCallPlanBillingTypeViewRow)
+            Return rowtblPackageMultiCallPlanBillingTypeViewRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblPackageMultiCallPlanBillingTypeViewDataTable = CType(MyBase.Clone,tblPackageMultiCallPlanBillingTypeViewDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblPackageMultiCallPlanBillingTypeViewDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnBillingTypeID = MyBase.Columns("BillingTypeID")
+            Me.columnPackageID = MyBase.Columns("PackageID")
+            Me.columnLocationDesc = MyBase.Columns("LocationDesc")
+            Me.columnBillingTypeName = MyBase.Columns("BillingTypeName")
+            Me.columnPackageName = MyBase.Columns("PackageName")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnBillingTypeID = New Global.System.Data.DataColumn("BillingTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillingTypeID)
+            Me.columnPackageID = New Global.System.Data.DataColumn("PackageID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackageID)
+            Me.columnLocationDesc = New Global.System.Data.DataColumn("LocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationDesc)
+            Me.columnBillingTypeName = New Global.System.Data.DataColumn("BillingTypeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillingTypeName)
+            Me.columnPackageName = New Global.System.Data.DataColumn("PackageName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackageName)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnPackageID, Me.columnBillingTypeID}, false))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnBillingTypeID.AllowDBNull = false
+            Me.columnPackageID.AllowDBNull = false
+            Me.columnPackageName.AllowDBNull = false
+            Me.columnPackageName.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblPackageMultiCallPlanBillingTypeViewRow() As tblPackageMultiCallPlanBillingTypeViewRow
+            Return CType(Me.NewRow,tblPackageMultiCallPlanBillingTypeViewRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblPackageMultiCallPlanBillingTypeViewRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblPackageMultiCallPlanBillingTypeViewRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tblPackageMultiCallPlanBillingTypeViewRowChanged(Me, New tblPackageMultiCallPlanBillingTypeViewRowChangeEvent(CType(e.Row,tblPackageMultiCallPlanBillingTypeViewRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tblPackageMultiCallPlanBillingTypeViewRowChanging(Me, New tblPackageMultiCallPlanBillingTypeViewRowChangeEvent(CType(e.Row,tblPackageMultiCallPlanBillingTypeViewRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tblPackageMultiCallPlanBillingTypeViewRowDeleted(Me, New tblPackageMultiCallPlanBillingTypeViewRowChangeEvent(CType(e.Row,tblPackageMultiCallPlanBillingTypeViewRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tblPackageMultiCallPlanBillingTypeViewRowDeleting(Me, New tblPackageMultiCallPlanBillingTypeViewRowChangeEvent(CType(e.Row,tblPackageMultiCallPlanBillingTypeViewRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblPackageMultiCallPlanBillingTypeViewRow(ByVal row As tblPackageMultiCallPlanBillingTypeViewRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As CBSDataSetView = New CBSDataSetView
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblPackageMultiCallPlanBillingTypeViewDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblClientMultiCallPlanBillingTypeViewDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnBillingTypeID As Global.System.Data.DataColumn
+        
+        Private columnPackageID As Global.System.Data.DataColumn
+        
+        Private columnSiteName As Global.System.Data.DataColumn
+        
+        Private columnClientID As Global.System.Data.DataColumn
+        
+        Private columnSiteID As Global.System.Data.DataColumn
+        
+        Private columnCompanyName As Global.System.Data.DataColumn
+        
+        Private columnBillingTypeName As Global.System.Data.DataColumn
+        
+        Private columnPackageName As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblClientMultiCallPlanBillingTypeView"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocationCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillingTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillingTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PackageIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPackageID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SiteNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ClientIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SiteIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CompanyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompanyName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillingTypeNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillingTypeName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PackageNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPackageName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblClientMultiCallPlanBillingTypeViewRow
+            Get
+                Return CType(Me.Rows(index),tblClientMultiCallPlanBillingTypeViewRow)
+            End Get
+        End Property
+        
+        Public Event tblClientMultiCallPlanBillingTypeViewRowChanging As tblClientMultiCallPlanBillingTypeViewRowChangeEventHandler
+        
+        Public Event tblClientMultiCallPlanBillingTypeViewRowChanged As tblClientMultiCallPlanBillingTypeViewRowChangeEventHandler
+        
+        Public Event tblClientMultiCallPlanBillingTypeViewRowDeleting As tblClientMultiCallPlanBillingTypeViewRowChangeEventHandler
+        
+        Public Event tblClientMultiCallPlanBillingTypeViewRowDeleted As tblClientMultiCallPlanBillingTypeViewRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblClientMultiCallPlanBillingTypeViewRow(ByVal row As tblClientMultiCallPlanBillingTypeViewRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblClientMultiCallPlanBillingTypeViewRow(ByVal LocationCode As String, ByVal BillingTypeID As Integer, ByVal PackageID As Integer, ByVal SiteName As String, ByVal ClientID As String, ByVal SiteID As String, ByVal CompanyName As String, ByVal BillingTypeName As String, ByVal PackageName As String) As tblClientMultiCallPlanBillingTypeViewRow
+            Dim rowtblClientMultiCallPlanBillingTypeViewRow As tblClientMultiCallPlanBillingTypeViewRow = CType(Me.NewRow,tblClientMultiCallPlanBillingTypeViewRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, BillingTypeID, PackageID, SiteName, ClientID, SiteID, CompanyName, BillingTypeName, PackageName}
+            rowtblClientMultiCallPlanBillingTypeViewRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblClientMultiCallPlanBillingTypeViewRow)
+            Return rowtblClientMultiCallPlanBillingTypeViewRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblClientMultiCallPlanBillingTypeViewDataTable = CType(MyBase.Clone,tblClientMultiCallPlanBillingTypeViewDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblClientMultiCallPlanBillingTypeViewDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnBillingTypeID = MyBase.Columns("BillingTypeID")
+            Me.columnPackageID = MyBase.Columns("PackageID")
+            Me.columnSiteName = MyBase.Columns("SiteName")
+            Me.columnClientID = MyBase.Columns("ClientID")
+            Me.columnSiteID = MyBase.Columns("SiteID")
+            Me.columnCompanyName = MyBase.Columns("CompanyName")
+            Me.columnBillingTypeName = MyBase.Columns("BillingTypeName")
+            Me.columnPackageName = MyBase.Columns("PackageName")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnBillingTypeID = New Global.System.Data.DataColumn("BillingTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillingTypeID)
+            Me.columnPackageID = New Global.System.Data.DataColumn("PackageID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackageID)
+            Me.columnSiteName = New Global.System.Data.DataColumn("SiteName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteName)
+            Me.columnClientID = New Global.System.Data.DataColumn("ClientID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientID)
+            Me.columnSiteID = New Global.System.Data.DataColumn("SiteID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteID)
+            Me.columnCompanyName = New Global.System.Data.DataColumn("CompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompanyName)
+            Me.columnBillingTypeName = New Global.System.Data.DataColumn("BillingTypeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillingTypeName)
+            Me.columnPackageName = New Global.System.Data.DataColumn("PackageName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackageName)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnPackageID, Me.columnBillingTypeID}, false))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint121111", New Global.System.Data.DataColumn() {Me.columnSiteID}, false))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1111", New Global.System.Data.DataColumn() {Me.columnClientID}, false))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnLocationCode.MaxLength = 3
+            Me.columnBillingTypeID.AllowDBNull = false
+            Me.columnPackageID.AllowDBNull = false
+            Me.columnSiteName.AllowDBNull = false
+            Me.columnSiteName.MaxLength = 50
+            Me.columnClientID.AllowDBNull = false
+            Me.columnClientID.Unique = true
+            Me.columnClientID.MaxLength = 20
+            Me.columnSiteID.AllowDBNull = false
+            Me.columnSiteID.Unique = true
+            Me.columnSiteID.MaxLength = 5
+            Me.columnCompanyName.MaxLength = 100
+            Me.columnPackageName.AllowDBNull = false
+            Me.columnPackageName.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblClientMultiCallPlanBillingTypeViewRow() As tblClientMultiCallPlanBillingTypeViewRow
+            Return CType(Me.NewRow,tblClientMultiCallPlanBillingTypeViewRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblClientMultiCallPlanBillingTypeViewRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblClientMultiCallPlanBillingTypeViewRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tblClientMultiCallPlanBillingTypeViewRowChanged(Me, New tblClientMultiCallPlanBillingTypeViewRowChangeEvent(CType(e.Row,tblClientMultiCallPlanBillingTypeViewRow), e.Action))
+        End Sub
+        
+    End Class
+    
+End Class

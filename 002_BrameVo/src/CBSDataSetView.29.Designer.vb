@@ -1,0 +1,547 @@
+Partial Public Class CBSDataSetView
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblClientAreaRateViewDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefixName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CapAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCapAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ConnectionFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConnectionFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblClientAreaRateViewRow
+            Get
+                Return CType(Me.Rows(index),tblClientAreaRateViewRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblClientAreaRateViewRow(ByVal row As tblClientAreaRateViewRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblClientAreaRateViewRow( _
+                    ByVal LocationCode As String,  _
+                    ByVal SiteID As String,  _
+                    ByVal SiteName As String,  _
+                    ByVal ClientID As String,  _
+                    ByVal ClientCode As String,  _
+                    ByVal CompanyName As String,  _
+                    ByVal AreaID As Integer,  _
+                    ByVal AreaName As String,  _
+                    ByVal ISOCountryCode As String,  _
+                    ByVal ISOCountryName As String,  _
+                    ByVal TimeBandTypeID As Integer,  _
+                    ByVal TimeBandTypeName As String,  _
+                    ByVal ObretroPrefix As String,  _
+                    ByVal ObretroPrefixName As String,  _
+                    ByVal CapAmount As Decimal,  _
+                    ByVal Unit As Integer,  _
+                    ByVal Rate As Decimal,  _
+                    ByVal ConnectionFee As Decimal) As tblClientAreaRateViewRow
+            Dim rowtblClientAreaRateViewRow As tblClientAreaRateViewRow = CType(Me.NewRow,tblClientAreaRateViewRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, SiteID, SiteName, ClientID, ClientCode, CompanyName, AreaID, AreaName, ISOCountryCode, ISOCountryName, TimeBandTypeID, TimeBandTypeName, ObretroPrefix, ObretroPrefixName, CapAmount, Unit, Rate, ConnectionFee}
+            rowtblClientAreaRateViewRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblClientAreaRateViewRow)
+            Return rowtblClientAreaRateViewRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByLocationCodeSiteIDClientIDAreaIDTimeBandTypeIDObretroPrefix(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal AreaID As Integer, ByVal TimeBandTypeID As Integer, ByVal ObretroPrefix As String) As tblClientAreaRateViewRow
+            Return CType(Me.Rows.Find(New Object() {LocationCode, SiteID, ClientID, AreaID, TimeBandTypeID, ObretroPrefix}),tblClientAreaRateViewRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblClientAreaRateViewDataTable = CType(MyBase.Clone,tblClientAreaRateViewDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblClientAreaRateViewDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnLocationCode = MyBase.Columns("LocationCode")
+            Me.columnSiteID = MyBase.Columns("SiteID")
+            Me.columnSiteName = MyBase.Columns("SiteName")
+            Me.columnClientID = MyBase.Columns("ClientID")
+            Me.columnClientCode = MyBase.Columns("ClientCode")
+            Me.columnCompanyName = MyBase.Columns("CompanyName")
+            Me.columnAreaID = MyBase.Columns("AreaID")
+            Me.columnAreaName = MyBase.Columns("AreaName")
+            Me.columnISOCountryCode = MyBase.Columns("ISOCountryCode")
+            Me.columnISOCountryName = MyBase.Columns("ISOCountryName")
+            Me.columnTimeBandTypeID = MyBase.Columns("TimeBandTypeID")
+            Me.columnTimeBandTypeName = MyBase.Columns("TimeBandTypeName")
+            Me.columnObretroPrefix = MyBase.Columns("ObretroPrefix")
+            Me.columnObretroPrefixName = MyBase.Columns("ObretroPrefixName")
+            Me.columnCapAmount = MyBase.Columns("CapAmount")
+            Me.columnUnit = MyBase.Columns("Unit")
+            Me.columnRate = MyBase.Columns("Rate")
+            Me.columnConnectionFee = MyBase.Columns("ConnectionFee")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnLocationCode = New Global.System.Data.DataColumn("LocationCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationCode)
+            Me.columnSiteID = New Global.System.Data.DataColumn("SiteID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteID)
+            Me.columnSiteName = New Global.System.Data.DataColumn("SiteName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteName)
+            Me.columnClientID = New Global.System.Data.DataColumn("ClientID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientID)
+            Me.columnClientCode = New Global.System.Data.DataColumn("ClientCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientCode)
+            Me.columnCompanyName = New Global.System.Data.DataColumn("CompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompanyName)
+            Me.columnAreaID = New Global.System.Data.DataColumn("AreaID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAreaID)
+            Me.columnAreaName = New Global.System.Data.DataColumn("AreaName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAreaName)
+            Me.columnISOCountryCode = New Global.System.Data.DataColumn("ISOCountryCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISOCountryCode)
+            Me.columnISOCountryName = New Global.System.Data.DataColumn("ISOCountryName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISOCountryName)
+            Me.columnTimeBandTypeID = New Global.System.Data.DataColumn("TimeBandTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimeBandTypeID)
+            Me.columnTimeBandTypeName = New Global.System.Data.DataColumn("TimeBandTypeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimeBandTypeName)
+            Me.columnObretroPrefix = New Global.System.Data.DataColumn("ObretroPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObretroPrefix)
+            Me.columnObretroPrefixName = New Global.System.Data.DataColumn("ObretroPrefixName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObretroPrefixName)
+            Me.columnCapAmount = New Global.System.Data.DataColumn("CapAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCapAmount)
+            Me.columnUnit = New Global.System.Data.DataColumn("Unit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnit)
+            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRate)
+            Me.columnConnectionFee = New Global.System.Data.DataColumn("ConnectionFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConnectionFee)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnSiteID, Me.columnClientID, Me.columnAreaID, Me.columnTimeBandTypeID, Me.columnObretroPrefix}, true))
+            Me.columnLocationCode.AllowDBNull = false
+            Me.columnSiteID.AllowDBNull = false
+            Me.columnClientID.AllowDBNull = false
+            Me.columnAreaID.AllowDBNull = false
+            Me.columnTimeBandTypeID.AllowDBNull = false
+            Me.columnObretroPrefix.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewtblClientAreaRateViewRow() As tblClientAreaRateViewRow
+            Return CType(Me.NewRow,tblClientAreaRateViewRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblClientAreaRateViewRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblClientAreaRateViewRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.tblClientAreaRateViewRowChangedEvent) Is Nothing) Then
+                RaiseEvent tblClientAreaRateViewRowChanged(Me, New tblClientAreaRateViewRowChangeEvent(CType(e.Row,tblClientAreaRateViewRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.tblClientAreaRateViewRowChangingEvent) Is Nothing) Then
+                RaiseEvent tblClientAreaRateViewRowChanging(Me, New tblClientAreaRateViewRowChangeEvent(CType(e.Row,tblClientAreaRateViewRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tblClientAreaRateViewRowDeletedEvent) Is Nothing) Then
+                RaiseEvent tblClientAreaRateViewRowDeleted(Me, New tblClientAreaRateViewRowChangeEvent(CType(e.Row,tblClientAreaRateViewRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tblClientAreaRateViewRowDeletingEvent) Is Nothing) Then
+                RaiseEvent tblClientAreaRateViewRowDeleting(Me, New tblClientAreaRateViewRowChangeEvent(CType(e.Row,tblClientAreaRateViewRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovetblClientAreaRateViewRow(ByVal row As tblClientAreaRateViewRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As CBSDataSetView = New CBSDataSetView()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblClientAreaRateViewDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tblClientNationalServiceRateViewDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnLocationCode As Global.System.Data.DataColumn
+        
+        Private columnSiteID As Global.System.Data.DataColumn
+        
+        Private columnSiteName As Global.System.Data.DataColumn
+        
+        Private columnClientID As Global.System.Data.DataColumn
+        
+        Private columnClientCode As Global.System.Data.DataColumn
+        
+        Private columnCompanyName As Global.System.Data.DataColumn
+        
+        Private columnNationalServiceID As Global.System.Data.DataColumn
+        
+        Private columnNationalServiceName As Global.System.Data.DataColumn
+        
+        Private columnTimeBandTypeID As Global.System.Data.DataColumn
+        
+        Private columnTimeBandTypeName As Global.System.Data.DataColumn
+        
+        Private columnObretroPrefix As Global.System.Data.DataColumn
+        
+        Private columnObretroPrefixName As Global.System.Data.DataColumn
+        
+        Private columnCapAmount As Global.System.Data.DataColumn
+        
+        Private columnUnit As Global.System.Data.DataColumn
+        
+        Private columnRate As Global.System.Data.DataColumn
+        
+        Private columnConnectionFee As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblClientNationalServiceRateView"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocationCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SiteIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SiteNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ClientIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ClientCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CompanyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompanyName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NationalServiceIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNationalServiceID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NationalServiceNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNationalServiceName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TimeBandTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeBandTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TimeBandTypeNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeBandTypeName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObretroPrefixNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObretroPrefixName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CapAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCapAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ConnectionFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConnectionFee
+            End Get
+        End Property
+        
+        <Global.System.ComponentModel.Browsable(false),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblClientNationalServiceRateViewRow
+            Get
+                Return CType(Me.Rows(index),tblClientNationalServiceRateViewRow)
+            End Get
+        End Property
+        
+        Public Event tblClientNationalServiceRateViewRowChanging As tblClientNationalServiceRateViewRowChangeEventHandler
+        
+        Public Event tblClientNationalServiceRateViewRowChanged As tblClientNationalServiceRateViewRowChangeEventHandler
+        
+        Public Event tblClientNationalServiceRateViewRowDeleting As tblClientNationalServiceRateViewRowChangeEventHandler
+        
+        Public Event tblClientNationalServiceRateViewRowDeleted As tblClientNationalServiceRateViewRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddtblClientNationalServiceRateViewRow(ByVal row As tblClientNationalServiceRateViewRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddtblClientNationalServiceRateViewRow( _
+                    ByVal LocationCode As String,  _
+                    ByVal SiteID As String,  _
+                    ByVal SiteName As String,  _
+                    ByVal ClientID As String,  _
+                    ByVal ClientCode As String,  _
+                    ByVal CompanyName As String,  _
+                    ByVal NationalServiceID As Integer,  _
+                    ByVal NationalServiceName As String,  _
+                    ByVal TimeBandTypeID As Integer,  _
+                    ByVal TimeBandTypeName As String,  _
+                    ByVal ObretroPrefix As String,  _
+                    ByVal ObretroPrefixName As String,  _
+                    ByVal CapAmount As Decimal,  _
+                    ByVal Unit As Integer,  _
+                    ByVal Rate As Decimal,  _
+                    ByVal ConnectionFee As Decimal) As tblClientNationalServiceRateViewRow
+            Dim rowtblClientNationalServiceRateViewRow As tblClientNationalServiceRateViewRow = CType(Me.NewRow,tblClientNationalServiceRateViewRow)
+            Dim columnValuesArray() As Object = New Object() {LocationCode, SiteID, SiteName, ClientID, ClientCode, CompanyName, NationalServiceID, NationalServiceName, TimeBandTypeID, TimeBandTypeName, ObretroPrefix, ObretroPrefixName, CapAmount, Unit, Rate, ConnectionFee}
+            rowtblClientNationalServiceRateViewRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblClientNationalServiceRateViewRow)
+            Return rowtblClientNationalServiceRateViewRow
+        End Function
+        
+    End Class
+    
+End Class

@@ -1,0 +1,221 @@
+Imports LordaNor
+Imports LordaNor.CBSDataSet
+''' <summary>
+''' Read-only, filterable copy of the global group discount table. The location description and
+''' package name are copied in beside the keys so a grid can show them.
+''' </summary>
+Public Class PackageGroupDiscountView
+    Inherits DataView
+    Private WithEvents _SourceTable As CBSDataSetView.tblPackageGroupDiscountViewDataTable
+    Friend WithEvents _OriginalTable As CBSDataSet.tblPackageGroupDiscountDataTable
+    Private _Country As Country
+    Private _City As City
+    Private _Location As Location
+    Private _Package As Package
+    Private _RowFilter As String = String.Empty
+    Private _SearchCol As String = String.Empty
+
+#Region "Filters"
+    Public Property Country() As Country
+        Get
+            Return _Country
+        End Get
+        Set(ByVal Value As Country)
+            _Country = Value
+            RefreshFilter()
+        End Set
+    End Property
+
+    Public Property City() As City
+        Get
+            Return _City
+        End Get
+        Set(ByVal Value As City)
+            _City = Value
+            RefreshFilter()
+        End Set
+    End Property
+
+    Public Property Location() As Location
+        Get
+            Return _Location
+        End Get
+        Set(ByVal Value As Location)
+            _Location = Value
+            RefreshFilter()
+        End Set
+    End Property
+
+    Public Property Package() As Package
+        Get
+            Return _Package
+        End Get
+        Set(ByVal Value As Package)
+            _Package = Value
+            RefreshFilter()
+        End Set
+    End Property
+
+    Public Overrides Property RowFilter() As String
+        Get
+            Return _RowFilter
+        End Get
+        Set(ByVal Value As String)
+            _RowFilter = Value
+            RefreshFilter()
+        End Set
+    End Property
+
+    Public Property SearchCol() As String
+        Get
+            Return _SearchCol
+        End Get
+        Set(ByVal Value As String)
+            _SearchCol = Value
+            RefreshFilter()
+        End Set
+    End Property
+
+#End Region
+
+    Public Sub New()
+        ' Assigning the WithEvents field attaches the RowChanged handler. That handler writes to
+        ' _SourceTable, which LoadTable creates next.
+        _OriginalTable = Globals.MyZALDEZOData.tblPackageGroupDiscount
+        LoadTable()
+
+    End Sub
+
+    Private Sub _OriginalTable_tblPackageGroupDiscountRowChanged(ByVal sender As Object, ByVal e As CBSDataSet.tblPackageGroupDiscountRowChangeEvent) Handles _OriginalTable.tblPackageGroupDiscountRowChanged
+        ' Only additions and edits are mirrored. Any other action leaves the view table as it is.
+        If e.Action = DataRowAction.Add Then
+            AddNewRow(e.Row)
+        ElseIf e.Action = DataRowAction.Change Then
+            UpdateRow(e.Row)
+        End If
+    End Sub
+#Region "Modify Source and Original Table"
+    Public Sub AddNewRow(ByVal aRow As CBSDataSet.tblPackageGroupDiscountRow)
+        With aRow
+            Dim NewRow As CBSDataSetView.tblPackageGroupDiscountViewRow
+            NewRow = _SourceTable.NewtblPackageGroupDiscountViewRow
+            NewRow.LocationDesc = .view_CYRETRAStblLocationRow.Description
+            NewRow.LocationCode = .LocationCode
+            NewRow.PackageName = .tblPackageRow.PackageName
+            NewRow.PackageID = .PackageID
+            NewRow.Rate = .Rate
+            NewRow.Amount = .Amount
+            _SourceTable.Rows.Add(NewRow)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Matches on location, package and amount using the original row's current values. An edit is
+    ''' mirrored only while all three still equal the view row's. Every matching view row is
+    ''' updated; names and descriptions stay as loaded.
+    ''' </summary>
+    Private Sub UpdateRow(ByVal Row As CBSDataSet.tblPackageGroupDiscountRow)
+        Dim SourceRows As DataRow()
+        SourceRows = _SourceTable.Select
+        Dim i As Integer
+        Dim k As CBSDataSetView.tblPackageGroupDiscountViewRow
+        For i = 0 To SourceRows.Length - 1
+            k = SourceRows(i)
+            If k.LocationCode = Row.LocationCode AndAlso k.PackageID = Row.PackageID AndAlso k.Amount = Row.Amount Then
+                With k
+                    .Rate = Row.Rate
+                    .Amount = Row.Amount
+                End With
+            End If
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' Each original row needs its parent location and package rows present, or reading Description
+    ''' or PackageName throws. Select() skips rows marked deleted.
+    ''' </summary>
+    Private Sub LoadTable()
+        _SourceTable = New CBSDataSetView.tblPackageGroupDiscountViewDataTable
+        For Each aOriginalRow As CBSDataSet.tblPackageGroupDiscountRow In Globals.MyZALDEZOData.tblPackageGroupDiscount.Select
+            Dim NewRow As CBSDataSetView.tblPackageGroupDiscountViewRow
+            NewRow = _SourceTable.NewtblPackageGroupDiscountViewRow
+            NewRow.LocationCode = aOriginalRow.LocationCode
+            NewRow.LocationDesc = aOriginalRow.view_CYRETRAStblLocationRow.Description
+            NewRow.PackageID = aOriginalRow.PackageID
+            NewRow.PackageName = aOriginalRow.tblPackageRow.PackageName
+            NewRow.Rate = aOriginalRow.Rate
+            NewRow.Amount = aOriginalRow.Amount
+            _SourceTable.Rows.Add(NewRow)
+        Next
+        ' Loaded rows become Unchanged. Rows added later through AddNewRow stay Added, which the
+        ' default CurrentRows state filter still shows.
+        _SourceTable.AcceptChanges()
+        ' The view gets the table only once it is full, so it does not react to each row added
+        ' while loading.
+        Me.Table = _SourceTable
+    End Sub
+
+#End Region
+
+#Region "Getters"
+
+    ''' <summary>
+    ''' Returns Nothing unless the item is a DataRowView over this view's row type and a matching
+    ''' original row exists.
+    ''' </summary>
+    Public Function GetPackageGroupDiscount(ByVal DataBoundItem As Object) As PackageGroupDiscount
+        If TypeOf DataBoundItem Is DataRowView Then
+            Dim rowView As DataRowView
+            rowView = CType(DataBoundItem, DataRowView)
+            If TypeOf (rowView.Row) Is CBSDataSetView.tblPackageGroupDiscountViewRow Then
+                With CType(rowView.Row, CBSDataSetView.tblPackageGroupDiscountViewRow)
+                    Return GetPackageGroupDiscount(.LocationCode, .PackageID, .Amount)
+                End With
+            End If
+        End If
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Amount is part of the lookup key alongside location and package. The first match wins, and
+    ''' the row from the global table is wrapped, not the view copy.
+    ''' </summary>
+    Private Function GetPackageGroupDiscount(ByVal LocationCode As String, ByVal PackageId As Integer, ByVal Amount As Decimal) As PackageGroupDiscount
+        For Each aRow As CBSDataSet.tblPackageGroupDiscountRow In Globals.MyZALDEZOData.tblPackageGroupDiscount.Select
+            If aRow.LocationCode = LocationCode AndAlso aRow.PackageID = PackageId AndAlso aRow.Amount = Amount Then
+                Return New PackageGroupDiscount(aRow)
+            End If
+        Next
+        Return Nothing
+    End Function
+
+
+#End Region
+
+#Region "RowFilter"
+
+    ''' <summary>
+    ''' Rebuilt from scratch by every setter, so the order filters are set in does not matter. A
+    ''' filter left Nothing adds no condition.
+    ''' </summary>
+    Private Sub RefreshFilter()
+        Dim baseFilter As New ObretroLib.SearchQuery
+        If Not _Country Is Nothing Then 'Country
+            baseFilter.addEqual("CountryCode", Country.CountryCode)
+        End If
+        If Not _City Is Nothing Then
+            baseFilter.addEqual("CityCode", City.CityCode)
+        End If
+        If Not _Location Is Nothing Then
+            baseFilter.addLike("LocationCode", Location.LocationCode)
+        End If
+        If Not _Package Is Nothing Then
+            baseFilter.addEqual("PackageID", Package.PackageID)
+        End If
+
+        MyBase.RowFilter = baseFilter.GetString
+    End Sub
+
+#End Region
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ViewCallChargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientCallChargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewClientCallChargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtensionCallChargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewExtensionCallChargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BillingTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddBillingTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewBillingTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CallChargeCalculatingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewCallChargeCalculatingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExceptionCallChargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewExceptionCallChargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ISOCountryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddISOCountryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewISOCountryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NationalServicePrefixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNationalServicePrefixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewNationalServicePrefixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AreaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddAreaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewAreaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportUNBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientBillingTypeMarkUpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddClientBillingTypeMarkUpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewClientBillingTypeMarkUpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientNationalRateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AddClientNationalRateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewClientNationalRateToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents tssLocationTitle As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssLocation As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssPeriodcodeTitle As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssPeriod As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssdummy As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExtensionAllocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewExtensionAllocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddExtensionAllocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReLoadMELDATIXExtensionAllocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ClientCountryRateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,284 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMinimumCallSetting
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMinimumCallSetting))
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
+        Me.tssBillingTypeMarkUp = New System.Windows.Forms.ToolStripStatusLabel
+        Me.pnlAdd = New System.Windows.Forms.Panel
+        Me.cboBillingType = New System.Windows.Forms.ComboBox
+        Me.cboObretroPrefix = New System.Windows.Forms.ComboBox
+        Me.btnCancel = New System.Windows.Forms.Button
+        Me.btnOK = New System.Windows.Forms.Button
+        Me.txtMinCallDuration = New System.Windows.Forms.TextBox
+        Me.pnlEdit = New System.Windows.Forms.Panel
+        Me.lblBillingType = New System.Windows.Forms.Label
+        Me.lblObretroPrefix = New System.Windows.Forms.Label
+        Me.lblTitleMinCallDuration = New System.Windows.Forms.Label
+        Me.lblTitleBillingTyp = New System.Windows.Forms.Label
+        Me.lblLocation = New System.Windows.Forms.Label
+        Me.lblTitleObretroPrefix = New System.Windows.Forms.Label
+        Me.lblTitleLocation = New System.Windows.Forms.Label
+        Me.txtMinCallCharge = New System.Windows.Forms.TextBox
+        Me.lblTitleMinCallCharge = New System.Windows.Forms.Label
+        Me.StatusStrip1.SuspendLayout()
+        Me.pnlAdd.SuspendLayout()
+        Me.pnlEdit.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tssBillingTypeMarkUp})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 143)
+        Me.StatusStrip1.Name = "StatusStrip1"
+        Me.StatusStrip1.Size = New System.Drawing.Size(302, 22)
+        Me.StatusStrip1.TabIndex = 238
+        Me.StatusStrip1.Text = "StatusStrip1"
+        '
+        'tssBillingTypeMarkUp
+        '
+        Me.tssBillingTypeMarkUp.ForeColor = System.Drawing.Color.Red
+        Me.tssBillingTypeMarkUp.Name = "tssBillingTypeMarkUp"
+        Me.tssBillingTypeMarkUp.Size = New System.Drawing.Size(119, 17)
+        Me.tssBillingTypeMarkUp.Text = "tssLocationServiceRate"
+        '
+        'pnlAdd
+        '
+        Me.pnlAdd.Controls.Add(Me.cboBillingType)
+        Me.pnlAdd.Controls.Add(Me.cboObretroPrefix)
+        Me.pnlAdd.Location = New System.Drawing.Point(0, 54)
+        Me.pnlAdd.Name = "pnlAdd"
+        Me.pnlAdd.Size = New System.Drawing.Size(300, 22)
+        Me.pnlAdd.TabIndex = 233
+        '
+        'cboBillingType
+        '
+        Me.cboBillingType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboBillingType.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboBillingType.FormattingEnabled = True
+        Me.cboBillingType.Location = New System.Drawing.Point(150, 0)
+        Me.cboBillingType.Name = "cboBillingType"
+        Me.cboBillingType.Size = New System.Drawing.Size(150, 22)
+        Me.cboBillingType.TabIndex = 2
+        '
+        'cboObretroPrefix
+        '
+        Me.cboObretroPrefix.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboObretroPrefix.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboObretroPrefix.FormattingEnabled = True
+        Me.cboObretroPrefix.Location = New System.Drawing.Point(0, 0)
+        Me.cboObretroPrefix.Name = "cboObretroPrefix"
+        Me.cboObretroPrefix.Size = New System.Drawing.Size(150, 22)
+        Me.cboObretroPrefix.TabIndex = 1
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancel.Location = New System.Drawing.Point(214, 116)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(88, 24)
+        Me.btnCancel.TabIndex = 237
+        Me.btnCancel.Text = "Cancel"
+        Me.btnCancel.UseVisualStyleBackColor = True
+        '
+        'btnOK
+        '
+        Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnOK.Location = New System.Drawing.Point(120, 116)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(88, 24)
+        Me.btnOK.TabIndex = 236
+        Me.btnOK.Text = "OK"
+        Me.btnOK.UseVisualStyleBackColor = True
+        '
+        'txtMinCallDuration
+        '
+        Me.txtMinCallDuration.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtMinCallDuration.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.txtMinCallDuration.Location = New System.Drawing.Point(0, 94)
+        Me.txtMinCallDuration.MaxLength = 8
+        Me.txtMinCallDuration.Name = "txtMinCallDuration"
+        Me.txtMinCallDuration.Size = New System.Drawing.Size(150, 20)
+        Me.txtMinCallDuration.TabIndex = 235
+        Me.txtMinCallDuration.Text = "txtMinCallDuration"
+        Me.txtMinCallDuration.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'pnlEdit
+        '
+        Me.pnlEdit.Controls.Add(Me.lblBillingType)
+        Me.pnlEdit.Controls.Add(Me.lblObretroPrefix)
+        Me.pnlEdit.Location = New System.Drawing.Point(0, 54)
+        Me.pnlEdit.Name = "pnlEdit"
+        Me.pnlEdit.Size = New System.Drawing.Size(316, 22)
+        Me.pnlEdit.TabIndex = 234
+        '
+        'lblBillingType
+        '
+        Me.lblBillingType.BackColor = System.Drawing.Color.White
+        Me.lblBillingType.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblBillingType.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblBillingType.Location = New System.Drawing.Point(150, 0)
+        Me.lblBillingType.Name = "lblBillingType"
+        Me.lblBillingType.Size = New System.Drawing.Size(150, 22)
+        Me.lblBillingType.TabIndex = 214
+        Me.lblBillingType.Text = "Label4"
+        Me.lblBillingType.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblObretroPrefix
+        '
+        Me.lblObretroPrefix.BackColor = System.Drawing.Color.White
+        Me.lblObretroPrefix.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblObretroPrefix.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblObretroPrefix.Location = New System.Drawing.Point(0, 0)
+        Me.lblObretroPrefix.Name = "lblObretroPrefix"
+        Me.lblObretroPrefix.Size = New System.Drawing.Size(150, 22)
+        Me.lblObretroPrefix.TabIndex = 213
+        Me.lblObretroPrefix.Text = "Label3"
+        Me.lblObretroPrefix.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblTitleMinCallDuration
+        '
+        Me.lblTitleMinCallDuration.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblTitleMinCallDuration.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitleMinCallDuration.Location = New System.Drawing.Point(0, 78)
+        Me.lblTitleMinCallDuration.Name = "lblTitleMinCallDuration"
+        Me.lblTitleMinCallDuration.Size = New System.Drawing.Size(150, 16)
+        Me.lblTitleMinCallDuration.TabIndex = 232
+        Me.lblTitleMinCallDuration.Text = "Min. Call Duration"
+        '
+        'lblTitleBillingTyp
+        '
+        Me.lblTitleBillingTyp.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblTitleBillingTyp.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitleBillingTyp.Location = New System.Drawing.Point(150, 38)
+        Me.lblTitleBillingTyp.Name = "lblTitleBillingTyp"
+        Me.lblTitleBillingTyp.Size = New System.Drawing.Size(150, 16)
+        Me.lblTitleBillingTyp.TabIndex = 231
+        Me.lblTitleBillingTyp.Text = "Billing Type"
+        '
+        'lblLocation
+        '
+        Me.lblLocation.BackColor = System.Drawing.Color.White
+        Me.lblLocation.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblLocation.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLocation.Location = New System.Drawing.Point(0, 16)
+        Me.lblLocation.Name = "lblLocation"
+        Me.lblLocation.Size = New System.Drawing.Size(300, 20)
+        Me.lblLocation.TabIndex = 230
+        Me.lblLocation.Text = "lblLocation"
+        Me.lblLocation.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblTitleObretroPrefix
+        '
+        Me.lblTitleObretroPrefix.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblTitleObretroPrefix.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitleObretroPrefix.Location = New System.Drawing.Point(0, 38)
+        Me.lblTitleObretroPrefix.Name = "lblTitleObretroPrefix"
+        Me.lblTitleObretroPrefix.Size = New System.Drawing.Size(150, 16)
+        Me.lblTitleObretroPrefix.TabIndex = 229
+        Me.lblTitleObretroPrefix.Text = "Obretro Prefix"
+        '
+        'lblTitleLocation
+        '
+        Me.lblTitleLocation.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblTitleLocation.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitleLocation.Location = New System.Drawing.Point(0, 0)
+        Me.lblTitleLocation.Name = "lblTitleLocation"
+        Me.lblTitleLocation.Size = New System.Drawing.Size(300, 16)
+        Me.lblTitleLocation.TabIndex = 228
+        Me.lblTitleLocation.Text = "Location"
+        '
+        'txtMinCallCharge
+        '
+        Me.txtMinCallCharge.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtMinCallCharge.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.txtMinCallCharge.Location = New System.Drawing.Point(150, 94)
+        Me.txtMinCallCharge.MaxLength = 8
+        Me.txtMinCallCharge.Name = "txtMinCallCharge"
+        Me.txtMinCallCharge.Size = New System.Drawing.Size(150, 20)
+        Me.txtMinCallCharge.TabIndex = 240
+        Me.txtMinCallCharge.Text = "txtMinCallCharge"
+        Me.txtMinCallCharge.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblTitleMinCallCharge
+        '
+        Me.lblTitleMinCallCharge.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblTitleMinCallCharge.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitleMinCallCharge.Location = New System.Drawing.Point(150, 78)
+        Me.lblTitleMinCallCharge.Name = "lblTitleMinCallCharge"
+        Me.lblTitleMinCallCharge.Size = New System.Drawing.Size(150, 16)
+        Me.lblTitleMinCallCharge.TabIndex = 239
+        Me.lblTitleMinCallCharge.Text = "Min. Call Charge"
+        '
+        'frmMinimumCallSetting
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(302, 165)
+        Me.Controls.Add(Me.txtMinCallCharge)
+        Me.Controls.Add(Me.lblTitleMinCallCharge)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.pnlAdd)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.txtMinCallDuration)
+        Me.Controls.Add(Me.pnlEdit)
+        Me.Controls.Add(Me.lblTitleMinCallDuration)
+        Me.Controls.Add(Me.lblTitleBillingTyp)
+        Me.Controls.Add(Me.lblLocation)
+        Me.Controls.Add(Me.lblTitleObretroPrefix)
+        Me.Controls.Add(Me.lblTitleLocation)
+        Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmMinimumCallSetting"
+        Me.Text = "O.T.I.I.S. CBS - Minimum Call Settings -"
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
+        Me.pnlAdd.ResumeLayout(False)
+        Me.pnlEdit.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents tssBillingTypeMarkUp As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents pnlAdd As System.Windows.Forms.Panel
+    Friend WithEvents cboBillingType As System.Windows.Forms.ComboBox
+    Friend WithEvents cboObretroPrefix As System.Windows.Forms.ComboBox
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents txtMinCallDuration As System.Windows.Forms.TextBox
+    Friend WithEvents pnlEdit As System.Windows.Forms.Panel
+    Friend WithEvents lblBillingType As System.Windows.Forms.Label
+    Friend WithEvents lblObretroPrefix As System.Windows.Forms.Label
+    Friend WithEvents lblTitleMinCallDuration As System.Windows.Forms.Label
+    Friend WithEvents lblTitleBillingTyp As System.Windows.Forms.Label
+    Friend WithEvents lblLocation As System.Windows.Forms.Label
+    Friend WithEvents lblTitleObretroPrefix As System.Windows.Forms.Label
+    Friend WithEvents lblTitleLocation As System.Windows.Forms.Label
+    Friend WithEvents txtMinCallCharge As System.Windows.Forms.TextBox
+    Friend WithEvents lblTitleMinCallCharge As System.Windows.Forms.Label
+End Class
