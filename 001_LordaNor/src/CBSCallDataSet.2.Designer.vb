@@ -5,7 +5,7 @@ Partial Public Class CBSCallDataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tabletblChargeLevel = CType(MyBase.Tables("tblChargeLevel"),tblChargeLevelDataTable)
         If (initTable = true) Then
             If (Not (Me.tabletblChargeLevel) Is Nothing) Then
