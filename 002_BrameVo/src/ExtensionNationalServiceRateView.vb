@@ -1,4 +1,4 @@
-Imports ServcorpLib
+Imports ObretroLib
 
 ''' <summary>
 ''' Filterable view over a flattened copy of tblExtensionNationalServiceRate. Site, client, service,
@@ -15,7 +15,7 @@ Public Class ExtensionNationalServiceRateView
     Private _Client As Client
     Private _ExtensionAllocation As ExtensionAllocation
     Private _NationalService As NationalService
-    Private _ServcorpPrefix As ServcorpPrefix
+    Private _ObretroPrefix As ObretroPrefix
     Private _TimebandType As TimeBandType
     Private _RowFilter As String = String.Empty
     Private _SearchCol As String = String.Empty
@@ -70,12 +70,12 @@ Public Class ExtensionNationalServiceRateView
         End Set
     End Property
 
-    Public Property ServcorpPrefix() As ServcorpPrefix
+    Public Property ObretroPrefix() As ObretroPrefix
         Get
-            Return _ServcorpPrefix
+            Return _ObretroPrefix
         End Get
-        Set(ByVal value As ServcorpPrefix)
-            _ServcorpPrefix = value
+        Set(ByVal value As ObretroPrefix)
+            _ObretroPrefix = value
         End Set
     End Property
 
@@ -144,17 +144,17 @@ Public Class ExtensionNationalServiceRateView
             newRow.SiteID = .SiteID
             ' The site name comes from the client's site, not from SiteID. GetClient is called
             ' once for each of the three client fields.
-            newRow.SiteName = GetClient(.ClientID).Site.SiteName
+            newRow.SiteName = CurrentLocation.GetClient(.ClientID).Site.SiteName
             newRow.ClientID = .ClientID
-            newRow.ClientCode = GetClient(.ClientID).ClientCode
-            newRow.CompanyName = GetClient(.ClientID).CompanyName
+            newRow.ClientCode = CurrentLocation.GetClient(.ClientID).ClientCode
+            newRow.CompanyName = CurrentLocation.GetClient(.ClientID).CompanyName
             newRow.Extension = .Extension
             newRow.NationalServiceID = .NationalServiceID
             newRow.NationalServiceName = .tblNationalServiceRow.Name
             newRow.TimeBandTypeID = .TimeBandTypeID
             newRow.TimeBandTypeName = .tblTimeBandTypeRow.Name
-            newRow.ServcorpPrefix = .ServcorpPrefix
-            newRow.ServcorpPrefixName = .tblServcorpPrefixRow.Name
+            newRow.ObretroPrefix = .ObretroPrefix
+            newRow.ObretroPrefixName = .tblObretroPrefixRow.Name
 
             ' A null cap stays null in the view row rather than being copied as a value.
             If Not .IsCapAmountNull Then
@@ -183,7 +183,7 @@ Public Class ExtensionNationalServiceRateView
                 aRow.Extension = Row.Extension AndAlso _
                 aRow.NationalServiceID = Row.NationalServiceID AndAlso _
                 aRow.TimeBandTypeID = Row.TimeBandTypeID AndAlso _
-                aRow.ServcorpPrefix = Row.ServcorpPrefix Then
+                aRow.ObretroPrefix = Row.ObretroPrefix Then
                 With aRow
                     ' A cap cleared in the source must be cleared here too, so the null is set
                     ' explicitly.
@@ -207,9 +207,9 @@ Public Class ExtensionNationalServiceRateView
             aRow = _SourceTable.NewtblExtensionNationalServiceRateViewRow
             aRow.LocationCode = aOriginalRow.LocationCode
             aRow.SiteID = aOriginalRow.SiteID
-            aRow.SiteName = GetClient(aOriginalRow.ClientID).Site.SiteName
-            aRow.ClientCode = GetClient(aOriginalRow.ClientID).ClientCode
-            aRow.CompanyName = GetClient(aOriginalRow.ClientID).CompanyName
+            aRow.SiteName = CurrentLocation.GetClient(aOriginalRow.ClientID).Site.SiteName
+            aRow.ClientCode = CurrentLocation.GetClient(aOriginalRow.ClientID).ClientCode
+            aRow.CompanyName = CurrentLocation.GetClient(aOriginalRow.ClientID).CompanyName
             aRow.ClientID = aOriginalRow.ClientID
             aRow.Extension = aOriginalRow.Extension
 
@@ -219,8 +219,8 @@ Public Class ExtensionNationalServiceRateView
             aRow.TimeBandTypeID = aOriginalRow.TimeBandTypeID
             aRow.TimeBandTypeName = aOriginalRow.tblTimeBandTypeRow.Name
 
-            aRow.ServcorpPrefix = aOriginalRow.ServcorpPrefix
-            aRow.ServcorpPrefixName = aOriginalRow.tblServcorpPrefixRow.Name
+            aRow.ObretroPrefix = aOriginalRow.ObretroPrefix
+            aRow.ObretroPrefixName = aOriginalRow.tblObretroPrefixRow.Name
 
 
             If Not aOriginalRow.IsCapAmountNull Then
@@ -254,10 +254,10 @@ Public Class ExtensionNationalServiceRateView
                 Dim ClientID As String = CType(aRowView.Row, CBSDataSetView.tblExtensionNationalServiceRateViewRow).ClientID
                 Dim Extension As String = CType(aRowView.Row, CBSDataSetView.tblExtensionNationalServiceRateViewRow).Extension
                 Dim TimeBandTypeID As Integer = CType(aRowView.Row, CBSDataSetView.tblExtensionNationalServiceRateViewRow).TimeBandTypeID
-                Dim ServcorpPrefix As String = CType(aRowView.Row, CBSDataSetView.tblExtensionNationalServiceRateViewRow).ServcorpPrefix
+                Dim ObretroPrefix As String = CType(aRowView.Row, CBSDataSetView.tblExtensionNationalServiceRateViewRow).ObretroPrefix
                 Dim NationalServiceID As Integer = CType(aRowView.Row, CBSDataSetView.tblExtensionNationalServiceRateViewRow).NationalServiceID
 
-                Return GetExtensionNationalServiceRate(RegionPrefix, SiteID, ClientID, Extension, NationalServiceID, TimeBandTypeID, ServcorpPrefix)
+                Return GetExtensionNationalServiceRate(RegionPrefix, SiteID, ClientID, Extension, NationalServiceID, TimeBandTypeID, ObretroPrefix)
             End If
         End If
         Return Nothing
@@ -268,9 +268,9 @@ Public Class ExtensionNationalServiceRateView
     ''' Linear scan of the source table. The first row matching all seven keys wins, and each call
     ''' builds a new ExtensionNationalServiceRate.
     ''' </summary>
-    Private Function GetExtensionNationalServiceRate(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal Extension As String, ByVal NationalServiceID As Integer, ByVal TimeBandTypeID As Integer, ByVal ServcorpPrefix As String) As ExtensionNationalServiceRate
+    Private Function GetExtensionNationalServiceRate(ByVal LocationCode As String, ByVal SiteID As String, ByVal ClientID As String, ByVal Extension As String, ByVal NationalServiceID As Integer, ByVal TimeBandTypeID As Integer, ByVal ObretroPrefix As String) As ExtensionNationalServiceRate
         For Each aRow As LordaNor.CBSDataSet.tblExtensionNationalServiceRateRow In MyZALDEZOData.tblExtensionNationalServiceRate.Select
-            If aRow.LocationCode = LocationCode AndAlso aRow.SiteID = SiteID AndAlso aRow.ClientID = ClientID AndAlso aRow.Extension = Extension AndAlso aRow.TimeBandTypeID = TimeBandTypeID AndAlso aRow.ServcorpPrefix = ServcorpPrefix AndAlso aRow.NationalServiceID = NationalServiceID Then
+            If aRow.LocationCode = LocationCode AndAlso aRow.SiteID = SiteID AndAlso aRow.ClientID = ClientID AndAlso aRow.Extension = Extension AndAlso aRow.TimeBandTypeID = TimeBandTypeID AndAlso aRow.ObretroPrefix = ObretroPrefix AndAlso aRow.NationalServiceID = NationalServiceID Then
                 Return New ExtensionNationalServiceRate(aRow)
             End If
         Next
@@ -307,8 +307,8 @@ Public Class ExtensionNationalServiceRateView
         End If
 
 
-        If ServcorpPrefix IsNot Nothing Then
-            Search.addEqual("ServcorpPrefix", ServcorpPrefix.Prefix)
+        If ObretroPrefix IsNot Nothing Then
+            Search.addEqual("ObretroPrefix", ObretroPrefix.Prefix)
         End If
 
         If _RowFilter.Length > 0 Then

@@ -1,4 +1,4 @@
-Imports ServcorpLib
+Imports ObretroLib
 
 ''' <summary>
 ''' Filterable view that merges region (country) prefixes and area prefixes into one table, so both

@@ -148,7 +148,7 @@ Public Class InternationalDialPrefixView
     End Function
 
     Public Sub RefreshFilter()
-        Dim sb As ServcorpLib.SearchQuery = New ServcorpLib.SearchQuery()
+        Dim sb As ObretroLib.SearchQuery = New ObretroLib.SearchQuery()
         ' Empty search text adds no LIKE clause on SearchCol.
         If _RowFilter.Length > 0 Then
             sb.addLike(_SearchCol, _RowFilter)

@@ -1665,7 +1665,7 @@ Public Class Location
                 ' custom rate steps are stamped after it.
                 aCallCharge.RemoveRateStamp()
                 aCallCharge.CreateRateStamp(1, 4, aExtensionNationalServiceRate.NationalService.Name, aExtensionNationalServiceRate.CapAmount, aExtensionNationalServiceRate.IsCapAmountNull, aExtensionNationalServiceRate.Unit, aExtensionNationalServiceRate.Rate, aExtensionNationalServiceRate.ConnectionFee)
-                For Each aExtensionCountryCustomRate As NationalServiceCustomRate In aExtensionNationalServiceRate.GetExtensionNationalServiceCustomRate()
+                For Each aExtensionCountryCustomRate As ExtensionNationalServiceCustomRate In aExtensionNationalServiceRate.GetExtensionNationalServiceCustomRate()
                     aCallCharge.CreateCuatomRateStamp(aExtensionCountryCustomRate.Sequence, aExtensionCountryCustomRate.Unit, aExtensionCountryCustomRate.Rate, aExtensionCountryCustomRate.Interval)
                 Next
             Else
@@ -1675,7 +1675,7 @@ Public Class Location
                     aCallCharge.RemoveRateStamp()
                     aCallCharge.CreateRateStamp(2, 4, aClientNationalServiceRate.NationalService.Name, aClientNationalServiceRate.CapAmount, aClientNationalServiceRate.IsCapAmountNull, aClientNationalServiceRate.Unit, aClientNationalServiceRate.Rate, aClientNationalServiceRate.ConnectionFee)
 
-                    For Each aClientCountryCustomRate As NationalServiceCustomRate In aClientNationalServiceRate.GetClientNationalServiceCustomRate()
+                    For Each aClientCountryCustomRate As ClientNationalServiceCustomRate In aClientNationalServiceRate.GetClientNationalServiceCustomRate()
                         aCallCharge.CreateCuatomRateStamp(aClientCountryCustomRate.Sequence, aClientCountryCustomRate.Unit, aClientCountryCustomRate.Rate, aClientCountryCustomRate.Interval)
                     Next
                 End If
@@ -1707,7 +1707,7 @@ Public Class Location
             If Not aExtensionLocationServiceRate Is Nothing Then
                 aCallCharge.RemoveRateStamp()
                 aCallCharge.CreateRateStamp(1, 5, aExtensionLocationServiceRate.LocationService.Name, aExtensionLocationServiceRate.CapAmount, aExtensionLocationServiceRate.IsCapAmountNull, aExtensionLocationServiceRate.Unit, aExtensionLocationServiceRate.Rate, aExtensionLocationServiceRate.ConnectionFee)
-                For Each aExtensionCountryCustomRate As NationalServiceCustomRate In aExtensionLocationServiceRate.GetExtensionLocationServiceCustomRate()
+                For Each aExtensionCountryCustomRate As ExtensionLocationServiceCustomRate In aExtensionLocationServiceRate.GetExtensionLocationServiceCustomRate()
                     aCallCharge.CreateCuatomRateStamp(aExtensionCountryCustomRate.Sequence, aExtensionCountryCustomRate.Unit, aExtensionCountryCustomRate.Rate, aExtensionCountryCustomRate.Interval)
                 Next
             Else
@@ -1717,7 +1717,7 @@ Public Class Location
                     aCallCharge.RemoveRateStamp()
                     aCallCharge.CreateRateStamp(2, 5, aClientLocationServiceRate.LocationService.Name, aClientLocationServiceRate.CapAmount, aClientLocationServiceRate.IsCapAmountNull, aClientLocationServiceRate.Unit, aClientLocationServiceRate.Rate, aClientLocationServiceRate.ConnectionFee)
 
-                    For Each aClientCountryCustomRate As NationalServiceCustomRate In aClientLocationServiceRate.GetClientLocationServiceCustomRate()
+                    For Each aClientCountryCustomRate As ClientLocationServiceCustomRate In aClientLocationServiceRate.GetClientLocationServiceCustomRate()
                         aCallCharge.CreateCuatomRateStamp(aClientCountryCustomRate.Sequence, aClientCountryCustomRate.Unit, aClientCountryCustomRate.Rate, aClientCountryCustomRate.Interval)
                     Next
                 End If
@@ -1783,7 +1783,7 @@ Public Class Location
                 If Not aExtensionAreaRate Is Nothing Then
                     aCallCharge.RemoveRateStamp()
                     aCallCharge.CreateRateStamp(1, 2, aExtensionAreaRate.Area.Name, aExtensionAreaRate.CapAmount, aExtensionAreaRate.IsCapAmountNull, aExtensionAreaRate.Unit, aExtensionAreaRate.Rate, aExtensionAreaRate.ConnectionFee)
-                    For Each aAreaCustomRate As AreaCustomRate In aExtensionAreaRate.GetExtensionAreaCustomRate()
+                    For Each aAreaCustomRate As ExtensionAreaCustomRate In aExtensionAreaRate.GetExtensionAreaCustomRate()
                         aCallCharge.CreateCuatomRateStamp(aAreaCustomRate.Sequence, aAreaCustomRate.Unit, aAreaCustomRate.Rate, aAreaCustomRate.Interval)
                     Next
                     Exit Sub
@@ -1793,7 +1793,7 @@ Public Class Location
             If Not aExtensionCountryRate Is Nothing Then
                 aCallCharge.RemoveRateStamp()
                 aCallCharge.CreateRateStamp(1, 1, aExtensionCountryRate.ISOCountry.CountryName, aExtensionCountryRate.CapAmount, aExtensionCountryRate.IsCapAmountNull, aExtensionCountryRate.Unit, aExtensionCountryRate.Rate, aExtensionCountryRate.ConnectionFee)
-                For Each aExtensionCountryCustomRate As CountryCustomRate In aExtensionCountryRate.GetExtensionCountryCustomRate()
+                For Each aExtensionCountryCustomRate As ExtensionCountryCustomRate In aExtensionCountryRate.GetExtensionCountryCustomRate()
                     aCallCharge.CreateCuatomRateStamp(aExtensionCountryCustomRate.Sequence, aExtensionCountryCustomRate.Unit, aExtensionCountryCustomRate.Rate, aExtensionCountryCustomRate.Interval)
                 Next
                 Exit Sub
@@ -1804,7 +1804,7 @@ Public Class Location
             ' A "00" match ends the search here, before any client rate is looked at.
             If Not aExtensionCountryRate00 Is Nothing Then
                 aCallCharge.CreateRateStamp(1, 1, aExtensionCountryRate00.ISOCountry.CountryName, aExtensionCountryRate00.CapAmount, aExtensionCountryRate00.IsCapAmountNull, aExtensionCountryRate00.Unit, aExtensionCountryRate00.Rate, aExtensionCountryRate00.ConnectionFee)
-                For Each aExtensionCountryCustomRate As CountryCustomRate In aExtensionCountryRate00.GetExtensionCountryCustomRate()
+                For Each aExtensionCountryCustomRate As ExtensionCountryCustomRate In aExtensionCountryRate00.GetExtensionCountryCustomRate()
                     aCallCharge.CreateCuatomRateStamp(aExtensionCountryCustomRate.Sequence, aExtensionCountryCustomRate.Unit, aExtensionCountryCustomRate.Rate, aExtensionCountryCustomRate.Interval)
                 Next
                 Exit Sub
@@ -1818,7 +1818,7 @@ Public Class Location
 
                     aCallCharge.RemoveRateStamp()
                     aCallCharge.CreateRateStamp(2, 2, aClientAreaRate.Area.Name, aClientAreaRate.CapAmount, aClientAreaRate.IsCapAmountNull, aClientAreaRate.Unit, aClientAreaRate.Rate, aClientAreaRate.ConnectionFee)
-                    For Each aAreaCustomRate As AreaCustomRate In aClientAreaRate.GetClientAreaCustomRate
+                    For Each aAreaCustomRate As ClientAreaCustomRate In aClientAreaRate.GetClientAreaCustomRate
                         aCallCharge.CreateCuatomRateStamp(aAreaCustomRate.Sequence, aAreaCustomRate.Unit, aAreaCustomRate.Rate, aAreaCustomRate.Interval)
                     Next
 
@@ -1833,7 +1833,7 @@ Public Class Location
 
                 aCallCharge.RemoveRateStamp()
                 aCallCharge.CreateRateStamp(2, 1, aClientCountryRate.ISOCountry.CountryName, aClientCountryRate.CapAmount, aClientCountryRate.IsCapAmountNull, aClientCountryRate.Unit, aClientCountryRate.Rate, aClientCountryRate.ConnectionFee)
-                For Each aCountryCustomRate As CountryCustomRate In aClientCountryRate.GetClientCountryCustomRate
+                For Each aCountryCustomRate As ClientCountryCustomRate In aClientCountryRate.GetClientCountryCustomRate
                     aCallCharge.CreateCuatomRateStamp(aCountryCustomRate.Sequence, aCountryCustomRate.Unit, aCountryCustomRate.Rate, aCountryCustomRate.Interval)
                 Next
                 Exit Sub
@@ -1843,7 +1843,7 @@ Public Class Location
             Dim aClientCountryRate00 As ClientCountryRate = aExtensionAllocation.Client.GetClientCountryRate("00", aCallCharge.TimeBandTypeID, aCallCharge.ObretroPrefixStamp.Prefix)
             If Not aClientCountryRate00 Is Nothing Then
                 aCallCharge.CreateRateStamp(2, 1, aClientCountryRate00.ISOCountry.CountryName, aClientCountryRate00.CapAmount, aClientCountryRate00.IsCapAmountNull, aClientCountryRate00.Unit, aClientCountryRate00.Rate, aClientCountryRate00.ConnectionFee)
-                For Each aCountryCustomRate As CountryCustomRate In aClientCountryRate00.GetClientCountryCustomRate
+                For Each aCountryCustomRate As ClientCountryCustomRate In aClientCountryRate00.GetClientCountryCustomRate
                     aCallCharge.CreateCuatomRateStamp(aCountryCustomRate.Sequence, aCountryCustomRate.Unit, aCountryCustomRate.Rate, aCountryCustomRate.Interval)
                 Next
                 Exit Sub
@@ -1876,7 +1876,7 @@ Public Class Location
             If Not aExtensionNationalRate Is Nothing Then
                 aCallCharge.RemoveRateStamp()
                 aCallCharge.CreateRateStamp(1, 3, aExtensionNationalRate.NationalCallType.Name, aExtensionNationalRate.CapAmount, aExtensionNationalRate.IsCapAmountNull, aExtensionNationalRate.Unit, aExtensionNationalRate.Rate, aExtensionNationalRate.ConnectionFee)
-                For Each aExtensionNationalCustomRate As NationalCustomRate In aExtensionNationalRate.GetExtensionNationalCustomRate()
+                For Each aExtensionNationalCustomRate As ExtensionNationalCustomRate In aExtensionNationalRate.GetExtensionNationalCustomRate()
                     aCallCharge.CreateCuatomRateStamp(aExtensionNationalCustomRate.Sequence, aExtensionNationalCustomRate.Unit, aExtensionNationalCustomRate.Rate, aExtensionNationalCustomRate.Interval)
                 Next
             Else
@@ -1885,7 +1885,7 @@ Public Class Location
                 If Not aClientNationalRate Is Nothing Then
                     aCallCharge.RemoveRateStamp()
                     aCallCharge.CreateRateStamp(2, 3, aClientNationalRate.NationalCallType.Name, aClientNationalRate.CapAmount, aClientNationalRate.IsCapAmountNull, aClientNationalRate.Unit, aClientNationalRate.Rate, aClientNationalRate.ConnectionFee)
-                    For Each aClientNationalCustomRate As NationalCustomRate In aClientNationalRate.GetClientNationalCustomRate
+                    For Each aClientNationalCustomRate As ClientNationalCustomRate In aClientNationalRate.GetClientNationalCustomRate
                         aCallCharge.CreateCuatomRateStamp(aClientNationalCustomRate.Sequence, aClientNationalCustomRate.Unit, aClientNationalCustomRate.Rate, aClientNationalCustomRate.Interval)
                     Next
                 End If

@@ -23,13 +23,13 @@ Public Class LocationBillingTypeMarkUpView
 
         End Get
     End Property
-    Private _ServcorpPrefix As ServcorpPrefix
-    Public Property ServcorpPrefix() As ServcorpPrefix
-        Set(ByVal value As ServcorpPrefix)
-            _ServcorpPrefix = value
+    Private _ObretroPrefix As ObretroPrefix
+    Public Property ObretroPrefix() As ObretroPrefix
+        Set(ByVal value As ObretroPrefix)
+            _ObretroPrefix = value
         End Set
         Get
-            Return _ServcorpPrefix
+            Return _ObretroPrefix
         End Get
     End Property
 
@@ -88,11 +88,11 @@ Public Class LocationBillingTypeMarkUpView
             NewRow = _SourceTable.NewtblLocationBillingTypeMarkUpViewRow
             NewRow.LocationCode = .LocationCode
             NewRow.BillingTypeID = .BillingTypeID
-            ' The parent rows behind tblBillingTypeRow and tblServcorpPrefixRow must exist.
+            ' The parent rows behind tblBillingTypeRow and tblObretroPrefixRow must exist.
             ' Without one, reading Name throws a NullReferenceException.
             NewRow.BillingTypeName = .tblBillingTypeRow.Name
-            NewRow.ServcorpPrefix = .ServcorpPrefix
-            NewRow.ServcorpPrefixName = .tblServcorpPrefixRow.Name
+            NewRow.ObretroPrefix = .ObretroPrefix
+            NewRow.ObretroPrefixName = .tblObretroPrefixRow.Name
             ' The copy holds the converted value, while the source row keeps the raw Rate.
             NewRow.Rate = DecimalToMarkupPercentage(.Rate)
             _SourceTable.Rows.Add(NewRow)
@@ -102,12 +102,12 @@ Public Class LocationBillingTypeMarkUpView
     Private Sub UpdateRow(ByVal Row As tblLocationBillingTypeMarkupRow)
         For Each aRow As tblLocationBillingTypeMarkUpViewRow In _SourceTable.Select
 
-            ' Three-part key of LocationCode, BillingTypeID and ServcorpPrefix. Only Rate is
+            ' Three-part key of LocationCode, BillingTypeID and ObretroPrefix. Only Rate is
             ' refreshed, so a later rename of a billing type or prefix does not reach the copied
             ' names.
             If aRow.LocationCode = Row.LocationCode AndAlso _
                aRow.BillingTypeID = Row.BillingTypeID AndAlso _
-               aRow.ServcorpPrefix = Row.ServcorpPrefix Then
+               aRow.ObretroPrefix = Row.ObretroPrefix Then
                 With aRow
                     .Rate = DecimalToMarkupPercentage(Row.Rate)
                 End With
@@ -127,8 +127,8 @@ Public Class LocationBillingTypeMarkUpView
                 ' The ID is read through the parent row, so a missing parent throws here as well.
                 NewRow.BillingTypeID = Row.tblBillingTypeRow.BillingTypeID
                 NewRow.BillingTypeName = Row.tblBillingTypeRow.Name
-                NewRow.ServcorpPrefix = Row.ServcorpPrefix
-                NewRow.ServcorpPrefixName = Row.tblServcorpPrefixRow.Name
+                NewRow.ObretroPrefix = Row.ObretroPrefix
+                NewRow.ObretroPrefixName = Row.tblObretroPrefixRow.Name
                 NewRow.Rate = DecimalToMarkupPercentage(Row.Rate)
                 _SourceTable.Rows.Add(NewRow)
 
@@ -148,7 +148,7 @@ Public Class LocationBillingTypeMarkUpView
                     Return GetLocationBillingTypeMarkUp( _
                         CType(.Row, tblLocationBillingTypeMarkUpViewRow).LocationCode, _
                         CType(.Row, tblLocationBillingTypeMarkUpViewRow).BillingTypeID, _
-                        CType(.Row, tblLocationBillingTypeMarkUpViewRow).ServcorpPrefix)
+                        CType(.Row, tblLocationBillingTypeMarkUpViewRow).ObretroPrefix)
 
                 End If
             End With
@@ -161,12 +161,12 @@ Public Class LocationBillingTypeMarkUpView
     ''' Searches the source table, so the object is built from the source row rather than from the
     ''' converted copy. Returns the first match, or Nothing.
     ''' </summary>
-    Private Function GetLocationBillingTypeMarkUp(ByVal LocationCode As String, ByVal BillingTypeID As Integer, ByVal ServcorpPrefix As String) As LocationBillingTypeMarkUp
+    Private Function GetLocationBillingTypeMarkUp(ByVal LocationCode As String, ByVal BillingTypeID As Integer, ByVal ObretroPrefix As String) As LocationBillingTypeMarkUp
 
         For Each Row As tblLocationBillingTypeMarkupRow In MyZALDEZOData.tblLocationBillingTypeMarkup.Select
             If Row.LocationCode = LocationCode AndAlso _
                Row.BillingTypeID = BillingTypeID AndAlso _
-               Row.ServcorpPrefix = ServcorpPrefix Then
+               Row.ObretroPrefix = ObretroPrefix Then
                 Return New LocationBillingTypeMarkUp(Row)
             End If
         Next
@@ -175,12 +175,12 @@ Public Class LocationBillingTypeMarkUpView
     End Function
 
     Public Sub RefreshFilter()
-        Dim sb As ServcorpLib.SearchQuery = New ServcorpLib.SearchQuery()
-        ' Each criterion that is set adds a clause. A Nothing ServcorpPrefix or BillingType, or
+        Dim sb As ObretroLib.SearchQuery = New ObretroLib.SearchQuery()
+        ' Each criterion that is set adds a clause. A Nothing ObretroPrefix or BillingType, or
         ' empty search text, leaves that criterion out. The literal column names must match the
         ' copy's columns.
-        If Not ServcorpPrefix Is Nothing Then
-            sb.addEqual("ServcorpPrefix", ServcorpPrefix.Prefix)
+        If Not ObretroPrefix Is Nothing Then
+            sb.addEqual("ObretroPrefix", ObretroPrefix.Prefix)
         End If
         If Not BillingType Is Nothing Then
             sb.addEqual("BillingTypeID", BillingType.BillingTypeID)
@@ -188,7 +188,7 @@ Public Class LocationBillingTypeMarkUpView
         If _RowFilter.Length > 0 Then
             sb.addLike(_SearchCol, _RowFilter)
         End If
-        ' Only this call applies the filter; setting BillingType, ServcorpPrefix or RowFilter
+        ' Only this call applies the filter; setting BillingType, ObretroPrefix or RowFilter
         ' alone does not refilter.
         MyBase.RowFilter = sb.GetString
     End Sub

@@ -130,7 +130,7 @@ Public Class LocationGlobalDialDiscountView
     ''' replaces it with the expression of a SearchQuery that has no criteria added.
     ''' </summary>
     Public Sub RefreshFilter()
-        Dim sb As ServcorpLib.SearchQuery = New ServcorpLib.SearchQuery()
+        Dim sb As ObretroLib.SearchQuery = New ObretroLib.SearchQuery()
         MyBase.RowFilter = sb.GetString
     End Sub
 End Class
