@@ -235,7 +235,7 @@ Public Class frmAreaRate
     Private Sub btnAddCustom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustom.Click
         Dim frmSC As New frmSelectCustomRate
         frmSC.MdiParent = Me.MdiParent
-        frmSC.ShowAddCustomRate(enumChargeLevel.AreaRate, enumRateType.pulsed, Me.MyAreaRate)
+        frmSC.ShowAddCustomRate(enumChargeLevel.Location, enumRateType.AreaRate, Me.MyAreaRate)
     End Sub
 
     ''' <summary>

@@ -348,8 +348,8 @@ Public Class frmClientAreaRate
         Dim f As New frmSelectCustomRate
         f.MdiParent = Me.MdiParent
         ' Custom rates are attached at the client area level to the rate being edited.
-        f.ShowAddCustomRate(enumChargeLevel.ClientArea, _
-                            enumRateType.ServicesCharge, _
+        f.ShowAddCustomRate(enumChargeLevel.Client, _
+                            enumRateType.AreaRate, _
                             MyClientAreaRate)
 
     End Sub

@@ -238,7 +238,7 @@ Public Class frmClientCountryRate
     Private Sub btnAddCustom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustom.Click
         Dim frmAdd As New frmSelectCustomRate
         frmAdd.MdiParent = Me.MdiParent
-        frmAdd.ShowAddCustomRate(BrameVo.enumChargeLevel.ClientCountryRate, BrameVo.enumRateType.CapRate, MyClientCountryRate)
+        frmAdd.ShowAddCustomRate(BrameVo.enumChargeLevel.Client, BrameVo.enumRateType.CountryRate, MyClientCountryRate)
     End Sub
 
     ''' <summary>

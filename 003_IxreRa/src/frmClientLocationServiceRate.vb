@@ -240,7 +240,7 @@ Public Class frmClientLocationServiceRate
 
     Private Sub btnAddCustom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustom.Click
         Dim SelectCustomRate As New frmSelectCustomRate With {.MdiParent = Me.MdiParent}
-        SelectCustomRate.ShowAddCustomRate(enumChargeLevel.ClientLocationServiceRate, enumRateType.Rate, MyClientLocationServiceRate)
+        SelectCustomRate.ShowAddCustomRate(enumChargeLevel.Client, enumRateType.LocationServiceRate, MyClientLocationServiceRate)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

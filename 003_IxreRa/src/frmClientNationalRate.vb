@@ -235,7 +235,7 @@ Public Class frmClientNationalRate
         Dim frm As New frmSelectCustomRate
 
         frm.MdiParent = Me.MdiParent
-        frm.ShowAddCustomRate(enumChargeLevel.ClientNationalRate, enumRateType.ClientNationalRate, MyClientNationalRate)
+        frm.ShowAddCustomRate(enumChargeLevel.Client, enumRateType.NationalRate, MyClientNationalRate)
     End Sub
 
     ''' <summary>

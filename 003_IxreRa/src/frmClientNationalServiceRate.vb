@@ -217,7 +217,7 @@ Public Class frmClientNationalServiceRate
         Dim frm As New frmSelectCustomRate
         With frm
             .MdiParent = Me.MdiParent
-            .ShowAddCustomRate(enumChargeLevel.ClientNationalServiceLevel, enumRateType.DepartmentExtension, _
+            .ShowAddCustomRate(enumChargeLevel.Client, enumRateType.NationalServiceRate, _
                       Me.MyClientNationalServiceRate)
         End With
     End Sub

@@ -150,7 +150,7 @@ Public Class frmCountryRate
     Private Sub btnAddCustom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddCustom.Click
         Dim frmSelectCustomRate As New frmSelectCustomRate
         frmSelectCustomRate.MdiParent = MdiParent
-        frmSelectCustomRate.ShowAddCustomRate(enumChargeLevel.CountryRate, enumRateType.Normal, MyCountryRate)
+        frmSelectCustomRate.ShowAddCustomRate(enumChargeLevel.Location, enumRateType.CountryRate, MyCountryRate)
     End Sub
 
     ' to validate actual entry

@@ -275,9 +275,9 @@ Public Class frmCustomRate
         ' A rate type or charge level outside these cases stores nothing and leaves the designer
         ' title. The form still opens, and OK then closes it without adding anything.
         Select Case DefaultRateType
-            Case BrameVo.enumRateType.Country
+            Case BrameVo.enumRateType.CountryRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         Me.Text = "O.T.I.I.S. CBS - Country Custom Rate -"
                         Me._DefaultCountryRate = CType(Rate, BrameVo.CountryRate)
                     Case BrameVo.enumChargeLevel.Client
@@ -288,9 +288,9 @@ Public Class frmCustomRate
                         Me._DefaultExtensionCountryRate = CType(Rate, BrameVo.ExtensionCountryRate)
                 End Select
 
-            Case BrameVo.enumRateType.Area
+            Case BrameVo.enumRateType.AreaRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         Me.Text = "O.T.I.I.S. CBS - Area Custom Rate -"
                         Me._DefaultAreaRate = CType(Rate, BrameVo.AreaRate)
                     Case BrameVo.enumChargeLevel.Client
@@ -301,9 +301,9 @@ Public Class frmCustomRate
                         Me._DefaultExtensionAreaRate = CType(Rate, BrameVo.ExtensionAreaRate)
                 End Select
 
-            Case BrameVo.enumRateType.National
+            Case BrameVo.enumRateType.NationalRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         Me.Text = "O.T.I.I.S. CBS - National Custom Rate -"
                         Me._DefaultNationalRate = CType(Rate, BrameVo.NationalRate)
                     Case BrameVo.enumChargeLevel.Client
@@ -315,9 +315,9 @@ Public Class frmCustomRate
                 End Select
 
 
-            Case BrameVo.enumRateType.NationalService
+            Case BrameVo.enumRateType.NationalServiceRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         Me.Text = "O.T.I.I.S. CBS - National Service Custom Rate -"
                         Me._DefaultNationalServiceRate = CType(Rate, BrameVo.NationalServiceRate)
                     Case BrameVo.enumChargeLevel.Client
@@ -328,9 +328,9 @@ Public Class frmCustomRate
                         Me._DefaultExtensionNationalServiceRate = CType(Rate, BrameVo.ExtensionNationalServiceRate)
                 End Select
 
-            Case BrameVo.enumRateType.LocationService
+            Case BrameVo.enumRateType.LocationServiceRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         Me.Text = "O.T.I.I.S. CBS - Location Service Custom Rate -"
                         Me._DefaultLocationServiceRate = CType(Rate, BrameVo.LocationServiceRate)
                     Case BrameVo.enumChargeLevel.Client
@@ -385,9 +385,9 @@ Public Class frmCustomRate
         Me.txtSequence.Visible = False
         Me.lblSequence.Visible = True
         Select Case DefaultRateType
-            Case BrameVo.enumRateType.Country
+            Case BrameVo.enumRateType.CountryRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         _CountryCustomRate = CType(Rate, BrameVo.CountryCustomRate)
                         ShowCountryCustomRate()
                     Case BrameVo.enumChargeLevel.Client
@@ -398,9 +398,9 @@ Public Class frmCustomRate
                         ShowExtensionCountryCustomRate()
                 End Select
 
-            Case BrameVo.enumRateType.Area
+            Case BrameVo.enumRateType.AreaRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         _AreaCustomRate = CType(Rate, BrameVo.AreaCustomRate)
                         ShowAreaCustomRate()
                     Case BrameVo.enumChargeLevel.Client
@@ -411,9 +411,9 @@ Public Class frmCustomRate
                         ShowExtensionAreaCustomRate()
                 End Select
 
-            Case BrameVo.enumRateType.National
+            Case BrameVo.enumRateType.NationalRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         _NationalCustomRate = CType(Rate, BrameVo.NationalCustomRate)
                         ShowNationalCustomRate()
                     Case BrameVo.enumChargeLevel.Client
@@ -424,9 +424,9 @@ Public Class frmCustomRate
                         ShowExtensionNationalCustomRate()
                 End Select
 
-            Case BrameVo.enumRateType.NationalService
+            Case BrameVo.enumRateType.NationalServiceRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         _NationalServiceCustomRate = CType(Rate, BrameVo.NationalServiceCustomRate)
                         ShowNationalServiceCustomRate()
                     Case BrameVo.enumChargeLevel.Client
@@ -437,9 +437,9 @@ Public Class frmCustomRate
                         ShowExtensionNationalServiceCustomRate()
 
                 End Select
-            Case BrameVo.enumRateType.LocationService
+            Case BrameVo.enumRateType.LocationServiceRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.SystemOwner
+                    Case BrameVo.enumChargeLevel.Location
                         _LocationServiceCustomRate = CType(Rate, BrameVo.LocationServiceCustomRate)
                         ShowLocationServiceCustomRate()
                     Case BrameVo.enumChargeLevel.Client
@@ -601,9 +601,9 @@ Public Class frmCustomRate
         ' writes into the existing step through the Update methods.
         If CurrentMode = Mode.Add Then
             Select Case DefaultRateType
-                Case BrameVo.enumRateType.Country
+                Case BrameVo.enumRateType.CountryRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             ' CInt rounds instead of truncating, with halves going to the even
                             ' number: 2.5 becomes 2 and 3.5 becomes 4. So the '.' checks in
                             ' ValidateEntry are what keep fractions out of Sequence, Unit and
@@ -616,9 +616,9 @@ Public Class frmCustomRate
                             DefaultExtensionCountryRate.AddExtensionCountryCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                     End Select
 
-                Case BrameVo.enumRateType.Area
+                Case BrameVo.enumRateType.AreaRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             DefaultAreaRate.AddAreaCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                         Case BrameVo.enumChargeLevel.Client
                             DefaultClientAreaRate.AddClientAreaCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
@@ -626,9 +626,9 @@ Public Class frmCustomRate
                             DefaultExtensionAreaRate.AddExtensionAreaCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                     End Select
 
-                Case BrameVo.enumRateType.National
+                Case BrameVo.enumRateType.NationalRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             DefaultNationalRate.AddNationalCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                         Case BrameVo.enumChargeLevel.Client
                             DefaultClientNationalRate.AddClientNationalCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
@@ -636,18 +636,18 @@ Public Class frmCustomRate
                             DefaultExtensionNationalRate.AddExtensionNationalCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                     End Select
 
-                Case BrameVo.enumRateType.NationalService
+                Case BrameVo.enumRateType.NationalServiceRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             DefaultNationalServiceRate.AddNationalServiceCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                         Case BrameVo.enumChargeLevel.Client
                             DefaultClientNationalServiceRate.AddClientNationalServiceCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                         Case BrameVo.enumChargeLevel.Extension
                             DefaultExtensionNationalServiceRate.AddExtensionNationalServiceCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                     End Select
-                Case BrameVo.enumRateType.LocationService
+                Case BrameVo.enumRateType.LocationServiceRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             DefaultLocationServiceRate.AddLocationServiceCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
                         Case BrameVo.enumChargeLevel.Client
                             DefaultClientLocationServiceRate.AddClientLocationServiceCustomRate(CInt(txtSequence.Text.Trim), CDec(txtRate.Text.Trim), CInt(txtUnit.Text.Trim), CInt(txtInterval.Text.Trim))
@@ -658,9 +658,9 @@ Public Class frmCustomRate
             End Select
         Else
             Select Case DefaultRateType
-                Case BrameVo.enumRateType.Country
+                Case BrameVo.enumRateType.CountryRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             UpdateCountryCustomRate()
                         Case BrameVo.enumChargeLevel.Client
                             UpdateClientCountryCustomRate()
@@ -668,9 +668,9 @@ Public Class frmCustomRate
                             UpdateExtensionCountryCustomRate()
                     End Select
 
-                Case BrameVo.enumRateType.Area
+                Case BrameVo.enumRateType.AreaRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             UpdateAreaCustomRate()
                         Case BrameVo.enumChargeLevel.Client
                             UpdateClientAreaCustomRate()
@@ -678,9 +678,9 @@ Public Class frmCustomRate
                             UpdateExtensionAreaCustomRate()
                     End Select
 
-                Case BrameVo.enumRateType.National
+                Case BrameVo.enumRateType.NationalRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             UpdateNationalCustomRate()
                         Case BrameVo.enumChargeLevel.Client
                             UpdateClientNationalCustomRate()
@@ -688,18 +688,18 @@ Public Class frmCustomRate
                             UpdateExtensionNationalCustomRate()
                     End Select
 
-                Case BrameVo.enumRateType.NationalService
+                Case BrameVo.enumRateType.NationalServiceRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             UpdateNationalServiceCustomRate()
                         Case BrameVo.enumChargeLevel.Client
                             UpdateClientNationalServiceCustomRate()
                         Case BrameVo.enumChargeLevel.Extension
                             UpdateExtensionNationalServiceCustomRate()
                     End Select
-                Case BrameVo.enumRateType.LocationService
+                Case BrameVo.enumRateType.LocationServiceRate
                     Select Case DefaultChargeLevel
-                        Case BrameVo.enumChargeLevel.SystemOwner
+                        Case BrameVo.enumChargeLevel.Location
                             UpdateLocationServiceCustomRate()
                         Case BrameVo.enumChargeLevel.Client
                             UpdateClientLocationServiceCustomRate()

@@ -124,7 +124,7 @@ Public Class frmExtensionAllocation
             SelectedSite.AddClientAllocation(SelectedMELDATIXClient.ClientID, SelectedMELDATIXClient.ClientCode, SelectedMELDATIXClient.CompanyName)
             ' The client allocation is looked up again by ClientID right after adding it, so
             ' GetClientAllocation must return the entry just added.
-            Dim oClientAllocation As ClientAllocation = SelectedSite.GetClientAllocation(SelectedMELDATIXClient.ClientID)
+            Dim oClientAllocation As Client = SelectedSite.GetClientAllocation(SelectedMELDATIXClient.ClientID)
             ' The dates are parsed back from the displayed Long-format text, so any time of day is
             ' dropped.
             oClientAllocation.AddExtensionAllocation(lblExtension.Text, CDate(dtpStartDay.Text), CDate(dtpEndDate.Text), chkContinuous.Checked)
@@ -158,7 +158,7 @@ Public Class frmExtensionAllocation
         Dim oFrmSelectExtension As New frmSelectExtension
         oFrmSelectExtension.ShowExtension()
         If oFrmSelectExtension.DialogResult = Windows.Forms.DialogResult.OK Then
-            lblExtension.Text = oFrmSelectExtension.SelectedExtension.Extension
+            lblExtension.Text = oFrmSelectExtension.SelectedExtension.ExtensionNo
         End If
     End Sub
 

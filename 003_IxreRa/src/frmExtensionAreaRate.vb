@@ -437,7 +437,7 @@ Public Class frmExtensionAreaRate
 
         ' The custom rate form opens under the same MDI parent as this dialog.
         frmCustomRate.MdiParent = MdiParent
-        frmCustomRate.ShowAddCustomRate(BrameVo.enumChargeLevel.Extension, BrameVo.enumRateType.bytExtensionAreaRate, MyExtensionAreaRate)
+        frmCustomRate.ShowAddCustomRate(BrameVo.enumChargeLevel.Extension, BrameVo.enumRateType.AreaRate, MyExtensionAreaRate)
 
     End Sub
 #End Region

@@ -342,7 +342,7 @@ Public Class frmExtensionCountryRate
 
         frmSCR.MdiParent = Me.MdiParent
         ' Passes MyExtensionCountryRate, so this button is only used in Edit mode.
-        frmSCR.ShowAddCustomRate(BrameVo.enumChargeLevel.CommercialRate, BrameVo.enumRateType.SelectedClientRate, MyExtensionCountryRate)
+        frmSCR.ShowAddCustomRate(BrameVo.enumChargeLevel.Extension, BrameVo.enumRateType.CountryRate, MyExtensionCountryRate)
     End Sub
 
     Private Sub txtCapAmount_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCapAmount.KeyUp

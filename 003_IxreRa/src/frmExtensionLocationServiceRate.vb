@@ -285,7 +285,7 @@ Public Class frmExtensionLocationServiceRate
     Private Sub btnAddCustom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustom.Click
         Dim Frm As New frmSelectCustomRate
         Frm.MdiParent = Me.MdiParent
-        Frm.ShowAddCustomRate(enumChargeLevel.elExtensionLocationService, BrameVo.enumRateType.etClubRental, Me.MyExtensionLocationServiceRate)
+        Frm.ShowAddCustomRate(enumChargeLevel.Extension, BrameVo.enumRateType.LocationServiceRate, Me.MyExtensionLocationServiceRate)
 
     End Sub
 

@@ -314,7 +314,7 @@ Public Class frmExtensionNationalRate
         Dim frm As New frmSelectCustomRate
 
         frm.MdiParent = Me.MdiParent
-        frm.ShowAddCustomRate(BrameVo.enumChargeLevel.NationalRate, BrameVo.enumRateType.ExtensionSiteRate, MyExtensionNationalRate)
+        frm.ShowAddCustomRate(BrameVo.enumChargeLevel.Extension, BrameVo.enumRateType.NationalRate, MyExtensionNationalRate)
     End Sub
 
     Private Sub txtCapAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCapAmount.KeyUp

@@ -288,7 +288,7 @@ Public Class frmExtensionNationalServiceRate
 
         frmSelectCustomRate.MdiParent = MdiParent
         ' Passes the rate being edited, which is only set in Edit mode.
-        frmSelectCustomRate.ShowAddCustomRate(enumChargeLevel.ExtensionNationalService, enumRateType.ExtensionNationalServiceRate, MyExtensionNationalServiceRate)
+        frmSelectCustomRate.ShowAddCustomRate(enumChargeLevel.Extension, enumRateType.NationalServiceRate, MyExtensionNationalServiceRate)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

@@ -201,7 +201,7 @@ Public Class frmLocationServiceRate
     Private Sub btnAddCustom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustom.Click
         Dim ShowAddCustomRate As New frmSelectCustomRate
         ShowAddCustomRate.MdiParent = Me.MdiParent
-        ShowAddCustomRate.ShowAddCustomRate(BrameVo.enumChargeLevel.LocationServiceLevel, BrameVo.enumRateType.ProductRate, MyLocationServiceRate)
+        ShowAddCustomRate.ShowAddCustomRate(BrameVo.enumChargeLevel.Location, BrameVo.enumRateType.LocationServiceRate, MyLocationServiceRate)
     End Sub
 
     Private Sub txtCapAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)

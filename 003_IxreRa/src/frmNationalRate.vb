@@ -218,7 +218,7 @@ Public Class frmNationalRate
         Dim frmCustom As New frmSelectCustomRate
 
         frmCustom.MdiParent = Me.MdiParent
-        frmCustom.ShowAddCustomRate(enumChargeLevel.NationalRate_3, enumRateType.National, MyNationalRate)
+        frmCustom.ShowAddCustomRate(enumChargeLevel.Location, enumRateType.NationalRate, MyNationalRate)
     End Sub
 
     Private Sub txtCapAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCapAmount.KeyUp

@@ -144,7 +144,7 @@ Public Class frmNationalServiceRate
     Private Sub btnAddCustom_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddCustom.Click
         Dim frm As New frmSelectCustomRate
         frm.MdiParent = Me.MdiParent
-        frm.ShowAddCustomRate(enumChargeLevel.NationalServiceRateLevel, enumRateType.NationalServiceRate, MyNationalServiceRate)
+        frm.ShowAddCustomRate(enumChargeLevel.Location, enumRateType.NationalServiceRate, MyNationalServiceRate)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

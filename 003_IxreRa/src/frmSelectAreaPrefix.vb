@@ -48,16 +48,16 @@ Public Class frmSelectAreaPrefix
     Private ReadOnly Property SelectedSearchColumn() As AreaPrefixView.AreaPrefixSearchFiledEnum
         Get
             ' The cases follow the order of the cboSearchBy items: "Country" (0) searches
-            ' RegionPrefix and "Area" (1) searches AreaName. Reordering those items changes which
+            ' ISOCountryName and "Area" (1) searches AreaName. Reordering those items changes which
             ' column is searched. Any other index, such as -1 with nothing picked, falls back to
-            ' RegionPrefix.
+            ' ISOCountryName.
             Select Case cboSearchBy.SelectedIndex
                 Case 0
-                    Return AreaPrefixView.AreaPrefixSearchFiledEnum.RegionPrefix
+                    Return AreaPrefixView.AreaPrefixSearchFiledEnum.ISOCountryName
                 Case 1
                     Return AreaPrefixView.AreaPrefixSearchFiledEnum.AreaName
                 Case Else
-                    Return AreaPrefixView.AreaPrefixSearchFiledEnum.RegionPrefix
+                    Return AreaPrefixView.AreaPrefixSearchFiledEnum.ISOCountryName
             End Select
         End Get
     End Property

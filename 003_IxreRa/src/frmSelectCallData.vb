@@ -10,13 +10,13 @@ Public Class frmSelectCallData
         Get
             ' The index follows the order of cboSearchBy's items. Case Else also covers -1, since
             ' nothing selects an item before the first search, so the default search field is
-            ' OriginalExtension.
+            ' Extension (the call's original extension, as frmCallData shows it).
             Select Case cboSearchBy.SelectedIndex
-                Case 0 : Return BrameVo.CallDataView.CallDataSearchFiledEnum.OriginalExtension
+                Case 0 : Return BrameVo.CallDataView.CallDataSearchFiledEnum.Extension
                 Case 1 : Return BrameVo.CallDataView.CallDataSearchFiledEnum.Extension
                 Case 2 : Return BrameVo.CallDataView.CallDataSearchFiledEnum.NumberDialed
                 Case Else
-                    Return BrameVo.CallDataView.CallDataSearchFiledEnum.OriginalExtension
+                    Return BrameVo.CallDataView.CallDataSearchFiledEnum.Extension
             End Select
 
         End Get

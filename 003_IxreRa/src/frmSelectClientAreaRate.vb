@@ -15,7 +15,7 @@ Public Class frmSelectClientAreaRate
                 Case 0
                     Return ClientAreaRateView.ClientAreaRateSearchFiledEnum.ClientCode
                 Case 1
-                    Return ClientAreaRateView.ClientAreaRateSearchFiledEnum.ClientName
+                    Return ClientAreaRateView.ClientAreaRateSearchFiledEnum.CompanyName
                 Case 2
                     Return ClientAreaRateView.ClientAreaRateSearchFiledEnum.ClientID
                 Case Else

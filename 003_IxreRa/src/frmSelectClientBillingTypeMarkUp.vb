@@ -9,13 +9,13 @@ Public Class frmSelectClientBillingTypeMarkUp
             ' back to client code.
             Select Case cboSearchBy.SelectedIndex
                 Case 0
-                    Return ClientBillingTypeMarkUpView.ClientBillingTypeMarkUpSearchFiledEnum.ClintCode
+                    Return ClientBillingTypeMarkUpView.ClientBillingTypeMarkUpSearchFiledEnum.ClientCode
                 Case 1
-                    Return ClientBillingTypeMarkUpView.ClientBillingTypeMarkUpSearchFiledEnum.ClintName
+                    Return ClientBillingTypeMarkUpView.ClientBillingTypeMarkUpSearchFiledEnum.CompanyName
                 Case 2
                     Return ClientBillingTypeMarkUpView.ClientBillingTypeMarkUpSearchFiledEnum.ClientID
                 Case Else
-                    Return ClientBillingTypeMarkUpView.ClientBillingTypeMarkUpSearchFiledEnum.ClintCode
+                    Return ClientBillingTypeMarkUpView.ClientBillingTypeMarkUpSearchFiledEnum.ClientCode
             End Select
         End Get
     End Property

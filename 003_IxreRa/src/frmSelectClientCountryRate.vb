@@ -7,11 +7,11 @@ Public Class frmSelectClientCountryRate
     ''' Case order must match the designer's cboSearchBy items: Client Code, Client Name, Client ID.
     ''' With no selection (-1), Client Code is used.
     ''' </summary>
-    Private ReadOnly Property SelectedSearchColumn() As ClientCountryRateView.ClientCountryRateSearchFiledEnum
+    Private ReadOnly Property SelectedSearchColumn() As BrameVo.ClientCountryRateView.ClientCountryRateSearchFiledEnum
         Get
             Select Case cboSearchBy.SelectedIndex
                 Case 0 : Return ClientCountryRateSearchFiledEnum.ClientCode
-                Case 1 : Return ClientCountryRateSearchFiledEnum.ClientName
+                Case 1 : Return ClientCountryRateSearchFiledEnum.CompanyName
                 Case 2 : Return ClientCountryRateSearchFiledEnum.ClientID
                 Case Else : Return ClientCountryRateSearchFiledEnum.ClientCode
             End Select

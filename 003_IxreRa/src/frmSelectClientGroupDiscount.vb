@@ -10,13 +10,13 @@ Public Class frmSelectClientGroupDiscount
         Get
             Select Case cboSearchBy.SelectedIndex
                 Case 0
-                    Return BrameVo.ClientGroupDiscountView.ClientGroupDiscountSearchFiledEnum.Code
+                    Return BrameVo.ClientGroupDiscountView.ClientGroupDiscountSearchFiledEnum.ClientCode
                 Case 1
-                    Return BrameVo.ClientGroupDiscountView.ClientGroupDiscountSearchFiledEnum.Name
+                    Return BrameVo.ClientGroupDiscountView.ClientGroupDiscountSearchFiledEnum.CompanyName
                 Case 2
-                    Return BrameVo.ClientGroupDiscountView.ClientGroupDiscountSearchFiledEnum.Identity
+                    Return BrameVo.ClientGroupDiscountView.ClientGroupDiscountSearchFiledEnum.ClientID
                 Case Else
-                    Return BrameVo.ClientGroupDiscountView.ClientGroupDiscountSearchFiledEnum.Code
+                    Return BrameVo.ClientGroupDiscountView.ClientGroupDiscountSearchFiledEnum.ClientCode
             End Select
         End Get
     End Property

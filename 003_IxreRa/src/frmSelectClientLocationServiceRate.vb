@@ -21,13 +21,13 @@ Public Class frmSelectClientLocationServiceRate
             ' code.
             Select Case cboSearchBy.SelectedIndex
                 Case 0
-                    Return ClientLocationServiceRateView.ClientLocationServiceRateSearchFiledEnum.ClientLocationServiceRateClientCode
+                    Return ClientLocationServiceRateView.ClientLocationServiceRateSearchFiledEnum.ClientCode
                 Case 1
-                    Return ClientLocationServiceRateView.ClientLocationServiceRateSearchFiledEnum.ClientLocationServiceRateClientName
+                    Return ClientLocationServiceRateView.ClientLocationServiceRateSearchFiledEnum.CompanyName
                 Case 2
-                    Return ClientLocationServiceRateView.ClientLocationServiceRateSearchFiledEnum.ClientLocationServiceRateClientID
+                    Return ClientLocationServiceRateView.ClientLocationServiceRateSearchFiledEnum.ClientID
                 Case Else
-                    Return ClientLocationServiceRateView.ClientLocationServiceRateSearchFiledEnum.ClientLocationServiceRateClientCode
+                    Return ClientLocationServiceRateView.ClientLocationServiceRateSearchFiledEnum.ClientCode
             End Select
         End Get
     End Property

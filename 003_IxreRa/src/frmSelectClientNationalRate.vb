@@ -13,7 +13,7 @@ Public Class frmSelectClientNationalRate
                 Case 0
                     Return ClientNationalRateView.ClientNationalRateSearchFiledEnum.ClientCode
                 Case 1
-                    Return ClientNationalRateView.ClientNationalRateSearchFiledEnum.ClientName
+                    Return ClientNationalRateView.ClientNationalRateSearchFiledEnum.CompanyName
                 Case 2
                     Return ClientNationalRateView.ClientNationalRateSearchFiledEnum.ClientID
                 Case Else

@@ -19,13 +19,13 @@ Public Class frmSelectClientNationalServiceRate
         Get
             Select Case cboSearchBy.SelectedIndex
                 Case 0
-                    Return ClientNationalServiceRateSearchFiledEnum.CompanyCode
+                    Return ClientNationalServiceRateSearchFiledEnum.ClientCode
                 Case 1
                     Return ClientNationalServiceRateSearchFiledEnum.CompanyName
                 Case 2
-                    Return ClientNationalServiceRateSearchFiledEnum.MELDATIXClientID
+                    Return ClientNationalServiceRateSearchFiledEnum.ClientID
                 Case Else
-                    Return ClientNationalServiceRateSearchFiledEnum.CompanyCode
+                    Return ClientNationalServiceRateSearchFiledEnum.ClientCode
             End Select
         End Get
     End Property

@@ -145,7 +145,7 @@ Public Class frmSelectCountryRate
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         If theSystem.ISOCountries.Count <= 0 Then
-            BrameVo.CBSMessageBox.Show("There is no ISO Country in the system. Please add new ISO Country.", "Add New ISO Country", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation, Windows.Forms.MessageBoxDefaultButton.Button1)
+            CBSMessageBox.Show("There is no ISO Country in the system. Please add new ISO Country.", "Add New ISO Country", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation, Windows.Forms.MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
 

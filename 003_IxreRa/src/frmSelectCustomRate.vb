@@ -143,9 +143,9 @@ Public Class frmSelectCustomRate
         ' A pair with no case here leaves every rate field Nothing and keeps the designer title,
         ' "Select Area Custom Rate".
         Select Case DefaultRateType
-            Case BrameVo.enumRateType.Out
+            Case BrameVo.enumRateType.CountryRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         _DefaultCountryRate = CType(Rate, BrameVo.CountryRate)
                         Me.Text = "O.T.I.I.S. CBS - Select Country Custom Rate -"
                     Case BrameVo.enumChargeLevel.Client
@@ -155,9 +155,9 @@ Public Class frmSelectCustomRate
                         _DefaultExtensionCountryRate = CType(Rate, BrameVo.ExtensionCountryRate)
                         Me.Text = "O.T.I.I.S. CBS - Select Extension Country Custom Rate -"
                 End Select
-            Case BrameVo.enumRateType.Area
+            Case BrameVo.enumRateType.AreaRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         _DefaultAreaRate = CType(Rate, BrameVo.AreaRate)
                         Me.Text = "O.T.I.I.S. CBS - Select Area Custom Rate -"
                     Case BrameVo.enumChargeLevel.Client
@@ -167,9 +167,9 @@ Public Class frmSelectCustomRate
                         _DefaultExtensionAreaRate = CType(Rate, BrameVo.ExtensionAreaRate)
                         Me.Text = "O.T.I.I.S. CBS - Select Extension Area Custom Rate -"
                 End Select
-            Case BrameVo.enumRateType.National
+            Case BrameVo.enumRateType.NationalRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         _DefaultNationalRate = CType(Rate, BrameVo.NationalRate)
                         Me.Text = "O.T.I.I.S. CBS - Select National Custom Rate -"
                     Case BrameVo.enumChargeLevel.Client
@@ -179,9 +179,9 @@ Public Class frmSelectCustomRate
                         _DefaultExtensionNationalRate = CType(Rate, BrameVo.ExtensionNationalRate)
                         Me.Text = "O.T.I.I.S. CBS - Select Extension National Custom Rate -"
                 End Select
-            Case BrameVo.enumRateType.NationalService
+            Case BrameVo.enumRateType.NationalServiceRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         _DefaultNationalServiceRate = CType(Rate, BrameVo.NationalServiceRate)
                         Me.Text = "O.T.I.I.S. CBS - Select National Service Custom Rate -"
                     Case BrameVo.enumChargeLevel.Client
@@ -191,9 +191,9 @@ Public Class frmSelectCustomRate
                         _DefaultExtensionNationalServiceRate = CType(Rate, BrameVo.ExtensionNationalServiceRate)
                         Me.Text = "O.T.I.I.S. CBS - Select Extension National Service Custom Rate -"
                 End Select
-            Case BrameVo.enumRateType.Airlines  'Airlines // Location Service Rate
+            Case BrameVo.enumRateType.LocationServiceRate  'Airlines // Location Service Rate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         _DefaultLocationServiceRate = CType(Rate, BrameVo.LocationServiceRate)
                         Me.Text = "O.T.I.I.S. CBS - Select Location Service Custom Rate -"
                     Case BrameVo.enumChargeLevel.Client
@@ -221,9 +221,9 @@ Public Class frmSelectCustomRate
     ''' </summary>
     Private Sub LoadDataView()
         Select Case DefaultRateType
-            Case BrameVo.enumRateType.Out
+            Case BrameVo.enumRateType.CountryRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         bsCustomRate.DataSource = DefaultCountryRate.GetAllCountryCustomRate
                         ' Count is read after DataSource is set, so it is the size of the new
                         ' list. With 3 rates the label reads "No of Country Custom Rate: 3".
@@ -235,9 +235,9 @@ Public Class frmSelectCustomRate
                         bsCustomRate.DataSource = DefaultExtensionCountryRate.GetAllExtensionCountryCustomRate
                         tssSelectCustomAreaRate.Text = "No of Extension Country Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
-            Case BrameVo.enumRateType.Area
+            Case BrameVo.enumRateType.AreaRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         bsCustomRate.DataSource = DefaultAreaRate.GetAllAreaCustomRate
                         tssSelectCustomAreaRate.Text = "No of Area Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
@@ -247,9 +247,9 @@ Public Class frmSelectCustomRate
                         bsCustomRate.DataSource = DefaultExtensionAreaRate.GetAllExtensionAreaCustomRate
                         tssSelectCustomAreaRate.Text = "No of Extension Area Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
-            Case BrameVo.enumRateType.National
+            Case BrameVo.enumRateType.NationalRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         bsCustomRate.DataSource = DefaultNationalRate.GetAllNationalCustomRate
                         tssSelectCustomAreaRate.Text = "No of National Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
@@ -259,9 +259,9 @@ Public Class frmSelectCustomRate
                         bsCustomRate.DataSource = DefaultExtensionNationalRate.GetAllExtensionNationalCustomRate
                         tssSelectCustomAreaRate.Text = "No of Extension National Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
-            Case BrameVo.enumRateType.NationalService
+            Case BrameVo.enumRateType.NationalServiceRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         bsCustomRate.DataSource = DefaultNationalServiceRate.GetAllNationalServiceCustomRate
                         tssSelectCustomAreaRate.Text = "No of National Service Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
@@ -271,9 +271,9 @@ Public Class frmSelectCustomRate
                         bsCustomRate.DataSource = DefaultExtensionNationalServiceRate.GetAllExtensionNationalServiceCustomRate
                         tssSelectCustomAreaRate.Text = "No of Extension National Service Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
-            Case BrameVo.enumRateType.Airlines  'Airlines // Location Service Rate
+            Case BrameVo.enumRateType.LocationServiceRate  'Airlines // Location Service Rate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         bsCustomRate.DataSource = DefaultLocationServiceRate.GetAllLocationServiceCustomRate
                         tssSelectCustomAreaRate.Text = "No of Location Service Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
@@ -305,45 +305,45 @@ Public Class frmSelectCustomRate
         ' neither does the add window.
         AddCustomRate.MdiParent = Me.MdiParent
         Select Case DefaultRateType
-            Case BrameVo.enumRateType.Out
+            Case BrameVo.enumRateType.CountryRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultCountryRate)
                     Case BrameVo.enumChargeLevel.Client
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultClientCountryRate)
                     Case BrameVo.enumChargeLevel.Extension
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultExtensionCountryRate)
                 End Select
-            Case BrameVo.enumRateType.Area
+            Case BrameVo.enumRateType.AreaRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultAreaRate)
                     Case BrameVo.enumChargeLevel.Client
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultClientAreaRate)
                     Case BrameVo.enumChargeLevel.Extension
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultExtensionAreaRate)
                 End Select
-            Case BrameVo.enumRateType.National
+            Case BrameVo.enumRateType.NationalRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultNationalRate)
                     Case BrameVo.enumChargeLevel.Client
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultClientNationalRate)
                     Case BrameVo.enumChargeLevel.Extension
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultExtensionNationalRate)
                 End Select
-            Case BrameVo.enumRateType.NationalService
+            Case BrameVo.enumRateType.NationalServiceRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultNationalServiceRate)
                     Case BrameVo.enumChargeLevel.Client
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultClientNationalServiceRate)
                     Case BrameVo.enumChargeLevel.Extension
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultExtensionNationalServiceRate)
                 End Select
-            Case BrameVo.enumRateType.Airlines  'Airlines // Location Service Rate
+            Case BrameVo.enumRateType.LocationServiceRate  'Airlines // Location Service Rate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultLocationServiceRate)
                     Case BrameVo.enumChargeLevel.Client
                         AddCustomRate.ShowAddCustomRate(DefaultChargeLevel, DefaultRateType, DefaultClientLocationServiceRate)
@@ -369,9 +369,9 @@ Public Class frmSelectCustomRate
         Dim EditCustomRate As New frmCustomRate
         EditCustomRate.MdiParent = Me.MdiParent
         Select Case DefaultRateType
-            Case BrameVo.enumRateType.Out
+            Case BrameVo.enumRateType.CountryRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         ' The bound item of the current row is passed to the custom-rate class for
                         ' the pair. DataBoundItem is the list element behind that row in
                         ' bsCustomRate.
@@ -381,36 +381,36 @@ Public Class frmSelectCustomRate
                     Case BrameVo.enumChargeLevel.Extension
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.ExtensionCountryCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                 End Select
-            Case BrameVo.enumRateType.Area
+            Case BrameVo.enumRateType.AreaRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.AreaCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                     Case BrameVo.enumChargeLevel.Client
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.ClientAreaCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                     Case BrameVo.enumChargeLevel.Extension
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.ExtensionAreaCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                 End Select
-            Case BrameVo.enumRateType.National
+            Case BrameVo.enumRateType.NationalRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.NationalCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                     Case BrameVo.enumChargeLevel.Client
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.ClientNationalCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                     Case BrameVo.enumChargeLevel.Extension
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.ExtensionNationalCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                 End Select
-            Case BrameVo.enumRateType.NationalService
+            Case BrameVo.enumRateType.NationalServiceRate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.NationalServiceCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                     Case BrameVo.enumChargeLevel.Client
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.ClientNationalServiceCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                     Case BrameVo.enumChargeLevel.Extension
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.ExtensionNationalServiceCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                 End Select
-            Case BrameVo.enumRateType.Airlines   'Airlines // Location Service Rate
+            Case BrameVo.enumRateType.LocationServiceRate   'Airlines // Location Service Rate
                 Select Case DefaultChargeLevel
-                    Case BrameVo.enumChargeLevel.Country
+                    Case BrameVo.enumChargeLevel.Location
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.LocationServiceCustomRate(dgCustomRate.CurrentRow.DataBoundItem))
                     Case BrameVo.enumChargeLevel.Client
                         EditCustomRate.ShowEditCustomRate(DefaultChargeLevel, DefaultRateType, New BrameVo.ClientLocationServiceCustomRate(dgCustomRate.CurrentRow.DataBoundItem))

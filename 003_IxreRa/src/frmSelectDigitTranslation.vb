@@ -40,10 +40,10 @@ Public Class frmSelectDigitTranslation
         If dgObretroPrefix.CurrentRow Is Nothing Then
             tssSelectDigitTranslation.Text = "Invalid selection. Data Not Found"
         Else
-            Dim form As New frmObretroPrefix
+            Dim form As New frmDigitTranslation
             ' The opened editor shares this window's MDI parent.
             form.MdiParent = MdiParent
-            form.ShowEdit(New ObretroPrefix(dgObretroPrefix.CurrentRow.DataBoundItem))
+            form.ShowEdit(New DigitTranslation(dgObretroPrefix.CurrentRow.DataBoundItem))
         End If
     End Sub
 

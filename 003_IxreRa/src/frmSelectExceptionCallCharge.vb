@@ -15,7 +15,7 @@ Public Class frmSelectExceptionCallCharge
                 Case 0
                     Return ExceptionCallChargeView.ExceptionCallChargeSearchFiledEnum.Extension
                 Case 1
-                    Return ExceptionCallChargeView.ExceptionCallChargeSearchFiledEnum.[Date]
+                    Return ExceptionCallChargeView.ExceptionCallChargeSearchFiledEnum.DateOrigination
                 Case Else
                     Return ExceptionCallChargeView.ExceptionCallChargeSearchFiledEnum.Extension
             End Select

@@ -31,7 +31,7 @@ Public Class frmSelectExtensionBillingTypeMarkUp
                 Case 0
                     Return ExtensionBillingTypeMarkUpView.ExtensionBillingTypeMarkUpSearchFiledEnum.ClientCode
                 Case 1
-                    Return ExtensionBillingTypeMarkUpView.ExtensionBillingTypeMarkUpSearchFiledEnum.ClientName
+                    Return ExtensionBillingTypeMarkUpView.ExtensionBillingTypeMarkUpSearchFiledEnum.CompanyName
                 Case 2
                     Return ExtensionBillingTypeMarkUpView.ExtensionBillingTypeMarkUpSearchFiledEnum.ClientID
                 Case 3

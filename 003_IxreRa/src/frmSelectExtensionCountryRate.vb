@@ -13,7 +13,7 @@ Public Class frmSelectExtensionCountryRate
             ' searched. With no selection (-1) the search falls back to ClientCode.
             Select Case Me.cboSearchBy.SelectedIndex
                 Case 0 : Return ExtensionCountryRateView.ExtensionCountryRateSearchFiledEnum.ClientCode
-                Case 1 : Return ExtensionCountryRateView.ExtensionCountryRateSearchFiledEnum.ClientName
+                Case 1 : Return ExtensionCountryRateView.ExtensionCountryRateSearchFiledEnum.CompanyName
                 Case 2 : Return ExtensionCountryRateView.ExtensionCountryRateSearchFiledEnum.ClientID
                 Case 3 : Return ExtensionCountryRateView.ExtensionCountryRateSearchFiledEnum.Extension
                 Case Else

@@ -17,7 +17,7 @@ Public Class frmSelectExtensionLocationServiceRate
                 Case 0
                     Return ExtensionLocationServiceRateSearchFiledEnum.ClientCode
                 Case 1
-                    Return ExtensionLocationServiceRateSearchFiledEnum.ClientName
+                    Return ExtensionLocationServiceRateSearchFiledEnum.CompanyName
                 Case 2
                     Return ExtensionLocationServiceRateSearchFiledEnum.ClientID
                 Case 3

@@ -14,15 +14,15 @@ Public Class frmSelectExtensionNationalRate
             ' COMPANY_CODE.
             Select Case Me.cboSearchBy.SelectedIndex
                 Case 0
-                    Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.COMPANY_CODE
+                    Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.ClientCode
                 Case 1
-                    Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.COMPANY_NAME
+                    Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.CompanyName
                 Case 2
-                    Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.COMPANY_IDENTIFICATION
+                    Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.ClientID
                 Case 3
                     Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.EXTENSION
                 Case Else
-                    Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.COMPANY_CODE
+                    Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.ClientCode
             End Select
         End Get
     End Property

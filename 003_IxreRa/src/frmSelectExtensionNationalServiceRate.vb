@@ -15,7 +15,7 @@ Public Class frmSelectExtensionNationalServiceRate
                 Case 0
                     Return ExtensionNationalServiceRateView.ExtensionNationalServiceRateSearchFiledEnum.ClientCode
                 Case 1
-                    Return ExtensionNationalServiceRateView.ExtensionNationalServiceRateSearchFiledEnum.ClientName
+                    Return ExtensionNationalServiceRateView.ExtensionNationalServiceRateSearchFiledEnum.CompanyName
                 Case 2
                     Return ExtensionNationalServiceRateView.ExtensionNationalServiceRateSearchFiledEnum.ClientID
                 Case 3

@@ -13,13 +13,13 @@ Public Class frmSelectLocationService
         Get
             Select Case cboSearchBy.SelectedIndex
                 Case 0
-                    Return LocationServiceView.LocationSearchFiledEnum.LSName
+                    Return LocationServiceView.LocationSearchFiledEnum.Name
                 Case 1
-                    Return LocationServiceView.LocationSearchFiledEnum.DailNumber
+                    Return LocationServiceView.LocationSearchFiledEnum.DialNumber
                 Case 2
                     Return LocationServiceView.LocationSearchFiledEnum.Description
                 Case Else
-                    Return LocationServiceView.LocationSearchFiledEnum.LSName
+                    Return LocationServiceView.LocationSearchFiledEnum.Name
             End Select
         End Get
     End Property

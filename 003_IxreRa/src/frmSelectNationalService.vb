@@ -9,9 +9,9 @@ Public Class frmSelectNationalService
             ' Only index 0 is listed; any other index, including -1, falls back to NSName.
             Select Case i
                 Case 0
-                    Return NationalServiceView.NationalServiceSearchFiledEnum.NSName
+                    Return NationalServiceView.NationalServiceSearchFiledEnum.Name
             End Select
-            Return NationalServiceView.NationalServiceSearchFiledEnum.NSName
+            Return NationalServiceView.NationalServiceSearchFiledEnum.Name
         End Get
     End Property
 

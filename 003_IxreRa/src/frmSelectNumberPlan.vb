@@ -18,11 +18,11 @@ Public Class frmSelectNumberPlan
             ' prefixes.
             Select Case Me.cboSearchBy.SelectedIndex
                 Case 0
-                    Return BrameVo.NumberPlanView.NumberPlanSearchFiledEnum.Prefixes
+                    Return BrameVo.NumberPlanView.NumberPlanSearchFiledEnum.Prefix
                 Case 1
-                    Return BrameVo.NumberPlanView.NumberPlanSearchFiledEnum.Destinations
+                    Return BrameVo.NumberPlanView.NumberPlanSearchFiledEnum.Destination
                 Case Else
-                    Return BrameVo.NumberPlanView.NumberPlanSearchFiledEnum.Prefixes
+                    Return BrameVo.NumberPlanView.NumberPlanSearchFiledEnum.Prefix
             End Select
         End Get
     End Property
@@ -123,13 +123,13 @@ Public Class frmSelectNumberPlan
         If Not Me.dgNumberPlan.CurrentRow Is Nothing Then
             Dim prefixtype As String = theView.GetPrefixType(Me.dgNumberPlan.CurrentRow.DataBoundItem)
             Select Case prefixtype
-                Case BrameVo.enumPrefixType.REGIONAL.ToString
+                Case BrameVo.enumPrefixType.InternationalCountryPrefix.ToString
                     Me.AddInternationalCountryPrefix()
-                Case BrameVo.enumPrefixType.NATIONAL.ToString
+                Case BrameVo.enumPrefixType.NationalPrefix.ToString
                     Me.AddNationalPrefix()
-                Case BrameVo.enumPrefixType.NATIONALE_SERVICE.ToString
+                Case BrameVo.enumPrefixType.NationalServicePrefix.ToString
                     Me.AddNationalServicePrefix()
-                Case BrameVo.enumPrefixType.INTERNATIONAL_SERVICE.ToString
+                Case BrameVo.enumPrefixType.LocationServicePrefix.ToString
                     Me.AddLocationServicePrefix()
             End Select
 
@@ -150,7 +150,7 @@ Public Class frmSelectNumberPlan
         If Not Me.dgNumberPlan.CurrentRow Is Nothing Then
             Dim prefixtype As String = theView.GetPrefixType(Me.dgNumberPlan.CurrentRow.DataBoundItem)
             Select Case prefixtype
-                Case BrameVo.enumPrefixType.REGIONAL.ToString
+                Case BrameVo.enumPrefixType.InternationalCountryPrefix.ToString
                     Dim frm As New frmInternationalCountryPrefix
                     frm.MdiParent = Me.MdiParent
                     ' A regional row holds either a region or an area prefix, and exactly one of
@@ -160,15 +160,15 @@ Public Class frmSelectNumberPlan
                     Else
                         frm.ShowEdit(Nothing, Me.theView.GetAreaPrefix(Me.dgNumberPlan.CurrentRow.DataBoundItem))
                     End If
-                Case BrameVo.enumPrefixType.NATIONAL.ToString
+                Case BrameVo.enumPrefixType.NationalPrefix.ToString
                     Dim frm As New frmNationalPrefix
                     frm.MdiParent = Me.MdiParent
                     frm.ShowEdit(Me.theView.GetNationalPrefix(Me.dgNumberPlan.CurrentRow.DataBoundItem))
-                Case BrameVo.enumPrefixType.NATIONALE_SERVICE.ToString
+                Case BrameVo.enumPrefixType.NationalServicePrefix.ToString
                     Dim frm As New frmNationalServicePrefix
                     frm.MdiParent = Me.MdiParent
                     frm.ShowEdit(Me.theView.GetNationalServicePrefix(Me.dgNumberPlan.CurrentRow.DataBoundItem))
-                Case BrameVo.enumPrefixType.INTERNATIONAL_SERVICE.ToString
+                Case BrameVo.enumPrefixType.LocationServicePrefix.ToString
                     Dim frm As New frmLocationService
                     frm.MdiParent = Me.MdiParent
                     frm.ShowEdit(Me.theView.GetLocationService(Me.dgNumberPlan.CurrentRow.DataBoundItem))

@@ -6,13 +6,13 @@ Public Class frmSelectRegionPrefix
         Get
             Select Case (cboSearchBy.SelectedIndex)
                 Case 0
-                    Return RegionPrefixView.RegionPrefixSearchFiledEnum.AreaPrefix
+                    Return RegionPrefixView.RegionPrefixSearchFiledEnum.Prefix
                 Case 1
-                    Return RegionPrefixView.RegionPrefixSearchFiledEnum.CountryName
+                    Return RegionPrefixView.RegionPrefixSearchFiledEnum.ISOCountryName
                 ' SelectedIndex is -1 when nothing is chosen, and this falls back to a prefix
                 ' search.
                 Case Else
-                    Return RegionPrefixView.RegionPrefixSearchFiledEnum.AreaPrefix
+                    Return RegionPrefixView.RegionPrefixSearchFiledEnum.Prefix
             End Select
         End Get
     End Property
