@@ -5,7 +5,7 @@ Imports System.Text
 
 ''' <summary>
 ''' Collects conditions on the columns of a DataView and joins them with AND into a RowFilter
-''' expression. With no condition GetString is "", which shows every row.
+''' expression. With no condition GetString is a filter that keeps every row.
 ''' </summary>
 Public Class SearchQuery
 
@@ -33,8 +33,13 @@ Public Class SearchQuery
         _Conditions.Add("Convert(" & ColumnName(Field) & ", 'System.String') LIKE '%" & EscapeLike(If(Text, String.Empty)) & "%'")
     End Sub
 
-    ''' <summary>The conditions joined with AND, or "" when none was added.</summary>
+    ''' <summary>
+    ''' The conditions joined with AND, or "True" when none was added. The *View classes override
+    ''' RowFilter to return the user's search text, and DataView's setter compares a new filter with
+    ''' that text, so "" would be taken as no change and leave the last filter in place.
+    ''' </summary>
     Public Function GetString() As String
+        If _Conditions.Count = 0 Then Return "True"
         Return String.Join(" AND ", _Conditions.ToArray)
     End Function
 
