@@ -29,7 +29,7 @@ Partial Public Class frmAbout
     Private Sub LoadAboutInfo()
         Dim MyFileVersionInfo As FileVersionInfo
 
-        MyFileVersionInfo = FileVersionInfo.GetVersionInfo(Process.GetCurrentProcess.MainModule.FileName)
+        MyFileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
         Call rtxtAbout.Clear()
 

@@ -1,0 +1,114 @@
+Imports System.IO
+Imports BrameVo
+
+''' <summary>Start, login and change of location (issue 5), as frmLogin and frmSelectLocation join them.</summary>
+<Collection("Service")>
+Public Class StartAndLoginTests
+
+    <Fact>
+    Public Sub LoginFormChecksPassAndLoginTakesOnlyTheRightPassword()
+        Assert.Contains("Windows XP", IxreRa.Globals.CheckOS)
+        Assert.Contains("found", IxreRa.Globals.CheckInternetConnection)
+        Assert.Contains("Successfully", IxreRa.Globals.CheckZALDEZOWebService)
+        Assert.Contains("up to date", ZALDEZOSystem.CheckVersion(Path.GetDirectoryName(GetType(IxreRa.frmLogin).Assembly.Location)))
+
+        Assert.True(ZALDEZOSystem.Login("admin", "admin123"))
+        Assert.False(ZALDEZOSystem.Login("admin", "admin12"))
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProgramsVersionInfo()
+        Using about As New IxreRa.frmAbout
+            about.ShowAboutOnly()
+            Assert.Contains("Product Name : ", about.rtxtAbout.Text)
+            about.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InitialiseSystemTakesTheSavedLocationAndItsSavedOrElseNewestPeriod()
+        Try
+            SaveProfile("MLV", String.Empty)
+            IxreRa.Globals.InitialiseSystem("admin")
+            Dim theSystem As ZALDEZOSystem = IxreRa.Globals.theSystem
+            Assert.Equal("admin", theSystem.CurrentUser.Username)
+            Assert.Equal("MLV", theSystem.CurrentLocation.LocationCode)
+            Dim newest As String = String.Empty
+            For Each period As BillingPeriod In theSystem.BillingPeriods(theSystem.CurrentLocation)
+                If String.CompareOrdinal(period.PeriodCode, newest) > 0 Then newest = period.PeriodCode
+            Next
+            Assert.Equal(newest, theSystem.CurrentBillingPeriod.PeriodCode)
+        Finally
+            SaveProfile("NSM", "201001")
+            IxreRa.Globals.InitialiseSystem("admin")
+        End Try
+        Assert.Equal("NSM", IxreRa.Globals.theSystem.CurrentLocation.LocationCode)
+        Assert.Equal("201001", IxreRa.Globals.theSystem.CurrentBillingPeriod.PeriodCode)
+    End Sub
+
+    <Fact>
+    Public Sub SelectLocationSwitchesLocationAndPeriodAndRefetchesTheirData()
+        IxreRa.Globals.InitialiseSystem("admin")
+        Dim theSystem As ZALDEZOSystem = IxreRa.Globals.theSystem
+        Try
+            Assert.True(theSystem.GetAllCallDetail.Count > 0)
+
+            Assert.Equal("Please Select Billing Period", PickLocation("Melbourne", "Melbourne Central", "201002"))
+            Assert.Equal("MLV", theSystem.CurrentLocation.LocationCode)
+            Assert.Equal("201002", theSystem.CurrentBillingPeriod.PeriodCode)
+            Dim settings As DataView = theSystem.GetAllLocationParseSetting
+            Assert.True(settings.Count > 0)
+            For Each row As DataRowView In settings
+                Assert.Equal("MLV", CStr(row("LocationCode")))
+            Next
+            Assert.Equal(0, theSystem.GetAllCallDetail.Count)
+        Finally
+            PickLocation("Sydney", "North Sydney", "201001")
+        End Try
+        Assert.Equal("NSM", theSystem.CurrentLocation.LocationCode)
+        Assert.Equal("201001", theSystem.CurrentBillingPeriod.PeriodCode)
+        Assert.Equal("NSM", CStr(theSystem.GetAllLocationParseSetting(0)("LocationCode")))
+        Assert.True(theSystem.GetAllCallDetail.Count > 0)
+    End Sub
+
+    ''' <summary>
+    ''' Opens frmSelectLocation as File > Change Location does, picks city and location, presses
+    ''' Select once without a period (the form's own check), then picks the period and presses Select.
+    ''' Returns the form's message after the first Select.
+    ''' </summary>
+    Private Function PickLocation(ByVal city As String, ByVal location As String, ByVal period As String) As String
+        Dim message As String = Nothing
+        Dim failure As Exception = Nothing
+        Using form As New IxreRa.frmSelectLocation
+            AddHandler form.Shown, Sub()
+                                       Try
+                                           form.cboCity.SelectedItem = city
+                                           form.cboLocation.SelectedItem = location
+                                           form.btnSelect.PerformClick()
+                                           message = form.tssSelectLocation.Text
+                                           form.cboBillingPeriod.SelectedItem = period
+                                           form.btnSelect.PerformClick()
+                                       Catch ex As Exception
+                                           failure = ex
+                                       End Try
+                                       If form.DialogResult <> Windows.Forms.DialogResult.OK Then form.Close()
+                                   End Sub
+            form.ShowLocation()
+            If failure IsNot Nothing Then Throw failure
+            Assert.Equal(Windows.Forms.DialogResult.OK, form.DialogResult)
+        End Using
+        Return message
+    End Function
+
+    ''' <summary>Writes the saved location and period into the login profile, as the client keeps them.</summary>
+    Private Shared Sub SaveProfile(ByVal location As String, ByVal period As String)
+        ' Reading the last user name makes the client write its default profile when there is none.
+        Dim lastUser As String = ZALDEZOSystem.LastLoginUserName
+        Dim file As String = Path.Combine(Environment.GetEnvironmentVariable("USERPROFILE"), "Application Data", "Obretro", "O.T.I.I.S CBS", "PROFILE", "LoginInfo.xml")
+        Dim ds As New DataSet
+        ds.ReadXml(file)
+        ds.Tables("tbl_UserInfo").Rows(0)("LastLoginLocationCode") = location
+        ds.Tables("tbl_UserInfo").Rows(0)("LastLoginPeriodCode") = period
+        ds.WriteXml(file, XmlWriteMode.WriteSchema)
+    End Sub
+End Class
