@@ -40,7 +40,8 @@ Public Class LocationBillingTypeMarkUpView
     ''' </summary>
     Public Overrides Property RowFilter() As String
         Set(ByVal value As String)
-            _RowFilter = value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            _RowFilter = If(value, String.Empty)
         End Set
         Get
             Return _RowFilter

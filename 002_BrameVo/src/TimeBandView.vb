@@ -58,7 +58,8 @@ Public Class TimeBandView
             Return _RowFilter
         End Get
         Set(ByVal Value As String)
-            _RowFilter = Value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            _RowFilter = If(Value, String.Empty)
         End Set
     End Property
 

@@ -142,7 +142,7 @@ Public Class frmLocationMinimumCallCharge
 
     End Sub
 
-    Private Sub txtMinCallCharge_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtMinCallCharge_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMinCallCharge.KeyUp
         If txtMinCallCharge.Text.Trim().Length > 0 AndAlso Not IsNumeric(txtMinCallCharge.Text.Trim()) Then
             tssLocationMinimumCallCharge.Text = "Min. Call Charge must be numeric"
             txtMinCallCharge.SelectAll()

@@ -204,7 +204,7 @@ Public Class frmLocationServiceRate
         ShowAddCustomRate.ShowAddCustomRate(BrameVo.enumChargeLevel.Location, BrameVo.enumRateType.LocationServiceRate, MyLocationServiceRate)
     End Sub
 
-    Private Sub txtCapAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCapAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCapAmount.KeyUp
         If txtCapAmount.Text.Trim.Length > 0 AndAlso Not IsNumeric(txtCapAmount.Text.Trim) Then
             tssLocationServiceRate.Text = "Cap Anount must be numeric"
             txtCapAmount.SelectAll()
@@ -214,7 +214,7 @@ Public Class frmLocationServiceRate
         End If
     End Sub
 
-    Private Sub txtConnectionFee_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtConnectionFee_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtConnectionFee.KeyUp
         If txtConnectionFee.Text.Trim.Length > 0 AndAlso Not IsNumeric(txtConnectionFee.Text.Trim) Then
             tssLocationServiceRate.Text = "Connection Fee must be numeric"
             txtConnectionFee.SelectAll()
@@ -224,7 +224,7 @@ Public Class frmLocationServiceRate
         End If
     End Sub
 
-    Private Sub txtRate_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtRate_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRate.KeyUp
         If txtRate.Text.Trim.Length > 0 AndAlso Not IsNumeric(txtRate.Text.Trim) Then
             tssLocationServiceRate.Text = "Rate must be numeric"
             txtRate.SelectAll()
@@ -234,7 +234,7 @@ Public Class frmLocationServiceRate
         End If
     End Sub
 
-    Private Sub txtUnit_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtUnit_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtUnit.KeyUp
         If txtUnit.Text.Trim.Length > 0 AndAlso Not IsNumeric(txtUnit.Text.Trim) Then
             tssLocationServiceRate.Text = "Unit must be numeric"
             txtUnit.SelectAll()

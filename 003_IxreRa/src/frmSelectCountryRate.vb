@@ -69,6 +69,7 @@ Public Class frmSelectCountryRate
         AddHandler cboObretroPrefix.SelectedIndexChanged, AddressOf cboObretroPrefix_SelectedIndexChanged
         AddHandler cboTimeBandType.SelectedIndexChanged, AddressOf cboTimeBandType_SelectedIndexChanged
 
+        LoadDataView()
         Show()
     End Sub
 #End Region

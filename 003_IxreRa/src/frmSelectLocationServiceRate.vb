@@ -61,6 +61,7 @@ Public Class frmSelectLocationServiceRate
         AddHandler cboTimeBandType.SelectedIndexChanged, AddressOf cboTimeBandType_SelectedIndexChanged
 
         tssSelectLocationServiceRate.Text = String.Empty
+        LoadDataView()
         Me.Show()
     End Sub
 

@@ -54,6 +54,7 @@ Public Class frmSelectNationalServiceRate
         AddHandler cboObretroPrefix.SelectedIndexChanged, AddressOf cboObretroPrefix_SelectedIndexChanged
         AddHandler cboTimeBandType.SelectedIndexChanged, AddressOf cboTimeBandType_SelectedIndexChanged
         tssSelectNationalServiceRate.Text = String.Empty
+        LoadDataView()
         Me.Show()
         cboNationalService.Focus()
     End Sub
