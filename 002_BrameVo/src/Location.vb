@@ -10,6 +10,7 @@ Public Class Location
     Private _City As City
 
     Private _LocationParseSetting As LocationParseSetting = Nothing
+    Private _LocationParseSettingData As CBSDataSet = Nothing
 
     Private _myPilotPointBuffer As New ArrayList
     Private _myTransferCallBuffer As New ArrayList
@@ -1018,12 +1019,14 @@ Public Class Location
     ''' <summary>
     ''' Returns False when the given band overlaps any band for this location and prefix, and True
     ''' otherwise. Touching ends count as overlap: an existing band on day 1 from 08:00 to 18:00 and
-    ''' a new band on day 1 from 18:00 to 20:00 give False.
+    ''' a new band on day 1 from 18:00 to 20:00 give False. A band being edited is passed as
+    ''' TimeBand and is not checked against itself.
     ''' </summary>
-    Public Function CheckDuplicateTimeBand(ByVal TimeBandType As TimeBandType, ByVal ObretroPrefix As ObretroPrefix, ByVal StartDay As Integer, ByVal StartTime As Date, ByVal EndDay As Integer, ByVal EndTime As Date) As Boolean
+    Public Function CheckDuplicateTimeBand(ByVal TimeBandType As TimeBandType, ByVal ObretroPrefix As ObretroPrefix, ByVal StartDay As Integer, ByVal StartTime As Date, ByVal EndDay As Integer, ByVal EndTime As Date, Optional ByVal TimeBand As TimeBand = Nothing) As Boolean
         For Each aRow As CBSDataSet.tblTimeBandRow In MyZALDEZOData.tblTimeBand.Select
             If aRow.LocationCode = Me.LocationCode _
-                AndAlso aRow.ObretroPrefix = ObretroPrefix.Prefix Then
+                AndAlso aRow.ObretroPrefix = ObretroPrefix.Prefix _
+                AndAlso (TimeBand Is Nothing OrElse aRow.TimeBandID <> TimeBand.TimeBandID) Then
                 If (IsSecondDayGreaterThanFirstDay(aRow.EndDayOfWeekIndex, aRow.EndTime, StartDay, StartTime) Or _
                     IsSecondDayGreaterThanFirstDay(EndDay, EndTime, aRow.StartDayOfWeekIndex, aRow.StartTime)) = False Then
                     Return False
@@ -1033,21 +1036,25 @@ Public Class Location
         Return True
     End Function
     ''' <summary>
-    ''' Compares day first, then time, as a week position. Day 2 at 23:00 is before day 3 at 01:00.
+    ''' Compares day first, then time of day, as a week position. Day 2 at 23:00 is before day 3 at
+    ''' 01:00. The date the times carry is not compared.
     ''' </summary>
     Private Function IsSecondDayGreaterThanFirstDay(ByVal FirstDay As Integer, ByVal FirstTime As Date, ByVal SecondDay As Integer, ByVal SecondTime As Date) As Boolean
         If FirstDay <> SecondDay Then
             Return FirstDay < SecondDay
         End If
-        Return FirstTime < SecondTime
+        Return FirstTime.TimeOfDay < SecondTime.TimeOfDay
     End Function
 #End Region
 
     ''' <summary>
     ''' The setting is cached on first use, because the parse steps call this method many times per
     ''' record. If no row exists it returns Nothing, and the table is read again on the next call.
+    ''' Once the data has been fetched again (after a save) the setting is read from the new data.
     ''' </summary>
     Public Function GetLocationParseSetting() As LocationParseSetting
+        If _LocationParseSettingData IsNot MyZALDEZOData Then _LocationParseSetting = Nothing
+        _LocationParseSettingData = MyZALDEZOData
         If _LocationParseSetting Is Nothing Then
             Dim arow As CBSDataSet.tblLocationParseSettingRow
             ' When there are several rows, the last one read is cached.

@@ -204,8 +204,8 @@ Public Class frmTimeBand
 
         If CurrentMode = Mode.Add Then
             ' Only the time of day matters, so it is attached to the fixed date 1/1/1900. For
-            ' example, "08:30" becomes 1/1/1900 08:30.
-            Me.DefaultLocation.AddTimeBand(Me.SelectedTimeBandType, Me.SelectedObretroPrefix, CDate("1/1/1900 " & mtxtStartTime.Text), Me.cboStartDay.SelectedIndex, CDate("1/1/1900 " & Me.mtxtEndTime.Text), Me.cboEndDay.SelectedIndex)
+            ' example, "08:30" becomes 1/1/1900 08:30. The days are stored 1-based, as in edit mode.
+            Me.DefaultLocation.AddTimeBand(Me.SelectedTimeBandType, Me.SelectedObretroPrefix, CDate("1/1/1900 " & mtxtStartTime.Text), Me.cboStartDay.SelectedIndex + 1, CDate("1/1/1900 " & Me.mtxtEndTime.Text), Me.cboEndDay.SelectedIndex + 1)
         Else
             ' Edit mode changes the passed-in TimeBand object directly.
             With Me.MyTimeBand
@@ -283,7 +283,7 @@ Public Class frmTimeBand
             mtxtEndTime.SelectAll()
             mtxtEndTime.Focus()
             Return False
-        ElseIf DefaultLocation.CheckDuplicateTimeBand(Me.SelectedTimeBandType, Me.SelectedObretroPrefix, Me.cboStartDay.SelectedIndex, CDate(Me.mtxtStartTime.Text), Me.cboEndDay.SelectedIndex, CDate(Me.mtxtEndTime.Text)) = False Then
+        ElseIf DefaultLocation.CheckDuplicateTimeBand(Me.SelectedTimeBandType, Me.SelectedObretroPrefix, Me.cboStartDay.SelectedIndex + 1, CDate(Me.mtxtStartTime.Text), Me.cboEndDay.SelectedIndex + 1, CDate(Me.mtxtEndTime.Text), Me.MyTimeBand) = False Then
             tssTimeBand.Text = "Time Range has been overlapped with other Time Band."
             cboStartDay.SelectAll()
             cboStartDay.Focus()
