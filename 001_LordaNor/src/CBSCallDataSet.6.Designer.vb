@@ -456,9 +456,7 @@ Partial Public Class CBSCallDataSet
             Me.columnPrefix = New Global.System.Data.DataColumn("Prefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrefix)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnpkid}, true))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint2", New Global.System.Data.DataColumn() {Me.columnChargeLevelID}, false))
             Me.columnChargeLevelID.AllowDBNull = false
-            Me.columnChargeLevelID.Unique = true
             Me.columnpkid.AllowDBNull = false
             Me.columnpkid.Unique = true
             Me.columnRate.AllowDBNull = false
