@@ -51,7 +51,7 @@ Public Class ExceptionCallChargeView
             Return _RowFilter
         End Get
         Set(ByVal Value As String)
-            _RowFilter = Value
+            _RowFilter = If(Value, String.Empty)
             Call RefreshFilter()
         End Set
     End Property

@@ -13,7 +13,7 @@ Public Class frmSelectCallData
             ' Extension (the call's original extension, as frmCallData shows it).
             Select Case cboSearchBy.SelectedIndex
                 Case 0 : Return BrameVo.CallDataView.CallDataSearchFiledEnum.Extension
-                Case 1 : Return BrameVo.CallDataView.CallDataSearchFiledEnum.Extension
+                Case 1 : Return BrameVo.CallDataView.CallDataSearchFiledEnum.AccountCode
                 Case 2 : Return BrameVo.CallDataView.CallDataSearchFiledEnum.NumberDialed
                 Case Else
                     Return BrameVo.CallDataView.CallDataSearchFiledEnum.Extension
