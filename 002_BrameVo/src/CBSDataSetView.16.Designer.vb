@@ -337,9 +337,7 @@ Partial Public Class CBSDataSetView
             MyBase.Columns.Add(Me.columnSiteName)
             Me.columnClientCode = New Global.System.Data.DataColumn("ClientCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnClientCode)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnBillingTypeID, Me.columnObretroPrefix}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint12", New Global.System.Data.DataColumn() {Me.columnSiteID}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint13", New Global.System.Data.DataColumn() {Me.columnExtension}, false))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnSiteID, Me.columnClientID, Me.columnExtension, Me.columnBillingTypeID, Me.columnObretroPrefix}, false))
             Me.columnLocationCode.AllowDBNull = false
             Me.columnObretroPrefix.AllowDBNull = false
             Me.columnBillingTypeID.AllowDBNull = false
@@ -347,10 +345,8 @@ Partial Public Class CBSDataSetView
             Me.columnClientID.MaxLength = 20
             Me.columnCompanyName.MaxLength = 100
             Me.columnSiteID.AllowDBNull = false
-            Me.columnSiteID.Unique = true
             Me.columnSiteID.MaxLength = 5
             Me.columnExtension.AllowDBNull = false
-            Me.columnExtension.Unique = true
             Me.columnExtension.MaxLength = 4
             Me.columnSiteName.AllowDBNull = false
             Me.columnSiteName.MaxLength = 50

@@ -241,7 +241,7 @@ Public Class frmClientBillingTypeMarkUp
         End If
 
         If Me.CurrentMode = Mode.Add Then
-            SelectedClient.AddClientBillingTypeMarkUp(Me.SelectedObretroPrefix, Me.SelectedBillingType, CType(Me.txtRate.Text.Trim, Decimal))
+            SelectedClient.AddClientBillingTypeMarkUp(Me.SelectedObretroPrefix, Me.SelectedBillingType, Globals.MarkupPercentageToDecimal(CType(Me.txtRate.Text.Trim, Decimal)))
         Else
             With MyClientBillingTypeMarkUp
                 .Rate = Globals.MarkupPercentageToDecimal(CType(Me.txtRate.Text.Trim, Decimal))

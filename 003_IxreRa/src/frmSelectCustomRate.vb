@@ -224,63 +224,63 @@ Public Class frmSelectCustomRate
             Case BrameVo.enumRateType.CountryRate
                 Select Case DefaultChargeLevel
                     Case BrameVo.enumChargeLevel.Location
-                        bsCustomRate.DataSource = DefaultCountryRate.GetAllCountryCustomRate
+                        BindCustomRate(DefaultCountryRate.GetAllCountryCustomRate)
                         ' Count is read after DataSource is set, so it is the size of the new
                         ' list. With 3 rates the label reads "No of Country Custom Rate: 3".
                         tssSelectCustomAreaRate.Text = "No of Country Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
-                        bsCustomRate.DataSource = DefaultClientCountryRate.GetAllClientCountryCustomRate
+                        BindCustomRate(DefaultClientCountryRate.GetAllClientCountryCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Client Country Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Extension
-                        bsCustomRate.DataSource = DefaultExtensionCountryRate.GetAllExtensionCountryCustomRate
+                        BindCustomRate(DefaultExtensionCountryRate.GetAllExtensionCountryCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Extension Country Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
             Case BrameVo.enumRateType.AreaRate
                 Select Case DefaultChargeLevel
                     Case BrameVo.enumChargeLevel.Location
-                        bsCustomRate.DataSource = DefaultAreaRate.GetAllAreaCustomRate
+                        BindCustomRate(DefaultAreaRate.GetAllAreaCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Area Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
-                        bsCustomRate.DataSource = DefaultClientAreaRate.GetAllClientAreaCustomRate
+                        BindCustomRate(DefaultClientAreaRate.GetAllClientAreaCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Client Area Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Extension
-                        bsCustomRate.DataSource = DefaultExtensionAreaRate.GetAllExtensionAreaCustomRate
+                        BindCustomRate(DefaultExtensionAreaRate.GetAllExtensionAreaCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Extension Area Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
             Case BrameVo.enumRateType.NationalRate
                 Select Case DefaultChargeLevel
                     Case BrameVo.enumChargeLevel.Location
-                        bsCustomRate.DataSource = DefaultNationalRate.GetAllNationalCustomRate
+                        BindCustomRate(DefaultNationalRate.GetAllNationalCustomRate)
                         tssSelectCustomAreaRate.Text = "No of National Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
-                        bsCustomRate.DataSource = DefaultClientNationalRate.GetAllClientNationalCustomRate
+                        BindCustomRate(DefaultClientNationalRate.GetAllClientNationalCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Client National Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Extension
-                        bsCustomRate.DataSource = DefaultExtensionNationalRate.GetAllExtensionNationalCustomRate
+                        BindCustomRate(DefaultExtensionNationalRate.GetAllExtensionNationalCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Extension National Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
             Case BrameVo.enumRateType.NationalServiceRate
                 Select Case DefaultChargeLevel
                     Case BrameVo.enumChargeLevel.Location
-                        bsCustomRate.DataSource = DefaultNationalServiceRate.GetAllNationalServiceCustomRate
+                        BindCustomRate(DefaultNationalServiceRate.GetAllNationalServiceCustomRate)
                         tssSelectCustomAreaRate.Text = "No of National Service Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
-                        bsCustomRate.DataSource = DefaultClientNationalServiceRate.GetAllClientNationalServiceCustomRate
+                        BindCustomRate(DefaultClientNationalServiceRate.GetAllClientNationalServiceCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Client National Service Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Extension
-                        bsCustomRate.DataSource = DefaultExtensionNationalServiceRate.GetAllExtensionNationalServiceCustomRate
+                        BindCustomRate(DefaultExtensionNationalServiceRate.GetAllExtensionNationalServiceCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Extension National Service Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
             Case BrameVo.enumRateType.LocationServiceRate  'Airlines // Location Service Rate
                 Select Case DefaultChargeLevel
                     Case BrameVo.enumChargeLevel.Location
-                        bsCustomRate.DataSource = DefaultLocationServiceRate.GetAllLocationServiceCustomRate
+                        BindCustomRate(DefaultLocationServiceRate.GetAllLocationServiceCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Location Service Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Client
-                        bsCustomRate.DataSource = DefaultClientLocationServiceRate.GetAllClientLocationServiceCustomRate
+                        BindCustomRate(DefaultClientLocationServiceRate.GetAllClientLocationServiceCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Client Location Service Custom Rate: " & CStr(bsCustomRate.Count)
                     Case BrameVo.enumChargeLevel.Extension
-                        bsCustomRate.DataSource = DefaultExtensionLocationServiceRate.GetAllExtensionLocationServiceCustomRate
+                        BindCustomRate(DefaultExtensionLocationServiceRate.GetAllExtensionLocationServiceCustomRate)
                         tssSelectCustomAreaRate.Text = "No of Extension Location Service Custom Rate: " & CStr(bsCustomRate.Count)
                 End Select
         End Select
@@ -290,6 +290,15 @@ Public Class frmSelectCustomRate
         ' the list items would add its own column beside them.
         dgCustomRate.AutoGenerateColumns = False
         dgCustomRate.DataSource = bsCustomRate
+    End Sub
+    ''' <summary>
+    ''' Binds one rate's custom rate view. The binding source hands its own Filter to a view it takes
+    ''' as DataSource (under Mono an empty one clears the view's RowFilter), so it is given the
+    ''' view's filter first.
+    ''' </summary>
+    Private Sub BindCustomRate(ByVal CustomRates As DataView)
+        bsCustomRate.Filter = CustomRates.RowFilter
+        bsCustomRate.DataSource = CustomRates
     End Sub
 #End Region
 
