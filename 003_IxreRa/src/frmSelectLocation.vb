@@ -134,6 +134,8 @@ Public Class frmSelectLocation
         theSystem.FlushCBSData()
         theSystem.FlushCallData()
         theSystem.FlushCCMCallData()
+        ' Taken again from the refetched data, so its sites and clients are those of the new location.
+        theSystem.CurrentLocation = Me.SelectedLocation
         ' Setting DialogResult ends the modal ShowDialog that ShowLocation started.
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub

@@ -66,23 +66,34 @@ Public Class RateJobsTests
         btnSelect.PerformClick()
     End Sub
 
-    ''' <summary>File > Save, then Change location to another location and back, as frmSelectLocation does.</summary>
+    ''' <summary>File > Save, then File > Change Location to Melbourne and back to North Sydney, period 201001.</summary>
     Private Shared Sub SaveAndRevisit()
         Assert.True(Globals.theSystem.saveCBSdata())
-        For Each code As String In New String() {"MLV", "NSM"}
-            For Each loc As Location In Globals.theSystem.Locations
-                If loc.LocationCode = code Then
-                    Globals.theSystem.CurrentLocation = loc
-                    For Each p As BillingPeriod In Globals.theSystem.BillingPeriods(loc)
-                        If p.PeriodCode = "201001" OrElse code <> "NSM" Then Globals.theSystem.CurrentBillingPeriod = p
-                    Next
-                End If
-            Next
-            Globals.theSystem.FlushCBSData()
-            Globals.theSystem.FlushCallData()
-            Globals.theSystem.FlushCCMCallData()
-        Next
-        Assert.Equal("NSM", Globals.theSystem.CurrentLocation.LocationCode)
+        ChangeLocation("MLV")
+        ChangeLocation("NSM")
+    End Sub
+
+    ''' <summary>Picks the location and period 201001 in frmSelectLocation and presses Select.</summary>
+    Private Shared Sub ChangeLocation(ByVal Code As String)
+        Dim target As Location = Globals.theSystem.Locations.Cast(Of Location).First(Function(l) l.LocationCode = Code)
+        Dim form As New frmSelectLocation
+        Dim failure As Exception = Nothing
+        AddHandler form.Shown, Sub()
+                                   Try
+                                       Pick(form.cboCountry, target.City.Country.Description)
+                                       Pick(form.cboCity, target.City.Description)
+                                       Pick(form.cboLocation, target.Description)
+                                       Pick(form.cboBillingPeriod, "201001")
+                                       form.btnSelect.PerformClick()
+                                   Catch ex As Exception
+                                       failure = ex
+                                       form.Close()
+                                   End Try
+                               End Sub
+        form.ShowLocation()
+        form.Dispose()
+        If failure IsNot Nothing Then Throw failure
+        Assert.Equal(Code, Globals.theSystem.CurrentLocation.LocationCode)
     End Sub
 
     Private Shared Function ObretroPrefixes() As IList
@@ -589,7 +600,7 @@ Public Class RateJobsTests
         list.Close()
 
         SaveAndRevisit()
-        Dim tiers As ArrayList = ZALDEZOSystem.GetClient(c.ClientID).GetClientNationalRate(key(0), key(2), key(1)).GetClientNationalCustomRate()
+        Dim tiers As ArrayList = SeedClient().GetClientNationalRate(key(0), key(2), key(1)).GetClientNationalCustomRate()
         Assert.Equal(New Integer() {1, 2, 3}, tiers.Cast(Of ClientNationalCustomRate).Select(Function(t) t.Sequence))
         Assert.Equal(New Decimal() {0.1D, 0.2D, 0.3D}, tiers.Cast(Of ClientNationalCustomRate).Select(Function(t) t.Rate))
         Assert.Equal(New Integer() {30, 60, 90}, tiers.Cast(Of ClientNationalCustomRate).Select(Function(t) t.Unit))
