@@ -5,9 +5,21 @@ Imports IxreRa
 ''' <summary>
 ''' The Extension and Clients menu jobs (issue #7): each list opens with the seed rows, Select opens
 ''' the rate form to edit, Add opens it to add, and OK writes the rate, as frmMain's menu items do.
+''' Each test works at Melbourne (MLV), whose rates no call charge test prices calls with, and goes
+''' back to North Sydney (NSM) 201001 at its end.
 ''' </summary>
 <Collection("Service")>
 Public Class RateJobsTests
+    Implements IDisposable
+
+    Public Sub New()
+        Globals.InitialiseSystem("admin")
+        ChangeLocation("MLV")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ChangeLocation("NSM")
+    End Sub
 
 #Region "Helpers"
 
@@ -37,7 +49,7 @@ Public Class RateJobsTests
         Return False
     End Function
 
-    ''' <summary>The seed client at NSM that has extensions (Acme Pty Ltd, site NSM01).</summary>
+    ''' <summary>The seed client of the current location that has extensions (at MLV: Coastal Traders).</summary>
     Private Shared Function SeedClient() As Client
         For Each s As Site In Globals.theSystem.CurrentLocation.Sites
             For Each c As Client In s.Clients
@@ -66,11 +78,11 @@ Public Class RateJobsTests
         btnSelect.PerformClick()
     End Sub
 
-    ''' <summary>File > Save, then File > Change Location to Melbourne and back to North Sydney, period 201001.</summary>
+    ''' <summary>File > Save, then File > Change Location to North Sydney and back to Melbourne, period 201001.</summary>
     Private Shared Sub SaveAndRevisit()
         Assert.True(Globals.theSystem.saveCBSdata())
-        ChangeLocation("MLV")
         ChangeLocation("NSM")
+        ChangeLocation("MLV")
     End Sub
 
     ''' <summary>Picks the location and period 201001 in frmSelectLocation and presses Select.</summary>
@@ -110,7 +122,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ExtensionBillingTypeMarkUpIsListedEditedAddedAndSaved()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectExtensionBillingTypeMarkUp
         list.ShowAddExtensionBillingTypeMarkUp()
         Dim count As Integer = list.bsSelectExtensionBillingTypeMarkUp.Count
@@ -143,7 +154,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ExtensionNationalRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectExtensionNationalRate
         list.ShowAddExtensionNationalRate()
         Dim count As Integer = list.bsExtensionNationalRate.Count
@@ -174,7 +184,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ExtensionNationalServiceRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectExtensionNationalServiceRate
         list.ShowAddExtensionNationalServiceRate()
         Dim count As Integer = list.bsExtensionNationalServiceRate.Count
@@ -205,7 +214,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ExtensionLocationServiceRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectExtensionLocationServiceRate
         list.ShowAddExtensionLocationServiceRate()
         Dim count As Integer = list.bsExtensionLocationServiceRate.Count
@@ -236,7 +244,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ExtensionCountryRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectExtensionCountryRate
         list.ShowAddExtensionCountryRate()
         Dim count As Integer = list.bsExtensionCountryRate.Count
@@ -267,7 +274,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ExtensionAreaRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectExtensionAreaRate
         list.ShowAddExtensionAreaRate()
         Dim count As Integer = list.bsExtensionAreaRate.Count
@@ -303,7 +309,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ClientBillingTypeMarkUpIsListedEditedAndAddedAsPercentages()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectClientBillingTypeMarkUp
         list.ShowAddClientBillingTypeMarkUp()
         Dim count As Integer = list.bsSelectClientBillingTypeMarkUp.Count
@@ -331,7 +336,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ClientGroupDiscountIsListedEditedAddedAndSaved()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectClientGroupDiscount
         list.ShowAddClientGroupDiscount()
         Dim count As Integer = list.bsSelectClientGroupDiscount.Count
@@ -366,7 +370,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ClientNationalRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectClientNationalRate
         list.ShowAddClientNationalRate()
         Dim count As Integer = list.bsClientNationalRate.Count
@@ -397,7 +400,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ClientNationalServiceRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectClientNationalServiceRate
         list.ShowAddClientNationalServiceRate()
         Dim count As Integer = list.bsClientNationalServiceRate.Count
@@ -428,7 +430,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ClientLocationServiceRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectClientLocationServiceRate
         list.ShowAddClientLocationServiceRate()
         Dim count As Integer = list.bsClientLocationServiceRate.Count
@@ -459,7 +460,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ClientCountryRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectClientCountryRate
         list.ShowAddClientCountryRate()
         Dim count As Integer = list.bsClientCountryRate.Count
@@ -490,7 +490,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub ClientAreaRateIsListedEditedAndAdded()
-        Globals.InitialiseSystem("admin")
         Dim list As New frmSelectClientAreaRate
         list.ShowAddClientAreaRate()
         Dim count As Integer = list.bsClientAreaRate.Count
@@ -545,7 +544,6 @@ Public Class RateJobsTests
     <InlineData(enumChargeLevel.Extension, enumRateType.CountryRate, "ExtensionCountryRate")>
     <InlineData(enumChargeLevel.Extension, enumRateType.AreaRate, "ExtensionAreaRate")>
     Public Sub CustomRateTierIsAddedAndEditedFromEachRate(ByVal Level As enumChargeLevel, ByVal RateType As enumRateType, ByVal Name As String)
-        Globals.InitialiseSystem("admin")
         ' The rate the rate form's list would open: the first row of its view.
         Dim rates As DataView = CallByName(Globals.theSystem, "GetAll" & Name, CallType.Method)
         Dim rate As Object = CallByName(rates, "Get" & Name, CallType.Method, rates(0))
@@ -580,7 +578,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub CustomTiersAddedToARateAreSavedAndReadBackInOrder()
-        Globals.InitialiseSystem("admin")
         Dim c As Client = SeedClient()
         Dim key() As Object = FreeKey(Function(k) c.GetClientNationalRate(k(0), k(2), k(1)) Is Nothing, Globals.theSystem.CurrentLocation.City.Country.NationalCallTypes, ObretroPrefixes, TimeBandTypes)
         c.AddClientNationalRate(key(0), key(1), key(2), String.Empty, 0.1D, 0.2D, 60)
@@ -608,7 +605,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub CustomRateFormRefusesABlankOrDecimalOrNonNumericEntry()
-        Globals.InitialiseSystem("admin")
         Dim rates As ExtensionNationalRateView = Globals.theSystem.GetAllExtensionNationalRate()
         Dim rate As ExtensionNationalRate = rates.GetExtensionNationalRate(rates(0))
         Dim count As Integer = rate.GetExtensionNationalCustomRate().Count
@@ -640,7 +636,6 @@ Public Class RateJobsTests
 
     <Fact>
     Public Sub RateFormsRefuseAMissingChoiceADuplicateAndABadAmount()
-        Globals.InitialiseSystem("admin")
         Dim c As Client = SeedClient()
         Dim seed As ExtensionBillingTypeMarkUp = Nothing
         For Each ext As ExtensionAllocation In c.DistinctExtensions
