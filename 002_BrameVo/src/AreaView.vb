@@ -56,7 +56,8 @@ Public Class AreaView
             Return _RowFilter
         End Get
         Set(ByVal Value As String)
-            _RowFilter = Value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            _RowFilter = If(Value, String.Empty)
             RefreshFilter()
         End Set
     End Property

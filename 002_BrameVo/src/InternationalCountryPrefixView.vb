@@ -53,7 +53,8 @@ Public Class InternationalCountryPrefixView
             Return _RowFilter
         End Get
         Set(ByVal value As String)
-            _RowFilter = value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            _RowFilter = If(value, String.Empty)
             RefreshFilter()
         End Set
     End Property

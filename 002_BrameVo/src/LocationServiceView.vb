@@ -31,7 +31,8 @@ Public Class LocationServiceView
         Set(ByVal value As String)
             ' Stores search text only; RefreshFilter writes the composed expression to
             ' MyBase.RowFilter.
-            Me._RowFilter = value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            Me._RowFilter = If(value, String.Empty)
         End Set
         Get
             Return Me._RowFilter

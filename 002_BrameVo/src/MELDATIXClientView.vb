@@ -40,7 +40,8 @@ Public Class MELDATIXClientView
             Return _RowFilter
         End Get
         Set(ByVal value As String)
-            _RowFilter = value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            _RowFilter = If(value, String.Empty)
             RefreshFilter()
         End Set
     End Property

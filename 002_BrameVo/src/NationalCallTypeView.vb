@@ -31,7 +31,8 @@ Public Class NationalCallTypeView
     ''' </summary>
     Public Overrides Property RowFilter() As String
         Set(ByVal value As String)
-            Me._RowFilter = value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            Me._RowFilter = If(value, String.Empty)
             Me.RefreshFilter()
         End Set
         Get

@@ -30,7 +30,8 @@ Public Class NationalPrefixView
         Set(ByVal value As String)
             ' Stores the search text; RefreshFilter writes the composed expression to
             ' MyBase.RowFilter.
-            Me._RowFilter = value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            Me._RowFilter = If(value, String.Empty)
         End Set
         Get
             Return Me._RowFilter

@@ -37,7 +37,8 @@ Public Class NationalServiceView
             Return _RowFilter
         End Get
         Set(ByVal Value As String)
-            _RowFilter = Value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            _RowFilter = If(Value, String.Empty)
             RefreshFilter()
         End Set
     End Property

@@ -47,7 +47,8 @@ Public Class RegionPrefixView
         End Get
         Set(ByVal Value As String)
             ' Value must not be Nothing, because RefreshFilter reads its Length.
-            _RowFilter = Value
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
+            _RowFilter = If(Value, String.Empty)
             RefreshFilter()
         End Set
     End Property
