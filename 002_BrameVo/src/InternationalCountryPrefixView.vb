@@ -116,6 +116,7 @@ Public Class InternationalCountryPrefixView
             newRow.Destination = newRow.ISOCountryName
             newRow.BillingTypeID = .tblBillingTypeRow.BillingTypeID
             newRow.BillingTypeName = .tblBillingTypeRow.Name
+            newRow.AreaPrefix = String.Empty
 
             _SourceTable.Rows.Add(newRow)
         End With

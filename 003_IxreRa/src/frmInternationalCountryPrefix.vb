@@ -239,10 +239,14 @@ Public Class frmInternationalCountryPrefix
                 theSystem.GetRegionPrefix(txtCountryPrefix.Text).AddAreaPrefix(SelectedArea, txtCityPrefix.Text.Trim)
             End If
         Else
-            ' Only the region prefix is updated here. ValidateEntry has already ensured that a
-            ' billing type is selected.
-            MyRegionPrefix.BillingTypeID = SelectedBillingType.BillingTypeID
-            MyRegionPrefix.ISOCountryCode = SelectedISOCountry.ISOCountryCode
+            ' A region prefix takes the billing type and country, an area prefix the area.
+            ' ValidateEntry has already ensured that a billing type is selected.
+            If MyAreaPrefix Is Nothing Then
+                MyRegionPrefix.BillingTypeID = SelectedBillingType.BillingTypeID
+                MyRegionPrefix.ISOCountryCode = SelectedISOCountry.ISOCountryCode
+            Else
+                MyAreaPrefix.AreaID = SelectedArea.AreaID
+            End If
         End If
         Close()
         Dispose()

@@ -65,7 +65,8 @@ Public Class frmRegionPrefix
         Me.LoadISOCountry()
 
         Me.txtPrefix.Visible = False
-        Me.txtPrefix.Visible = True
+        Me.lblPrefix.Visible = True
+        Me.lblPrefix.Text = Me.MyRegionPrefix.RegionPrefix
         ' In edit mode the prefix itself cannot be changed; only billing type and country are
         ' updated.
         Me.txtPrefix.Enabled = False
@@ -127,7 +128,7 @@ Public Class frmRegionPrefix
         If Me.CurrentMode = Mode.Add Then
             Me.cboISOCountry.SelectedIndex = 0
         Else
-            Me.cboISOCountry.SelectedItem = ZALDEZOSystem.GetISOCountry(Me.MyRegionPrefix.ISOCountryCode)
+            Me.cboISOCountry.SelectedItem = ZALDEZOSystem.GetISOCountry(Me.MyRegionPrefix.ISOCountryCode).CountryName
         End If
     End Sub
 #End Region

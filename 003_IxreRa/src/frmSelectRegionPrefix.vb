@@ -36,7 +36,8 @@ Public Class frmSelectRegionPrefix
     Public _SelectedRegionPrefix As RegionPrefix
     Private CurrentMode As Mode
     Private Enum Mode
-        Dialog
+        ' Not 0: CurrentMode starts at 0 when the list is opened from the menu.
+        Dialog = 1
     End Enum
     Friend Sub ShowAddRegionPrefix()
         btnAdd.Visible = True
