@@ -181,6 +181,7 @@ Public Class NumberPlanView
     Public Sub AddNewNationalPrefixRow(ByVal aRow As CBSDataSet.tblNationalPrefixRow)
         With aRow
             Dim tRow As CBSDataSetView.tblNumberPlanViewRow = _SourceTable.NewtblNumberPlanViewRow
+            tRow.LocationCode = .LocationCode
             tRow.NationalPrefix = .Prefix
             tRow.NationalPrefixName = .Name
             tRow.Destination = .Name
@@ -193,6 +194,7 @@ Public Class NumberPlanView
     Public Sub AddNewNationalServicePrefixRow(ByVal aRow As CBSDataSet.tblNationalServicePrefixRow)
         With aRow
             Dim tRow As CBSDataSetView.tblNumberPlanViewRow = _SourceTable.NewtblNumberPlanViewRow
+            tRow.CountryCode = .CountryCode
             tRow.NationalServicePrefix = .Prefix
             tRow.NationalServiceName = .tblNationalServiceRow.Name
             tRow.Destination = .tblNationalServiceRow.Name
@@ -205,6 +207,7 @@ Public Class NumberPlanView
     Public Sub AddNewLocationServiceRow(ByVal aRow As CBSDataSet.tblLocationServiceRow)
         With aRow
             Dim tRow As CBSDataSetView.tblNumberPlanViewRow = _SourceTable.NewtblNumberPlanViewRow
+            tRow.LocationCode = .LocationCode
             tRow.LocationServicePrefix = .DialNumber
             tRow.LocationServiceName = .Name
             tRow.Destination = .Name
@@ -549,7 +552,8 @@ Public Class NumberPlanView
     Private Sub RefreshFilter()
         Dim sq As New SearchQuery()
         If Not Me.BillingType Is Nothing Then
-            sq.addEqual("BillingTypeID", Me.BillingType.BillingTypeID)
+            ' The rows carry the billing type by name only.
+            sq.addEqual("BillingTypeName", Me.BillingType.Name)
         End If
         If PrefixType > 0 Then
             ' Rows store PrefixType as the enum member's name, so the filter compares the name

@@ -93,9 +93,9 @@ Public Class frmSelectNumberPlan
         frm.ShowAdd(Nothing)
     End Sub
     Private Sub AddNationalServicePrefix()
-        Dim frm As New frmNationalService
+        Dim frm As New frmNationalServicePrefix
         frm.MdiParent = Me.MdiParent
-        frm.ShowAdd(SelectedBillingType)
+        frm.ShowAdd()
     End Sub
     Private Sub AddLocationServicePrefix()
         Dim frm As New frmLocationService
