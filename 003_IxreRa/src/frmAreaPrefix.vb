@@ -192,7 +192,7 @@ Public Class frmAreaPrefix
 
         frmSelectRegionPrefix.Dispose()
     End Sub
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
         If Not CheckPrefix(txtPrefix.Text.Trim) Then
             Me.tssAreaPrefix.Text = "Prefix must be numberic or * or # only"
             txtPrefix.SelectAll()
