@@ -10,7 +10,6 @@ Public Class Location
     Private _City As City
 
     Private _LocationParseSetting As LocationParseSetting = Nothing
-    Private _LocationParseSettingData As CBSDataSet = Nothing
 
     Private _myPilotPointBuffer As New ArrayList
     Private _myTransferCallBuffer As New ArrayList
@@ -1050,11 +1049,8 @@ Public Class Location
     ''' <summary>
     ''' The setting is cached on first use, because the parse steps call this method many times per
     ''' record. If no row exists it returns Nothing, and the table is read again on the next call.
-    ''' Once the data has been fetched again (after a save) the setting is read from the new data.
     ''' </summary>
     Public Function GetLocationParseSetting() As LocationParseSetting
-        If _LocationParseSettingData IsNot MyZALDEZOData Then _LocationParseSetting = Nothing
-        _LocationParseSettingData = MyZALDEZOData
         If _LocationParseSetting Is Nothing Then
             Dim arow As CBSDataSet.tblLocationParseSettingRow
             ' When there are several rows, the last one read is cached.

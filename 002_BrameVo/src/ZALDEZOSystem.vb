@@ -933,6 +933,11 @@ Public Class ZALDEZOSystem
             ' the save succeeded or not.
             Globals.FlushMyZALDEZOData()
             MyZALDEZOData.AcceptChanges()
+            ' The current location is taken again from the refetched data, so that its own rows
+            ' (sites, services, parse setting) are those of the data now in use.
+            For Each row As CBSDataSet.view_CYRETRAStblLocationRow In MyZALDEZOData.view_CYRETRAStblLocation.Select("LocationCode = '" & CurrentLocation.LocationCode & "'")
+                CurrentLocation = New Location(row)
+            Next
             If success = False Then Return success
         End If
         If MyZALDEZOCallData IsNot Nothing AndAlso MyZALDEZOCallData.HasChanges Then
