@@ -51,6 +51,7 @@ Public Class ExceptionCallChargeView
             Return _RowFilter
         End Get
         Set(ByVal Value As String)
+            ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
             _RowFilter = If(Value, String.Empty)
             Call RefreshFilter()
         End Set

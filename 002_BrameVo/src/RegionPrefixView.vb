@@ -46,7 +46,6 @@ Public Class RegionPrefixView
             Return _RowFilter
         End Get
         Set(ByVal Value As String)
-            ' Value must not be Nothing, because RefreshFilter reads its Length.
             ' A BindingSource given this view (under Mono) sets its own filter here, Nothing.
             _RowFilter = If(Value, String.Empty)
             RefreshFilter()

@@ -135,7 +135,7 @@ Public Class frmSelectClientAreaRate
         theView.TimeBandType = SelectedTimeBandType
         ' The keyword is trimmed, so a blank or all-space entry gives an empty filter.
         theView.RowFilter = txtKeyword.Text.Trim()
-        ' The view receives the enum member name as text, for example "ClientName".
+        ' The view receives the enum member name as text, for example "CompanyName".
         theView.SearchCol = SelectedSearchColumn.ToString()
 
         theView.RefreshFilter()

@@ -108,7 +108,7 @@ Public Class frmSelectClientBillingTypeMarkUp
         theView.ObretroPrefix = SelectedObretroPrefix
 
         theView.RowFilter = txtKeyword.Text.Trim
-        ' The search column is passed as the enum member name, for example "ClintName" when
+        ' The search column is passed as the enum member name, for example "CompanyName" when
         ' "Client Name" is chosen.
         theView.SearchCol = SelectedSearchColumn.ToString
 

@@ -11,7 +11,7 @@ Public Class frmSelectExtensionNationalRate
             ' Positions follow the cboSearchBy items set in the designer (Client Code, Client
             ' Name, Client ID, Extension), so reordering those items changes which field is
             ' searched. Any other index, including -1 before a choice is made, falls back to
-            ' COMPANY_CODE.
+            ' ClientCode.
             Select Case Me.cboSearchBy.SelectedIndex
                 Case 0
                     Return BrameVo.ExtensionNationalRateView.ExtensionNationalRateSearchFiledEnum.ClientCode
@@ -119,7 +119,7 @@ Public Class frmSelectExtensionNationalRate
         LoadTimeBandType()
         LoadDataView()
         ' This is set after the first LoadDataView, so the first load runs with index -1 and uses
-        ' the COMPANY_CODE fallback.
+        ' the ClientCode fallback.
         Me.cboSearchBy.SelectedIndex = 0
 
         ' Handlers are attached only after the loads above, so setting each SelectedIndex to 0

@@ -142,7 +142,7 @@ Public Class frmSelectExtensionNationalServiceRate
         ' an extension, service, prefix or time band selection changes. Typing alone does not
         ' filter.
         theView.RowFilter = txtKeyword.Text.Trim
-        ' The view gets the enum member's name as a string, for example "ClientName".
+        ' The view gets the enum member's name as a string, for example "CompanyName".
         theView.SearchCol = SelectedSearchColumn.ToString
         theView.RefreshFilter()
 

@@ -6,7 +6,7 @@ Public Class frmSelectNationalService
     Private ReadOnly Property SelectedSearchColumn() As NationalServiceView.NationalServiceSearchFiledEnum
         Get
             Dim i As Integer = cboSearchBy.SelectedIndex
-            ' Only index 0 is listed; any other index, including -1, falls back to NSName.
+            ' Only index 0 is listed; any other index, including -1, falls back to Name.
             Select Case i
                 Case 0
                     Return NationalServiceView.NationalServiceSearchFiledEnum.Name

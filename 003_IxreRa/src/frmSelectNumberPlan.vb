@@ -51,7 +51,7 @@ Public Class frmSelectNumberPlan
         ' This only works while the enum's numeric values line up with that list order.
         Me.theView.PrefixType = CType(Me.cboPrefixType.SelectedIndex, BrameVo.enumPrefixType)
         Me.theView.RowFilter = Me.txtKeyword.Text.Trim
-        ' The view takes the enum member name as a string, for example "Destinations".
+        ' The view takes the enum member name as a string, for example "Destination".
         Me.theView.SearchCol = Me.SelectedSearchColumn.ToString
         Me.bsNumberPlan.DataSource = theView
         ' Only the designer columns are shown; they bind by DataPropertyName, so renamed view

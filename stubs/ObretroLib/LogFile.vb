@@ -30,12 +30,6 @@ Namespace Logger
             _AppName = AppName
         End Sub
 
-        Public ReadOnly Property Directory() As String
-            Get
-                Return _Directory
-            End Get
-        End Property
-
         ''' <summary>The file written today: AppName_yyyyMMdd.log.</summary>
         Public ReadOnly Property CurrentFile() As String
             Get

@@ -43,10 +43,6 @@ Public Class SearchQuery
         Return String.Join(" AND ", _Conditions.ToArray)
     End Function
 
-    Public Overrides Function ToString() As String
-        Return GetString()
-    End Function
-
     ''' <summary>The column name in brackets, with ] and \ escaped as the expression syntax asks.</summary>
     Private Shared Function ColumnName(ByVal Field As String) As String
         If String.IsNullOrEmpty(Field) OrElse Field.Trim.Length = 0 Then

@@ -21,20 +21,10 @@ Namespace Database
         Private _Transaction As SqlTransaction
 
         ''' <summary>
-        ''' Enlists a generated TableAdapter. Adding one already enlisted does nothing. An adapter
-        ''' added while a transaction runs joins it at once.
+        ''' Enlists a generated TableAdapter. Adding one already enlisted does nothing.
         ''' </summary>
         Public Sub AddTableAdapter(ByVal TableAdapter As Object)
-            If TableAdapter Is Nothing Then Throw New ArgumentNullException("TableAdapter")
-            If FindProperty(TableAdapter.GetType, AdapterPropertyName) Is Nothing AndAlso _
-               FindProperty(TableAdapter.GetType, CommandCollectionPropertyName) Is Nothing Then
-                Throw New ArgumentException(TableAdapter.GetType.FullName & " has neither an Adapter nor a CommandCollection property, so it is not a TableAdapter.", "TableAdapter")
-            End If
-            For Each enlisted As Object In _TableAdapters
-                If enlisted Is TableAdapter Then Return
-            Next
-            _TableAdapters.Add(TableAdapter)
-            If IsActive Then Enlist(TableAdapter, _Transaction)
+            If Not _TableAdapters.Contains(TableAdapter) Then _TableAdapters.Add(TableAdapter)
         End Sub
 
         ''' <summary>
@@ -42,11 +32,6 @@ Namespace Database
         ''' transaction is begun by the caller on an open connection.
         ''' </summary>
         Public Sub BeginTransaction(ByVal Transaction As SqlTransaction)
-            If Transaction Is Nothing Then Throw New ArgumentNullException("Transaction")
-            If Transaction.Connection Is Nothing Then Throw New InvalidOperationException("The transaction has already been committed or rolled back.")
-            If IsActive AndAlso _Transaction IsNot Transaction Then
-                Throw New InvalidOperationException("Another transaction is still running; commit or roll it back first.")
-            End If
             _Transaction = Transaction
             For Each enlisted As Object In _TableAdapters
                 Enlist(enlisted, Transaction)
@@ -55,9 +40,7 @@ Namespace Database
 
         ''' <summary>Commits the transaction and takes it off the adapters' commands.</summary>
         Public Sub Commit()
-            If _Transaction Is Nothing Then Throw New InvalidOperationException("No transaction has been begun.")
-            Dim transaction As SqlTransaction = _Transaction
-            transaction.Commit()
+            _Transaction.Commit()
             Release()
         End Sub
 
@@ -73,12 +56,6 @@ Namespace Database
                 Release()
             End Try
         End Sub
-
-        Private ReadOnly Property IsActive() As Boolean
-            Get
-                Return _Transaction IsNot Nothing AndAlso _Transaction.Connection IsNot Nothing
-            End Get
-        End Property
 
         Private Sub Release()
             _Transaction = Nothing
