@@ -26,16 +26,6 @@ Public Class CallChargeJobsTests
         Return theSystem
     End Function
 
-    Private Shared Function OpenForm(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Last
-    End Function
-
-    Private Shared Sub CloseForms()
-        For Each f As Form In Application.OpenForms.OfType(Of Form)().ToList
-            f.Close()
-        Next
-    End Sub
-
     <Fact>
     Public Sub ParseMakesOneCallPerRecordExceptFilteredPartitions()
         Dim theSystem As New ZALDEZOSystem("admin")
@@ -137,19 +127,9 @@ Public Class CallChargeJobsTests
         Assert.True(theSystem.saveCBSdata())
         Dim nsm As Location = theSystem.CurrentLocation
         Dim period As BillingPeriod = theSystem.CurrentBillingPeriod
-        For Each other As Location In theSystem.Locations
-            If other.LocationCode = "MLV" Then theSystem.CurrentLocation = other
-        Next
-        theSystem.CurrentBillingPeriod = theSystem.BillingPeriods(theSystem.CurrentLocation).Cast(Of BillingPeriod).First(Function(p) p.PeriodCode = "201001")
-        theSystem.FlushCBSData()
-        theSystem.FlushCallData()
-        theSystem.FlushCCMCallData()
+        SwitchLocation(theSystem, "MLV")
         Assert.DoesNotContain(theSystem.GetAllCallData.Cast(Of DataRowView), Function(r) r("NumberDialed").ToString = number)
-        theSystem.CurrentLocation = nsm
-        theSystem.CurrentBillingPeriod = period
-        theSystem.FlushCBSData()
-        theSystem.FlushCallData()
-        theSystem.FlushCCMCallData()
+        SwitchLocation(theSystem, nsm, period)
 
         Assert.Equal(calls, theSystem.GetAllCallData.Count)
         Assert.Equal(amount, CDec(theSystem.GetAllCallCharge.Cast(Of DataRowView).Single(Function(r) r("NumberDialed").ToString = number)("ChargeAmount")))
@@ -164,7 +144,7 @@ Public Class CallChargeJobsTests
             Assert.Equal("No of Call Detail: 12", records.tssSelectLocation.Text)
             records.btnParse.PerformClick()
 
-            Dim calls As IxreRa.frmSelectCallData = OpenForm(Of IxreRa.frmSelectCallData)()
+            Dim calls As IxreRa.frmSelectCallData = Opened(Of IxreRa.frmSelectCallData)()
             Assert.Equal("No of Record: 11", calls.tssSelectCallData.Text)
             ' "Extension" searches the billed extension: record 12's account code 2001.
             calls.cboSearchBy.SelectedIndex = 1
@@ -174,7 +154,7 @@ Public Class CallChargeJobsTests
             Assert.Equal(1, calls.dgParseCallData.Rows.Count)
             Assert.Equal(Seed & "12", calls.dgParseCallData.CurrentRow.Cells("pkid").Value.ToString)
             calls.btnSelect.PerformClick()
-            Dim edit As IxreRa.frmCallData = OpenForm(Of IxreRa.frmCallData)()
+            Dim edit As IxreRa.frmCallData = Opened(Of IxreRa.frmCallData)()
             edit.txtNumberDialed.Text = " "
             edit.btnOK.PerformClick()
             Assert.Equal("Numberdialed cannot be blank", edit.tssCallData.Text)
@@ -185,12 +165,12 @@ Public Class CallChargeJobsTests
             calls.btnCalculate.PerformClick()
             ' Records 1, 2, 3, 4, 7 and 11 are charged; record 12, no longer billable, is not
             ' calculated at all.
-            Dim charges As IxreRa.frmSelectCallCharge = OpenForm(Of IxreRa.frmSelectCallCharge)()
+            Dim charges As IxreRa.frmSelectCallCharge = Opened(Of IxreRa.frmSelectCallCharge)()
             Assert.Equal("No of Call Charge: 6", charges.tssSelectCallCharge.Text)
             Assert.Null(Find(IxreRa.Globals.theSystem.GetAllExcpetionCallCharge, Seed & "12"))
             charges.dgCallCharge.CurrentCell = charges.dgCallCharge.Rows(0).Cells("Extension")
             charges.btnSelect.PerformClick()
-            Assert.Equal(CStr(charges.dgCallCharge.CurrentRow.Cells("Extension").Value), OpenForm(Of IxreRa.frmCallCharge)().lblExtension.Text)
+            Assert.Equal(CStr(charges.dgCallCharge.CurrentRow.Cells("Extension").Value), Opened(Of IxreRa.frmCallCharge)().lblExtension.Text)
         Finally
             CloseForms()
         End Try
@@ -207,16 +187,16 @@ Public Class CallChargeJobsTests
             clients.dgClientCallCharge.CurrentCell = clients.dgClientCallCharge.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("ClientID").Value = "CLI0001").Cells("ClientID")
             clients.btnSelect.PerformClick()
             ' Acme (CLI0001): records 1 (0.45), 4 (1.00) and 11 (0.855) of 2001, 2 (0.792) of 2002.
-            Dim client As IxreRa.frmClientCallCharge = OpenForm(Of IxreRa.frmClientCallCharge)()
+            Dim client As IxreRa.frmClientCallCharge = Opened(Of IxreRa.frmClientCallCharge)()
             Assert.Equal(3.097D, CDec(client.lblTotalAmount.Text))
             client.btnShow.PerformClick()
-            Assert.Equal("No of Call Charge: 4", OpenForm(Of IxreRa.frmSelectCallCharge)().tssSelectCallCharge.Text)
+            Assert.Equal("No of Call Charge: 4", Opened(Of IxreRa.frmSelectCallCharge)().tssSelectCallCharge.Text)
             client.btnShowAllExtensionCallCharges.PerformClick()
-            Dim extensions As IxreRa.frmSelectExtensionCallCharge = OpenForm(Of IxreRa.frmSelectExtensionCallCharge)()
+            Dim extensions As IxreRa.frmSelectExtensionCallCharge = Opened(Of IxreRa.frmSelectExtensionCallCharge)()
             Assert.Equal("No of Extension Call Charge: 2", extensions.tssSelectExtensionCallCharge.Text)
             extensions.dgExtensionCallCharge.CurrentCell = extensions.dgExtensionCallCharge.Rows(0).Cells("Extension")
             extensions.btnSelect.PerformClick()
-            Assert.Equal(CStr(extensions.dgExtensionCallCharge.CurrentRow.Cells("Extension").Value), OpenForm(Of IxreRa.frmExtensionCallCharge)().lblExtension.Text)
+            Assert.Equal(CStr(extensions.dgExtensionCallCharge.CurrentRow.Cells("Extension").Value), Opened(Of IxreRa.frmExtensionCallCharge)().lblExtension.Text)
 
             ' Records 5 (free trial), 6 (team), 8 (no destination), 9 (unknown extension) and 12.
             Dim exceptions As New IxreRa.frmSelectExceptionCallCharge

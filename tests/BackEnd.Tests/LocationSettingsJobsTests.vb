@@ -11,7 +11,7 @@ Public Class LocationSettingsJobsTests
 
     Public Sub New()
         IxreRa.Globals.InitialiseSystem("admin")
-        If theSystem.CurrentLocation.LocationCode <> "NSM" Then ChangeLocation("NSM")
+        If theSystem.CurrentLocation.LocationCode <> "NSM" Then SwitchLocation(theSystem, "NSM")
     End Sub
 
     Private Shared ReadOnly Property theSystem() As ZALDEZOSystem
@@ -21,50 +21,19 @@ Public Class LocationSettingsJobsTests
     End Property
 
 #Region "Helpers"
-    Private Shared ReadOnly Numbers As New Random
-
-    ''' <summary>
-    ''' What frmSelectLocation's Select does: the location and period 201001 become current and
-    ''' the data is fetched again for them.
-    ''' </summary>
-    Private Shared Sub ChangeLocation(ByVal LocationCode As String)
-        For Each aLocation As Location In theSystem.Locations
-            If aLocation.LocationCode = LocationCode Then
-                theSystem.CurrentLocation = aLocation
-                For Each period As BillingPeriod In theSystem.BillingPeriods(aLocation)
-                    If period.PeriodCode = "201001" Then theSystem.CurrentBillingPeriod = period
-                Next
-            End If
-        Next
-        theSystem.FlushCBSData()
-        theSystem.FlushCallData()
-        theSystem.FlushCCMCallData()
-    End Sub
-
     ''' <summary>
     ''' A new Obretro prefix (five characters at most), so a rate keyed on it is new in every run.
     ''' </summary>
     Private Shared Function NewObretroPrefix() As ObretroPrefix
         Dim prefix As String
         Do
-            prefix = "*" & Numbers.Next(1000, 9999)
+            prefix = "*" & Digits()
         Loop Until theSystem.GetObretroPrefix(prefix) Is Nothing
         theSystem.AddObretroPrefix("LS " & prefix, prefix)
         Return theSystem.GetObretroPrefix(prefix)
     End Function
 
-    ''' <summary>
-    ''' The grid row whose bound row has the value in the column, or Nothing.
-    ''' </summary>
-    Private Shared Function FindRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As Object) As DataGridViewRow
-        For Each row As DataGridViewRow In grid.Rows
-            Dim item As DataRowView = CType(row.DataBoundItem, DataRowView)
-            If Object.Equals(item(column), value) Then Return row
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Function BoundRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As Object) As DataRowView
+    Private Shared Function BoundRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As String) As DataRowView
         Return CType(FindRow(grid, column, value).DataBoundItem, DataRowView)
     End Function
 
@@ -75,7 +44,7 @@ Public Class LocationSettingsJobsTests
     Private Shared Function SelectRow(Of T As Form)(ByVal grid As DataGridView, ByVal row As DataGridViewRow, ByVal btnSelect As Button) As T
         grid.CurrentCell = row.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
         btnSelect.PerformClick()
-        Return Application.OpenForms.OfType(Of T)().Last
+        Return Opened(Of T)()
     End Function
 #End Region
 
@@ -265,7 +234,7 @@ Public Class LocationSettingsJobsTests
 
         Dim prefix As String
         Do
-            prefix = "7" & Numbers.Next(1000, 9999)
+            prefix = "7" & Digits()
         Loop Until theSystem.CurrentLocation.GetGlobalDialDiscount(prefix) Is Nothing
         Dim add As New frmLocationGlobalDialDiscount
         add.ShowAdd()
@@ -331,7 +300,7 @@ Public Class LocationSettingsJobsTests
         list.ShowAddDigitTranslation()
         Assert.True(list.dgObretroPrefix.Rows.Count > 0)
 
-        Dim digitFrom As String = "#7" & Numbers.Next(10000, 99999)
+        Dim digitFrom As String = "#7" & Digits(5)
         Dim add As New frmDigitTranslation
         add.ShowAdd()
         add.txtDigitFrom.Text = digitFrom
@@ -401,9 +370,9 @@ Public Class LocationSettingsJobsTests
 
         Dim all() As Boolean = ShownRows(prefix, dialPrefix)
         Assert.All(all, Sub(shown) Assert.True(shown))
-        ChangeLocation("MLV")
+        SwitchLocation(theSystem, "MLV")
         Assert.All(ShownRows(prefix, dialPrefix), Sub(shown) Assert.False(shown))
-        ChangeLocation("NSM")
+        SwitchLocation(theSystem, "NSM")
         Assert.Equal(all, ShownRows(prefix, dialPrefix))
         Assert.Equal(CDate("1/1/1900 17:59"), theSystem.CurrentLocation.GetTimeBand(prefix).EndTime)
     End Sub
@@ -494,8 +463,8 @@ Public Class LocationSettingsJobsTests
         again.btnOK.PerformClick()
         Assert.True(theSystem.saveCBSdata())
 
-        ChangeLocation("MLV")
-        ChangeLocation("NSM")
+        SwitchLocation(theSystem, "MLV")
+        SwitchLocation(theSystem, "NSM")
         Dim shown As New frmLocationParseSetting
         shown.ShowLocationParseSetting()
         Assert.Equal("2998", shown.txtVoiceMailDN.Text)

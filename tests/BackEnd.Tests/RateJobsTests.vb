@@ -14,24 +14,14 @@ Public Class RateJobsTests
 
     Public Sub New()
         Globals.InitialiseSystem("admin")
-        ChangeLocation("MLV")
+        ChangeLocation(Nothing, "MLV")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ChangeLocation("NSM")
+        ChangeLocation(Nothing, "NSM")
     End Sub
 
 #Region "Helpers"
-
-    ''' <summary>The form of type T that the list's Select or Add button has just opened.</summary>
-    Private Shared Function Opened(Of T As Form)() As T
-        Dim found As T = Nothing
-        For Each f As Form In Application.OpenForms
-            If TypeOf f Is T Then found = DirectCast(f, T)
-        Next
-        Assert.NotNull(found)
-        Return found
-    End Function
 
     ''' <summary>The first combination of the lists' items (first list outermost) that Free accepts.</summary>
     Private Shared Function FreeKey(ByVal Free As Func(Of Object(), Boolean), ByVal ParamArray Lists() As IList) As Object()
@@ -59,12 +49,6 @@ Public Class RateJobsTests
         Throw New Xunit.Sdk.XunitException("No client with extensions at " & Globals.theSystem.CurrentLocation.LocationCode)
     End Function
 
-    ''' <summary>Picks the list item by its text, as a user does, and checks it is there.</summary>
-    Private Shared Sub Pick(ByVal cbo As ComboBox, ByVal text As String)
-        cbo.SelectedItem = text
-        Assert.Equal(text, CStr(cbo.SelectedItem))
-    End Sub
-
     ''' <summary>Picks the site, client and (if given) extension in a rate form's add panel.</summary>
     Private Shared Sub PickOwner(ByVal cboSite As ComboBox, ByVal cboClient As ComboBox, ByVal cboExtension As ComboBox, ByVal Client As Client, ByVal Extension As ExtensionAllocation)
         Pick(cboSite, Client.Site.SiteName)
@@ -76,36 +60,6 @@ Public Class RateJobsTests
     Private Shared Sub SelectFirst(ByVal grid As DataGridView, ByVal btnSelect As Button)
         grid.CurrentCell = grid.Rows(0).Cells(0)
         btnSelect.PerformClick()
-    End Sub
-
-    ''' <summary>File > Save, then File > Change Location to North Sydney and back to Melbourne, period 201001.</summary>
-    Private Shared Sub SaveAndRevisit()
-        Assert.True(Globals.theSystem.saveCBSdata())
-        ChangeLocation("NSM")
-        ChangeLocation("MLV")
-    End Sub
-
-    ''' <summary>Picks the location and period 201001 in frmSelectLocation and presses Select.</summary>
-    Private Shared Sub ChangeLocation(ByVal Code As String)
-        Dim target As Location = Globals.theSystem.Locations.Cast(Of Location).First(Function(l) l.LocationCode = Code)
-        Dim form As New frmSelectLocation
-        Dim failure As Exception = Nothing
-        AddHandler form.Shown, Sub()
-                                   Try
-                                       Pick(form.cboCountry, target.City.Country.Description)
-                                       Pick(form.cboCity, target.City.Description)
-                                       Pick(form.cboLocation, target.Description)
-                                       Pick(form.cboBillingPeriod, "201001")
-                                       form.btnSelect.PerformClick()
-                                   Catch ex As Exception
-                                       failure = ex
-                                       form.Close()
-                                   End Try
-                               End Sub
-        form.ShowLocation()
-        form.Dispose()
-        If failure IsNot Nothing Then Throw failure
-        Assert.Equal(Code, Globals.theSystem.CurrentLocation.LocationCode)
     End Sub
 
     Private Shared Function ObretroPrefixes() As IList
@@ -145,7 +99,7 @@ Public Class RateJobsTests
         Assert.Equal(count + 1, list.bsSelectExtensionBillingTypeMarkUp.Count)
         list.Close()
 
-        SaveAndRevisit()
+        SaveAndRevisit(Nothing, "NSM")
         Dim again As New frmSelectExtensionBillingTypeMarkUp
         again.ShowExtensionBillingTypeMarkUp()
         Assert.Contains(again.bsSelectExtensionBillingTypeMarkUp.Cast(Of DataRowView), Function(r) r("Extension") = key(0).Extension AndAlso r("ObretroPrefix") = key(1).Prefix AndAlso r("BillingTypeID") = key(2).BillingTypeID AndAlso r("Rate") = 0.15D)
@@ -361,7 +315,7 @@ Public Class RateJobsTests
         Assert.Equal(count + 1, list.bsSelectClientGroupDiscount.Count)
         list.Close()
 
-        SaveAndRevisit()
+        SaveAndRevisit(Nothing, "NSM")
         Dim again As New frmSelectClientGroupDiscount
         again.ShowClientGroupDiscount()
         Assert.Contains(again.bsSelectClientGroupDiscount.Cast(Of DataRowView), Function(r) r("ClientID") = c.ClientID AndAlso r("Amount") = amount AndAlso r("Rate") = 0.1D)
@@ -596,7 +550,7 @@ Public Class RateJobsTests
         Assert.Equal(3, list.bsCustomRate.Count)
         list.Close()
 
-        SaveAndRevisit()
+        SaveAndRevisit(Nothing, "NSM")
         Dim tiers As ArrayList = SeedClient().GetClientNationalRate(key(0), key(2), key(1)).GetClientNationalCustomRate()
         Assert.Equal(New Integer() {1, 2, 3}, tiers.Cast(Of ClientNationalCustomRate).Select(Function(t) t.Sequence))
         Assert.Equal(New Decimal() {0.1D, 0.2D, 0.3D}, tiers.Cast(Of ClientNationalCustomRate).Select(Function(t) t.Rate))

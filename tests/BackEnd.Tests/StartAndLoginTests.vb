@@ -53,7 +53,7 @@ Public Class StartAndLoginTests
         Try
             Assert.True(theSystem.GetAllCallDetail.Count > 0)
 
-            Assert.Equal("Please Select Billing Period", PickLocation("Melbourne", "Melbourne Central", "201002"))
+            Assert.Equal("Please Select Billing Period", ChangeLocation(Nothing, "MLV", "201002", selectWithoutPeriod:=True))
             Assert.Equal("MLV", theSystem.CurrentLocation.LocationCode)
             Assert.Equal("201002", theSystem.CurrentBillingPeriod.PeriodCode)
             Dim settings As DataView = theSystem.GetAllLocationParseSetting
@@ -63,42 +63,13 @@ Public Class StartAndLoginTests
             Next
             Assert.Equal(0, theSystem.GetAllCallDetail.Count)
         Finally
-            PickLocation("Sydney", "North Sydney", "201001")
+            ChangeLocation(Nothing, "NSM", "201001", selectWithoutPeriod:=True)
         End Try
         Assert.Equal("NSM", theSystem.CurrentLocation.LocationCode)
         Assert.Equal("201001", theSystem.CurrentBillingPeriod.PeriodCode)
         Assert.Equal("NSM", CStr(theSystem.GetAllLocationParseSetting(0)("LocationCode")))
         Assert.True(theSystem.GetAllCallDetail.Count > 0)
     End Sub
-
-    ''' <summary>
-    ''' Opens frmSelectLocation as File > Change Location does, picks city and location, presses
-    ''' Select once without a period (the form's own check), then picks the period and presses Select.
-    ''' Returns the form's message after the first Select.
-    ''' </summary>
-    Private Function PickLocation(ByVal city As String, ByVal location As String, ByVal period As String) As String
-        Dim message As String = Nothing
-        Dim failure As Exception = Nothing
-        Using form As New IxreRa.frmSelectLocation
-            AddHandler form.Shown, Sub()
-                                       Try
-                                           form.cboCity.SelectedItem = city
-                                           form.cboLocation.SelectedItem = location
-                                           form.btnSelect.PerformClick()
-                                           message = form.tssSelectLocation.Text
-                                           form.cboBillingPeriod.SelectedItem = period
-                                           form.btnSelect.PerformClick()
-                                       Catch ex As Exception
-                                           failure = ex
-                                       End Try
-                                       If form.DialogResult <> Windows.Forms.DialogResult.OK Then form.Close()
-                                   End Sub
-            form.ShowLocation()
-            If failure IsNot Nothing Then Throw failure
-            Assert.Equal(Windows.Forms.DialogResult.OK, form.DialogResult)
-        End Using
-        Return message
-    End Function
 
     ''' <summary>Writes the saved location and period into the login profile, as the client keeps them.</summary>
     Private Shared Sub SaveProfile(ByVal location As String, ByVal period As String)

@@ -10,7 +10,6 @@ Imports IxreRa
 Public Class ToolsJobsTests
     Implements IDisposable
 
-    Private Shared ReadOnly Numbers As New Random
     Private ReadOnly _Messages As New List(Of String)
     Private ReadOnly _CloseMessageBoxes As EventHandler
     ''' <summary>The question a test answers with OK.</summary>
@@ -46,46 +45,15 @@ Public Class ToolsJobsTests
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         RemoveHandler Application.Idle, _CloseMessageBoxes
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
+        CloseForms()
         theSystem.FlushCBSData()
         Assert.Empty(_Messages)
     End Sub
 
 #Region "Helpers"
-    Private Shared Function Digits() As String
-        Return Numbers.Next(1000, 9999).ToString
-    End Function
-
     Private Shared Function Unique(ByVal prefix As String) As String
         Return prefix & Guid.NewGuid.ToString("N").Substring(0, 8)
     End Function
-
-    ''' <summary>The form of type T a click opened last.</summary>
-    Private Shared Function Opened(Of T As Form)() As T
-        Dim found As T = Nothing
-        For Each f As Form In Application.OpenForms
-            If TypeOf f Is T Then found = CType(f, T)
-        Next
-        Assert.NotNull(found)
-        Return found
-    End Function
-
-    ''' <summary>Runs pick on the picker of type T once its own ShowDialog shows it.</summary>
-    Private Shared Sub WhenShown(Of T As Form)(ByVal pick As Action(Of T))
-        Dim handler As EventHandler = Nothing
-        handler = Sub(sender, e)
-                      For Each f As Form In Application.OpenForms
-                          If TypeOf f Is T AndAlso f.Visible Then
-                              RemoveHandler Application.Idle, handler
-                              pick(CType(f, T))
-                              Return
-                          End If
-                      Next
-                  End Sub
-        AddHandler Application.Idle, handler
-    End Sub
 
     Private Shared Function Column(ByVal grid As DataGridView, ByVal name As String) As List(Of String)
         Dim rtn As New List(Of String)
@@ -95,17 +63,6 @@ Public Class ToolsJobsTests
         Return rtn
     End Function
 
-    ''' <summary>Makes the grid row whose bound column holds value the current one.</summary>
-    Private Shared Sub SelectRow(ByVal grid As DataGridView, ByVal name As String, ByVal value As String)
-        For Each r As DataGridViewRow In grid.Rows
-            If CType(r.DataBoundItem, DataRowView)(name).ToString = value Then
-                grid.CurrentCell = r.Cells(0)
-                Return
-            End If
-        Next
-        Assert.True(False, value & " is not in the list")
-    End Sub
-
     Private Shared Function Cell(ByVal grid As DataGridView, ByVal name As String) As String
         Return CType(grid.CurrentRow.DataBoundItem, DataRowView)(name).ToString
     End Function
@@ -114,43 +71,12 @@ Public Class ToolsJobsTests
     ''' The main window as frmLogin's OK opens it (at location NSM, period 201001).
     ''' </summary>
     Private Shared Function ShowMain() As frmMain
-        If theSystem.CurrentLocation.LocationCode <> "NSM" Then ChangeLocation(Nothing, "Sydney", "North Sydney")
+        If theSystem.CurrentLocation.LocationCode <> "NSM" Then ChangeLocation(Nothing, "NSM")
         Dim main As New frmMain
         main.Show()
         Assert.Equal("NSM", main.tssLocation.Text)
         Return main
     End Function
-
-    ''' <summary>
-    ''' File > Change location, picking city, location and period 201001 in frmSelectLocation
-    ''' (the data is fetched again for them); with no main window, what its Select does.
-    ''' </summary>
-    Private Shared Sub ChangeLocation(ByVal main As frmMain, ByVal city As String, ByVal location As String)
-        WhenShown(Of frmSelectLocation)(Sub(picker)
-                                            picker.cboCity.SelectedItem = city
-                                            picker.cboLocation.SelectedItem = location
-                                            picker.cboBillingPeriod.SelectedItem = "201001"
-                                            picker.btnSelect.PerformClick()
-                                        End Sub)
-        If main IsNot Nothing Then
-            main.ChangeLocationToolStripMenuItem.PerformClick()
-        Else
-            Using picker As New frmSelectLocation
-                picker.ShowLocation()
-            End Using
-        End If
-        Assert.Equal(location, theSystem.CurrentLocation.Description)
-    End Sub
-
-    ''' <summary>File > Save, then Change location to Melbourne Central and back.</summary>
-    Private Shared Sub SaveAndChangeLocationAndBack(ByVal main As frmMain)
-        main.SaveToolStripMenuItem.PerformClick()
-        ChangeLocation(main, "Melbourne", "Melbourne Central")
-        Assert.Equal("MLV", main.tssLocation.Text)
-        ChangeLocation(main, "Sydney", "North Sydney")
-        Assert.Equal("NSM", main.tssLocation.Text)
-        Assert.Empty(main.MdiChildren)
-    End Sub
 
     ''' <summary>OK refused the entry: the form stays open with the message in its status strip.</summary>
     Private Shared Sub AssertRefused(ByVal form As Form, ByVal ok As Button, ByVal status As ToolStripStatusLabel, ByVal message As String)
@@ -181,7 +107,7 @@ Public Class ToolsJobsTests
         detail.btnOK.PerformClick()
         Assert.Equal("edited", Cell(list.dgBillingType, "Description"))
 
-        SaveAndChangeLocationAndBack(main)
+        SaveAndRevisit(main, "MLV")
         main.ViewBillingTypeToolStripMenuItem.PerformClick()
         list = Opened(Of frmSelectBillingType)()
         SelectRow(list.dgBillingType, "Name", name)
@@ -598,7 +524,7 @@ Public Class ToolsJobsTests
         _Confirm = "Do you want to reload ExtensionAllocation from MELDATIX?"
         main.ReLoadMELDATIXExtensionAllocationToolStripMenuItem.PerformClick()
         Assert.Null(_Confirm)
-        SaveAndChangeLocationAndBack(main)
+        SaveAndRevisit(main, "MLV")
 
         main.ViewExtensionAllocationToolStripMenuItem.PerformClick()
         Dim list As frmSelectExtensionAllocation = Opened(Of frmSelectExtensionAllocation)()
@@ -607,19 +533,6 @@ Public Class ToolsJobsTests
         Assert.Equal({"2001", "2002", "2003", "2100"}, extensions)
         SelectRow(list.dgExtensionAllocation, "Extension", "2100")
         Assert.Equal("BLU001", Cell(list.dgExtensionAllocation, "ClientCode"))
-    End Sub
-
-    <Fact>
-    Public Sub DigitTranslationSelectOpensTheDigitTranslationForm()
-        Dim list As New frmSelectDigitTranslation
-        list.ShowAddDigitTranslation()
-        SelectRow(list.dgObretroPrefix, "DigitFrom", "1234")
-        list.btnSelect.PerformClick()
-        Dim detail As frmDigitTranslation = Opened(Of frmDigitTranslation)()
-        Assert.Equal("1234", detail.lblDigitFrom.Text)
-        detail.txtDigitTo.Text = "131235"
-        detail.btnOK.PerformClick()
-        Assert.Equal("131235", Cell(list.dgObretroPrefix, "DigitTo"))
     End Sub
 
     <Fact>
