@@ -19,19 +19,23 @@ Friend Module TestHelpers
         Return found
     End Function
 
-    ''' <summary>Runs pick on the form of type T once its own ShowDialog shows it.</summary>
+    ''' <summary>
+    ''' Runs pick on the form of type T once its own ShowDialog shows it. A timer looks for it:
+    ''' its ticks come while the dialog waits, where Application.Idle may have come before the
+    ''' dialog was visible and not again.
+    ''' </summary>
     Friend Sub WhenShown(Of T As Form)(ByVal pick As Action(Of T))
-        Dim handler As EventHandler = Nothing
-        handler = Sub(sender, e)
-                      For Each f As Form In Application.OpenForms
-                          If TypeOf f Is T AndAlso f.Visible Then
-                              RemoveHandler Application.Idle, handler
-                              pick(CType(f, T))
-                              Return
-                          End If
-                      Next
-                  End Sub
-        AddHandler Application.Idle, handler
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub(sender, e)
+                                   For Each f As Form In Application.OpenForms
+                                       If TypeOf f Is T AndAlso f.Visible Then
+                                           timer.Dispose()
+                                           pick(CType(f, T))
+                                           Return
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
     End Sub
 
     ''' <summary>Picks the list item by its text, as a user does, and checks it is there.</summary>

@@ -11,7 +11,7 @@ Public Class ToolsJobsTests
     Implements IDisposable
 
     Private ReadOnly _Messages As New List(Of String)
-    Private ReadOnly _CloseMessageBoxes As EventHandler
+    Private ReadOnly _CloseMessageBoxes As New Timer With {.Interval = 50}
     ''' <summary>The question a test answers with OK.</summary>
     Private _Confirm As String
 
@@ -22,29 +22,29 @@ Public Class ToolsJobsTests
     ''' </summary>
     Public Sub New()
         IxreRa.Globals.InitialiseSystem("admin")
-        _CloseMessageBoxes = Sub(sender, e)
-                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                     If f.GetType.Name.Contains("MessageBox") Then
-                                         Dim field As Reflection.FieldInfo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                         Dim text As String = If(field Is Nothing, f.Text, CStr(field.GetValue(f)))
-                                         If _Confirm IsNot Nothing AndAlso text = _Confirm Then
-                                             _Confirm = Nothing
-                                             f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
-                                         Else
-                                             _Messages.Add(text)
-                                             f.Close()
-                                         End If
-                                     End If
-                                 Next
-                             End Sub
-        AddHandler Application.Idle, _CloseMessageBoxes
+        AddHandler _CloseMessageBoxes.Tick, Sub(sender, e)
+                                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                    If f.GetType.Name.Contains("MessageBox") Then
+                                                        Dim field As Reflection.FieldInfo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                        Dim text As String = If(field Is Nothing, f.Text, CStr(field.GetValue(f)))
+                                                        If _Confirm IsNot Nothing AndAlso text = _Confirm Then
+                                                            _Confirm = Nothing
+                                                            f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                                                        Else
+                                                            _Messages.Add(text)
+                                                            f.Close()
+                                                        End If
+                                                    End If
+                                                Next
+                                            End Sub
+        _CloseMessageBoxes.Start()
     End Sub
 
     ''' <summary>
     ''' Open forms are closed and unsaved changes dropped, as a change of location drops them.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        RemoveHandler Application.Idle, _CloseMessageBoxes
+        _CloseMessageBoxes.Dispose()
         CloseForms()
         theSystem.FlushCBSData()
         Assert.Empty(_Messages)
