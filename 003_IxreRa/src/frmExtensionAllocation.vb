@@ -68,6 +68,7 @@ Public Class frmExtensionAllocation
             ' A single-space custom format shows a blank picker for an open-ended allocation.
             ' dtpEndDate_ValueChanged restores the Long format as soon as a date is picked.
             dtpEndDate.CustomFormat = " "
+            chkContinuous.Checked = True
         End If
         tssExtensionAllocation.Text = String.Empty
         Me.Show()

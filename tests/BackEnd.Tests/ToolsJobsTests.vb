@@ -502,11 +502,19 @@ Public Class ToolsJobsTests
 
         list.btnSelect.PerformClick()
         detail = Opened(Of frmExtensionAllocation)()
+        detail.dtpStartDay.Value = New Date(2010, 1, 5)
+        detail.btnOK.PerformClick()
+        Dim row As DataRowView = CType(list.dgExtensionAllocation.CurrentRow.DataBoundItem, DataRowView)
+        Assert.Equal(New Date(2010, 1, 5), CDate(row("StartDate")))
+        Assert.Equal(DBNull.Value, row("EndDate"))
+
+        list.btnSelect.PerformClick()
+        detail = Opened(Of frmExtensionAllocation)()
         detail.dtpStartDay.Value = New Date(2010, 1, 11)
         detail.chkContinuous.Checked = False
         detail.dtpEndDate.Value = New Date(2010, 6, 30)
         detail.btnOK.PerformClick()
-        Dim row As DataRowView = CType(list.dgExtensionAllocation.CurrentRow.DataBoundItem, DataRowView)
+        row = CType(list.dgExtensionAllocation.CurrentRow.DataBoundItem, DataRowView)
         Assert.Equal(New Date(2010, 1, 11), CDate(row("StartDate")))
         Assert.Equal(New Date(2010, 6, 30), CDate(row("EndDate")))
     End Sub
