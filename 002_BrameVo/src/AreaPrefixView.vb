@@ -62,6 +62,13 @@ Public Class AreaPrefixView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblAreaPrefixRowChanged(ByVal sender As Object, ByVal e As LordaNor.CBSDataSet.tblAreaPrefixRowChangeEvent) Handles _OriginalTable.tblAreaPrefixRowChanged
         ' Only Add and Change actions are copied. Any other action leaves the view as it is.
         If e.Action = DataRowAction.Add Then
@@ -85,7 +92,7 @@ Public Class AreaPrefixView
             NewRow.AreaName = .tblAreaRow.Name
 
             'Nullable
-            If Not .tblRegionPrefixRow.ISOCountryCode Is Nothing Then
+            If Not .tblRegionPrefixRow.IsISOCountryCodeNull Then
                 NewRow.ISOCountryCode = .tblRegionPrefixRow.ISOCountryCode
                 NewRow.ISOCountryName = GetISOCountryName(.tblRegionPrefixRow.ISOCountryCode)
             Else
@@ -100,14 +107,15 @@ Public Class AreaPrefixView
     End Sub
 
     ''' <summary>
-    ''' View rows are matched on the master row's current RegionPrefix and AreaPrefix. Only AreaName
-    ''' is refreshed, and if nothing matches, nothing changes.
+    ''' View rows are matched on the master row's current RegionPrefix and AreaPrefix. Only AreaID
+    ''' and AreaName are refreshed, and if nothing matches, nothing changes.
     ''' </summary>
     Private Sub UpdateRow(ByVal Row As tblAreaPrefixRow)
         'Find and Update the Row
         For Each cRow As tblAreaPrefixViewRow In _SourceTable.Select()
             If cRow.RegionPrefix = Row.RegionPrefix AndAlso cRow.AreaPrefix = Row.AreaPrefix Then
                 With cRow
+                    .AreaID = Row.AreaID
                     .AreaName = Row.tblAreaRow.Name
                 End With
             End If
@@ -127,7 +135,7 @@ Public Class AreaPrefixView
                 NewRow.AreaName = .tblAreaRow.Name
 
                 'Nullable
-                If Not .tblRegionPrefixRow.ISOCountryCode Is Nothing Then
+                If Not .tblRegionPrefixRow.IsISOCountryCodeNull Then
                     NewRow.ISOCountryCode = .tblRegionPrefixRow.ISOCountryCode
                     NewRow.ISOCountryName = GetISOCountryName(.tblRegionPrefixRow.ISOCountryCode)
                 Else
