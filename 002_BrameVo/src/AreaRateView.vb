@@ -59,6 +59,13 @@ Public Class AreaRateView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are copied into the view table.
     ''' </summary>
