@@ -128,6 +128,13 @@ Public Class AreaView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub LoadTable()
         _SourceTable = New tblAreaViewDataTable
         For Each aRow As tblAreaRow In MyZALDEZOData.tblArea.Select
