@@ -261,7 +261,7 @@ Partial Public Class CBSDataSetView
             Me.columnCapAmount = New Global.System.Data.DataColumn("CapAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCapAmount)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnNationalCallTypeID, Me.columnTimeBandTypeID, Me.columnObretroPrefix}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint111", New Global.System.Data.DataColumn() {Me.columnPackageID}, false))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint111", New Global.System.Data.DataColumn() {Me.columnPackageID, Me.columnLocationCode, Me.columnNationalCallTypeID, Me.columnTimeBandTypeID, Me.columnObretroPrefix}, false))
             Me.columnConnectionFee.AllowDBNull = false
             Me.columnRate.AllowDBNull = false
             Me.columnUnit.AllowDBNull = false
@@ -272,7 +272,7 @@ Partial Public Class CBSDataSetView
             Me.columnLocationCode.AllowDBNull = false
             Me.columnLocationCode.MaxLength = 3
             Me.columnPackageID.AllowDBNull = false
-            Me.columnPackageID.Unique = true
+            Me.columnPackageID.Unique = false
             Me.columnPackageName.AllowDBNull = false
             Me.columnPackageName.MaxLength = 100
         End Sub
