@@ -46,7 +46,7 @@ Public Class CallDataView
             If NewRow.pkid = Row.pkid Then
                 With NewRow
                     .NumberDialed = Row.NumberDialed
-                    .AccountCode = Row.AccountCode
+                    .Item("AccountCode") = Row.Item("AccountCode")
                     .isBillable = Row.isBillable
                 End With
             End If
@@ -65,7 +65,7 @@ Public Class CallDataView
                 .DateTimeOrigination = row.DateTimeOrigination
                 .Duration = row.Duration
                 .NumberDialed = row.NumberDialed
-                .AccountCode = row.AccountCode
+                .Item("AccountCode") = row.Item("AccountCode")
                 ' The date and time are formatted with the current culture's short date and long
                 ' time patterns.
                 .DateOrigination = FormatDateTime(row.DateTimeOrigination, DateFormat.ShortDate)
