@@ -596,6 +596,9 @@ Public Class ClientAreaRateView
         If Not Client Is Nothing Then
             SrchQuery.addEqual("ClientID", Client.ClientID)
         End If
+        If Not ISOCountry Is Nothing Then
+            SrchQuery.addEqual("ISOCountryCode", ISOCountry.ISOCountryCode)
+        End If
         If Not Area Is Nothing Then
             SrchQuery.addEqual("AreaID", Area.AreaID)
         End If
