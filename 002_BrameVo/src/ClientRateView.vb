@@ -104,6 +104,14 @@ Public Class ClientNationalRateView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            ' Clearing the WithEvents field detaches the row-changed handler from the shared table.
+            Me._OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblClientNationalRateRowChanged(ByVal sender As Object, ByVal e As LordaNor.CBSDataSet.tblClientNationalRateRowChangeEvent) Handles _OriginalTable.tblClientNationalRateRowChanged
         ' RowChanged fires after the change is applied, so e.Row already holds the new values.
         ' Only Add and Change are mirrored, and other actions leave the view table as it is.
@@ -397,6 +405,14 @@ Public Class ClientNationalServiceRateView
     Public Sub New()
         Me._OriginalTable = MyZALDEZOData.tblClientNationalServiceRate
         Me.LoadTable()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            ' Clearing the WithEvents field detaches the row-changed handler from the shared table.
+            Me._OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
     End Sub
 
     ''' <summary>
