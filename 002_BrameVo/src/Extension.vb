@@ -26,6 +26,7 @@ Public Class Extension
     Public Sub New(ByVal DataBoundItem As Object)
         If TypeOf DataBoundItem Is DataRowView AndAlso TypeOf CType(DataBoundItem, DataRowView).Row Is CBSDataSet.view_MELDATIXExtensionRow Then
             _Row = CType(CType(DataBoundItem, DataRowView).Row, CBSDataSet.view_MELDATIXExtensionRow)
+            _Location = New Location(_Row.view_CYRETRAStblLocationRow)
         Else
             Throw New InvalidCastException
         End If
