@@ -127,6 +127,8 @@ Public Class ExtensionAreaRateView
             NewRow.Extension = .Extension
             NewRow.AreaID = .AreaID
             NewRow.AreaName = .tblAreaRow.Name
+            NewRow.ISOCountryCode = .tblAreaRow.tblISOCountryRow.ISOCountryCode
+            NewRow.ISOCountryName = .tblAreaRow.tblISOCountryRow.CountryName
             NewRow.TimeBandTypeID = .TimeBandTypeID
             NewRow.TimeBandTypeName = .tblTimeBandTypeRow.Name
             NewRow.ObretroPrefix = .ObretroPrefix
@@ -260,6 +262,7 @@ Public Class ExtensionAreaRateView
         If MELDATIXSite IsNot Nothing Then aSearchQuery.addEqual("SiteID", MELDATIXSite.SiteID)
         If Not Client Is Nothing Then aSearchQuery.addEqual("ClientID", Client.ClientID)
         If Not ExtensionAllocation Is Nothing Then aSearchQuery.addEqual("Extension", ExtensionAllocation.Extension)
+        If Not ISOCountry Is Nothing Then aSearchQuery.addEqual("ISOCountryCode", ISOCountry.ISOCountryCode)
         If Not Area Is Nothing Then aSearchQuery.addEqual("AreaID", Area.AreaID)
         If Not TimeBandType Is Nothing Then aSearchQuery.addEqual("TimeBandTypeID", TimeBandType.TimeBandTypeID)
         If Not ObretroPrefix Is Nothing Then aSearchQuery.addEqual("ObretroPrefix", ObretroPrefix.Prefix)
