@@ -165,10 +165,10 @@ Public Class ExtensionNationalServiceRate
         MyView.AllowEdit = False
         MyView.AllowNew = False
         With MyView
-            ' The filter has no Extension condition. It matches tiers of every extension that
-            ' shares the other keys.
+            ' The filter includes the Extension condition. It matches only this extension's tiers
+            ' for the other keys.
             .RowFilter = "LocationCode = '" & Client.Site.Location.LocationCode & "' AND SiteID = '" & _
-            Client.Site.SiteID & "' AND ClientID = '" & Client.ClientID & "' AND NationalServiceID ='" & NationalService.NationalServiceID & _
+            Client.Site.SiteID & "' AND ClientID = '" & Client.ClientID & "' AND Extension = '" & Extension & "' AND NationalServiceID ='" & NationalService.NationalServiceID & _
           "' AND TimeBandTypeID =" & TimeBandType.TimeBandTypeID & "AND ObretroPrefix ='" & ObretroPrefix.Prefix & "'"
         End With
         Return MyView
