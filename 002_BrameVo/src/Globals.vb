@@ -194,11 +194,16 @@ Module Globals
             'Grab data
             Dim length As Integer
             Dim stream As System.IO.StreamReader = New System.IO.StreamReader(_Response.GetResponseStream, System.Text.Encoding.GetEncoding("utf-8"))
-            ' A VB array bound of 10240 gives 10241 elements. Only the characters from this first
-            ' Read, at most 10240, are parsed.
+            ' A VB array bound of 10240 gives 10241 elements. Reads of at most 10240
+            ' characters are repeated until the stream ends.
             Dim buffer(10240) As Char
+            Dim sb As New System.Text.StringBuilder
             length = stream.Read(buffer, 0, 10240)
-            Dim TextString As String = New String(buffer, 0, length)
+            Do While length > 0
+                sb.Append(buffer, 0, length)
+                length = stream.Read(buffer, 0, 10240)
+            Loop
+            Dim TextString As String = sb.ToString()
 
             'Close everything, we are done. 
             length = stream.Read(buffer, 0, 10240)
