@@ -70,7 +70,7 @@ Public Class InternationalDialPrefixView
             NewRow = _SourceTable.NewtblInternationalDialPrefixViewRow
             NewRow.CountryCode = aRow.CountryCode
             NewRow.Prefix = aRow.Prefix
-            NewRow.Description = aRow.Description
+            NewRow("Description") = aRow("Description")
             _SourceTable.Rows.Add(NewRow)
         End With
     End Sub
@@ -84,7 +84,7 @@ Public Class InternationalDialPrefixView
             If aRow.CountryCode = Row.CountryCode AndAlso _
                  aRow.Prefix = Row.Prefix Then
                 With aRow
-                    .Description = Row.Description
+                    .Item("Description") = Row("Description")
                 End With
             End If
 
@@ -100,7 +100,7 @@ Public Class InternationalDialPrefixView
                 NewRow = _SourceTable.NewtblInternationalDialPrefixViewRow
                 NewRow.CountryCode = Row.CountryCode
                 NewRow.Prefix = Row.Prefix
-                NewRow.Description = Row.Description
+                NewRow("Description") = Row("Description")
                 _SourceTable.Rows.Add(NewRow)
 
             End With
@@ -146,6 +146,13 @@ Public Class InternationalDialPrefixView
         Return Nothing
 
     End Function
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
 
     Public Sub RefreshFilter()
         Dim sb As ObretroLib.SearchQuery = New ObretroLib.SearchQuery()
