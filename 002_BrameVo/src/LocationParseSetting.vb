@@ -7,7 +7,7 @@ Imports LordaNor
 Public Class LocationParseSetting
 	Private _Row As CBSDataSet.tblLocationParseSettingRow
 	''' <summary>
-	''' These lists are filled on the first lookup and never rebuilt. Later changes to
+	''' These lists are filled on the first lookup and never rebuilt once filled. Later changes to
 	''' PilotPoint or FilterPartition do not reach them.
 	''' </summary>
 	Private _PilotPointList As New ArrayList
@@ -187,8 +187,7 @@ Public Class LocationParseSetting
 		End If
 	End Sub
 	Friend Function IsFilterPartition(ByVal aPartition As String) As Boolean
-		' Split always returns at least one entry, so the list is built once. An empty
-		' FilterPartition yields one empty entry, and an empty partition then matches.
+		' Empty entries are skipped, so an empty FilterPartition matches no partition.
 		If _FilterPartitionList.Count = 0 Then SetFilterPartitionList()
 		Return _FilterPartitionList.Contains(aPartition)
 	End Function
@@ -233,7 +232,7 @@ Public Class LocationParseSetting
 		End Try
 	End Function
 	Private Sub SetFilterPartitionList()
-		Dim myFilterPartitionList As String() = FilterPartition.Split(","c)
+		Dim myFilterPartitionList As String() = FilterPartition.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
 		Dim myFilterPartition As String
 		For Each myFilterPartition In myFilterPartitionList
 			_FilterPartitionList.Add(myFilterPartition)
@@ -245,7 +244,7 @@ Public Class LocationParseSetting
 	''' 6.
 	''' </summary>
 	Private Sub SetPilotPointListAndReceptionLileList()
-		Dim myPilotPointDefinitionList As String() = PilotPoint.Split(","c)
+		Dim myPilotPointDefinitionList As String() = PilotPoint.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
 		Dim myPilotPointDefinition As String
 		Dim myPilotPointAndCount As String()
 		Dim myStart As Integer
@@ -261,10 +260,10 @@ Public Class LocationParseSetting
 				myNumberLength = 6
 			End If
 			For myCount = 1 To myNumberLength
-				' The leading "1" keeps leading zeros. For example, "0100" becomes 10100, plus
-				' 1 gives 10101, and trimming the 1 leaves "0101". Entries longer than nine
-				' digits overflow Integer.Parse.
-				_ReceptionLineList.Add((Integer.Parse(CStr(1) & myPilotPointAndCount(0)) + myCount).ToString.TrimStart("1"c))
+				' Padding to the entry's length keeps leading zeros. For example, "0100" plus
+				' 1 gives 101, padded to "0101". Entries above the Integer range overflow
+				' Integer.Parse.
+				_ReceptionLineList.Add((Integer.Parse(myPilotPointAndCount(0)) + myCount).ToString.PadLeft(myPilotPointAndCount(0).Length, "0"c))
 			Next
 		Next
 	End Sub
