@@ -51,6 +51,14 @@ Public Class LocationServiceRateView
         Call LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            ' Clearing the WithEvents field unhooks the row-change handler from the shared table.
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are mirrored; other actions leave the copy unchanged.
     ''' </summary>
