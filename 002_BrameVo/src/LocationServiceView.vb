@@ -51,6 +51,12 @@ Public Class LocationServiceView
         _OriginalTable = MyZALDEZOData.tblLocationService
         Me.LoadTable()
     End Sub
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
 #Region "Table Event Handlers"
     Private Sub _OriginalTable_tblLocationServiceRowChanged(ByVal sender As Object, ByVal e As CBSDataSet.tblLocationServiceRowChangeEvent) Handles _OriginalTable.tblLocationServiceRowChanged
         ' Only Add and Change are mirrored; Commit and other actions leave the list unchanged.
