@@ -58,6 +58,12 @@ Public Class NationalServiceView
         _OriginalTable = MyZALDEZOData.tblNationalService
         LoadTable()
     End Sub
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
     ''' <summary>
     ''' Only additions and changes are copied across. Other actions, such as deletions, leave the
     ''' display copy as it was.
