@@ -83,6 +83,15 @@ Public Class PackageAreaRateView
         Me.LoadTable()
     End Sub
     ''' <summary>
+    ''' Stops listening to the shared rate table, so a disposed view is no longer kept alive by it.
+    ''' </summary>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    ''' <summary>
     ''' Only Add and Change reach the copy, and other row actions leave it as it is. Nothing here
     ''' calls AcceptChanges, so rows added after load stay Added, which the view still shows by
     ''' default.
