@@ -213,6 +213,9 @@ Public Class PackageCallCapPlanView
         If Not _Package Is Nothing Then
             baseFilter.addEqual("PackageID", Package.PackageID)
         End If
+        If _SearchCol <> String.Empty AndAlso _RowFilter <> String.Empty Then
+            baseFilter.addLike(_SearchCol, _RowFilter)
+        End If
 
         MyBase.RowFilter = baseFilter.GetString
     End Sub
