@@ -213,6 +213,9 @@ Public Class PackageGroupDiscountView
         If Not _Package Is Nothing Then
             baseFilter.addEqual("PackageID", Package.PackageID)
         End If
+        If Not String.IsNullOrEmpty(_SearchCol) AndAlso Not String.IsNullOrEmpty(_RowFilter) Then
+            baseFilter.addLike(_SearchCol, _RowFilter)
+        End If
 
         MyBase.RowFilter = baseFilter.GetString
     End Sub
