@@ -110,6 +110,11 @@ Public Class PackageMultiCallPlanView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then _OriginalTable = Nothing
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region " Private Event "
