@@ -77,10 +77,14 @@ Module Globals
         Dim theProcess As Process
         For Each theProcess In otherProcesses
             ' Ignore this process.
-            If theProcess.Id <> currentProcess.Id AndAlso _
-                theProcess.MainModule.FileName = currentProcess.MainModule.FileName Then
-                Return theProcess
-            End If
+            Try
+                If theProcess.Id <> currentProcess.Id AndAlso _
+                    theProcess.MainModule.FileName = currentProcess.MainModule.FileName Then
+                    Return theProcess
+                End If
+            Catch ex As System.ComponentModel.Win32Exception
+                ' A process whose module cannot be read is not counted as an instance.
+            End Try
         Next
 
         Return Nothing
