@@ -156,6 +156,11 @@ Public Class frmAreaPrefix
             Else
                 ' Edit mode moves the existing prefix to the chosen area by its ID, and its digits
                 ' stay unchanged.
+                If Me.SelectedArea Is Nothing Then
+                    Me.tssAreaPrefix.Text = "Area cannot be blank"
+                    Me.cboArea.Focus()
+                    Exit Sub
+                End If
                 Me.MyAreaPrefix.AreaID = SelectedArea.AreaID
             End If
 
@@ -176,10 +181,10 @@ Public Class frmAreaPrefix
         If frmSelectRegionPrefix.DialogResult = Windows.Forms.DialogResult.OK Then
             ' Assign the selected region prefix into the current form
             Me.lblRegionPrefix.Text = frmSelectRegionPrefix.MyRegionPrefix.RegionPrefix
+            _RegionPrefix = frmSelectRegionPrefix.MyRegionPrefix
 
             If frmSelectRegionPrefix.MyRegionPrefix.ISOCountryCode.Trim.Length > 0 Then
                 _ISOCountry = BrameVo.ZALDEZOSystem.GetISOCountry(frmSelectRegionPrefix.MyRegionPrefix.ISOCountryCode)
-                _RegionPrefix = frmSelectRegionPrefix.MyRegionPrefix
                 Me.lblISOCountry.Text = SelectedISOCountry.CountryName
 
                 ' Rebuilds the combo for the new country, which drops any area picked before.
