@@ -294,12 +294,13 @@ Public Class frmClientAreaRate
     Private Sub cboISOCountry_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         ' Picking the placeholder leaves the area list as it is; a country with no areas is
-        ' reported and the area list is not rebuilt.
+        ' reported and the area list is reset to its placeholder.
         If Not SelectedISOCountry Is Nothing Then
             If SelectedISOCountry.Areas.Count > 0 Then
                 LoadArea()
                 tssAreaRate.Text = String.Empty
             Else
+                LoadArea()
                 tssAreaRate.Text = "There is no Area in this ISO Country. Please select another ISO Country."
                 cboISOCountry.SelectAll()
                 cboISOCountry.Focus()
