@@ -933,7 +933,8 @@ Public Class frmCustomRate
     ''' Runs before any conversion in btnOK_Click and stops at the first failing box, showing one
     ''' message and focusing that box. The order is Sequence (add mode only), Unit, Rate, Interval.
     ''' This differs from the tab order, which is Sequence, Rate, Unit, Interval. Zero and negative
-    ''' numbers pass. The only rules are non-blank, numeric and, except for Rate, no '.'.
+    ''' numbers pass. The rules are non-blank, numeric and, except for Rate, no '.'. Unit and
+    ''' Interval must also fit in an Integer.
     ''' </summary>
     Private Function ValidateEntry() As Boolean
         ' In edit mode the sequence box is hidden and still holds its designer text, so checking
@@ -957,8 +958,8 @@ Public Class frmCustomRate
                 Return False
             End If
         End If
-        ' Unit and Interval allow 16 characters, so a number above 2,147,483,647 passes these
-        ' checks, and CInt then throws OverflowException in btnOK_Click. Sequence allows 3
+        ' Unit and Interval allow 16 characters, so a number above 2,147,483,647 can be typed.
+        ' The range checks below stop it before CInt runs in btnOK_Click. Sequence allows 3
         ' characters, at most 999, which always fits.
         If Me.txtUnit.Text.Trim.Length <= 0 Then
             Me.tssCustomRate.Text = "Unit cannot be blank"
@@ -972,6 +973,11 @@ Public Class frmCustomRate
             Return False
         ElseIf InStr(txtUnit.Text, ".") Then
             Me.tssCustomRate.Text = "Unit cannot be a decimal number"
+            Me.txtUnit.SelectAll()
+            Me.txtUnit.Focus()
+            Return False
+        ElseIf Not FitsInteger(Me.txtUnit.Text.Trim) Then
+            Me.tssCustomRate.Text = "Unit is out of range"
             Me.txtUnit.SelectAll()
             Me.txtUnit.Focus()
             Return False
@@ -1000,12 +1006,26 @@ Public Class frmCustomRate
             Me.txtInterval.SelectAll()
             Me.txtInterval.Focus()
             Return False
+        ElseIf Not FitsInteger(Me.txtInterval.Text.Trim) Then
+            Me.tssCustomRate.Text = "Interval is out of range"
+            Me.txtInterval.SelectAll()
+            Me.txtInterval.Focus()
+            Return False
         Else
             ' Reached only when every required box has passed, so btnOK_Click converts without
             ' further checks.
             Return True
         End If
 
+    End Function
+
+    Private Function FitsInteger(ByVal Value As String) As Boolean
+        Try
+            Dim Converted As Integer = CInt(Value)
+            Return True
+        Catch ex As OverflowException
+            Return False
+        End Try
     End Function
 
 #End Region
