@@ -385,14 +385,6 @@ Public Class frmExtensionNationalServiceRate
         ' Selections are checked only in Add mode, because in Edit mode the keys come from the
         ' existing rate.
         If CurrentMode = Mode.Add Then
-            ' Extension
-            If SelectedExtension Is Nothing Then
-                tssExtensionNationalServiceRate.Text = "Please select Extension"
-                cboExtension.SelectAll()
-                cboExtension.Focus()
-                Return False
-            End If
-
             ' Site
             If SelectedSite Is Nothing Then
                 tssExtensionNationalServiceRate.Text = "Please select Site"
@@ -405,6 +397,14 @@ Public Class frmExtensionNationalServiceRate
                 tssExtensionNationalServiceRate.Text = "Please select Client"
                 cboClient.SelectAll()
                 cboClient.Focus()
+                Return False
+            End If
+
+            ' Extension
+            If SelectedExtension Is Nothing Then
+                tssExtensionNationalServiceRate.Text = "Please select Extension"
+                cboExtension.SelectAll()
+                cboExtension.Focus()
                 Return False
             End If
 
