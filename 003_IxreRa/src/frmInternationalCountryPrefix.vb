@@ -236,11 +236,12 @@ Public Class frmInternationalCountryPrefix
             If txtCityPrefix.Text.Trim.Length <= 0 Then
                 theSystem.AddRegionPrefix(SelectedISOCountry, SelectedBillingType, txtCountryPrefix.Text.Trim)
             Else
-                theSystem.GetRegionPrefix(txtCountryPrefix.Text).AddAreaPrefix(SelectedArea, txtCityPrefix.Text.Trim)
+                theSystem.GetRegionPrefix(txtCountryPrefix.Text.Trim).AddAreaPrefix(SelectedArea, txtCityPrefix.Text.Trim)
             End If
         Else
             ' A region prefix takes the billing type and country, an area prefix the area.
-            ' ValidateEntry has already ensured that a billing type is selected.
+            ' ValidateEntry has already ensured that a billing type and a country or area are
+            ' selected.
             If MyAreaPrefix Is Nothing Then
                 MyRegionPrefix.BillingTypeID = SelectedBillingType.BillingTypeID
                 MyRegionPrefix.ISOCountryCode = SelectedISOCountry.ISOCountryCode
@@ -252,10 +253,10 @@ Public Class frmInternationalCountryPrefix
         Dispose()
     End Sub
 
-    Private Sub txtCountryPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountryPrefix.KeyPress
-        ' KeyPress fires before the typed character reaches Text, so this checks the text as it
-        ' was before the keystroke. The key is not blocked; only the status message changes.
-        If Not IsNumeric(txtCountryPrefix.Text.Trim) Then
+    Private Sub txtCountryPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCountryPrefix.KeyUp
+        ' KeyUp fires after the typed character reaches Text, so this checks the text as it is
+        ' after the keystroke. The key is not blocked; only the status message changes.
+        If txtCountryPrefix.Text.Trim.Length > 0 AndAlso Not IsNumeric(txtCountryPrefix.Text.Trim) Then
             tssInternationalCountryPrefix.Text = "Country Prefix must be numberic only"
             txtCountryPrefix.SelectAll()
             txtCountryPrefix.Focus()
@@ -264,8 +265,8 @@ Public Class frmInternationalCountryPrefix
         End If
     End Sub
 
-    Private Sub txtCityPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCityPrefix.KeyPress
-        If Not IsNumeric(txtCityPrefix.Text.Trim) Then
+    Private Sub txtCityPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCityPrefix.KeyUp
+        If txtCityPrefix.Text.Trim.Length > 0 AndAlso Not IsNumeric(txtCityPrefix.Text.Trim) Then
             tssInternationalCountryPrefix.Text = "City/Mobile Prefix must be numberic or * or # only"
             txtCityPrefix.SelectAll()
             txtCityPrefix.Focus()
@@ -296,6 +297,13 @@ Public Class frmInternationalCountryPrefix
                     ' city prefix is given, the region prefix is expected to exist already.
                     If Not theSystem.GetRegionPrefix(txtCountryPrefix.Text.Trim) Is Nothing Then
                         tssInternationalCountryPrefix.Text = "This Region Prefix is already existed"
+                        txtCountryPrefix.SelectAll()
+                        txtCountryPrefix.Focus()
+                        Return False
+                    End If
+                Else
+                    If theSystem.GetRegionPrefix(txtCountryPrefix.Text.Trim) Is Nothing Then
+                        tssInternationalCountryPrefix.Text = "This Region Prefix does not exist"
                         txtCountryPrefix.SelectAll()
                         txtCountryPrefix.Focus()
                         Return False
@@ -339,6 +347,18 @@ Public Class frmInternationalCountryPrefix
                     Return False
                 End If
             End If
+        End If
+        ' A region prefix needs its country, and an area prefix being edited needs its area.
+        If MyAreaPrefix Is Nothing AndAlso txtCityPrefix.Text.Trim.Length <= 0 AndAlso SelectedISOCountry Is Nothing Then
+            tssInternationalCountryPrefix.Text = "Please Select ISO Country"
+            cboISOCountry.SelectAll()
+            cboISOCountry.Focus()
+            Return False
+        ElseIf Not MyAreaPrefix Is Nothing AndAlso SelectedArea Is Nothing Then
+            tssInternationalCountryPrefix.Text = "Area cannot be blank"
+            cboArea.SelectAll()
+            cboArea.Focus()
+            Return False
         End If
         Return True
     End Function
