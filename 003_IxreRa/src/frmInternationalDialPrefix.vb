@@ -87,9 +87,9 @@ Public Class frmInternationalDialPrefix
     End Sub
 
     ''' <summary>
-    ''' KeyPress fires before the pressed key reaches Text, so this checks the text typed so far.
+    ''' KeyUp fires after the pressed key reaches Text, so this checks the text typed so far.
     ''' </summary>
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
+    Private Sub txtPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPrefix.KeyUp
         If CheckPrefix(txtPrefix.Text.Trim()) Then
             tssInternationalDialPrefix.Text = String.Empty
         Else
