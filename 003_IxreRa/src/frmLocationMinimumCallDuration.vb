@@ -209,8 +209,8 @@ Public Class frmLocationMinimumCallDuration
             Return False
         End If
 
-        If Not IsNumeric(Me.txtMinCallDuration.Text.Trim) Then
-            Me.tssLocationMinimumCallDuration.Text = "Min. Call Duration must be numeric"
+        If Not IsNumeric(Me.txtMinCallDuration.Text.Trim) OrElse CDbl(Me.txtMinCallDuration.Text.Trim) <> Math.Floor(CDbl(Me.txtMinCallDuration.Text.Trim)) Then
+            Me.tssLocationMinimumCallDuration.Text = "Min. Call Duration must be a whole number"
             Me.txtMinCallDuration.SelectAll()
             Me.txtMinCallDuration.Focus()
             Return False
