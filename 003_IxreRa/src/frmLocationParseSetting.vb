@@ -151,8 +151,8 @@ Public Class frmLocationParseSetting
                 ' No separate save call is made here. The changes go onto the object held in
                 ' _LocationParseSetting.
                 With Me.MyLocationParseSetting
-                    .CCMLocationCode = Me.txtCCMLocationCode.Text.Trim
                     .ExtentionLength = CByte(Me.txtExtensionLength.Text.Trim)
+                    .CCMLocationCode = Me.txtCCMLocationCode.Text.Trim
                     .AccountCodePrefix = Me.txtAccountCodePrefix.Text.Trim
                     If Me.cboFilterZeroDuration.SelectedIndex = 0 Then
                         .FilterZeroDurations = True
@@ -187,11 +187,11 @@ Public Class frmLocationParseSetting
     End Sub
 
     ''' <summary>
-    ''' This only sets or clears the status message. The key is never blocked, because e.Handled is
-    ''' left unchanged.
+    ''' This only sets or clears the status message, after the key has reached the text. The key is
+    ''' never blocked.
     ''' </summary>
-    Private Sub txtExtentionLength_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtExtensionLength.KeyPress
-        If IsNumeric(Me.txtExtensionLength.Text.Trim) Then
+    Private Sub txtExtentionLength_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtExtensionLength.KeyUp
+        If Me.txtExtensionLength.Text.Trim.Length <= 0 OrElse IsNumeric(Me.txtExtensionLength.Text.Trim) Then
             Me.tssSelectLocationParseSetting.Text = String.Empty
         Else
             Me.tssSelectLocationParseSetting.Text = "Extension Length must be numeric"
