@@ -118,7 +118,6 @@ Public Class frmLogin
                 LoadTextLine(ex.Message)
                 ResetLoginForm()
             End If
-            LoadTextLine(ex.Message)
             Return False
         End Try
         Return True
