@@ -18,7 +18,11 @@ Public Class frmNationalPrefix
             If cboNationalCallType.SelectedIndex > 0 Then
                 ' Item 0 is the "- Please Select -" placeholder, so combo index 1 maps to list
                 ' index 0.
-                Return CType(theSystem.NationalCallTypes(cboNationalCallType.SelectedIndex - 1), NationalCallType)
+                If Me.CurrentMode = frmNationalPrefix.Mode.Edit Then
+                    Return CType(MyNationalPrefix.Location.City.Country.NationalCallTypes(cboNationalCallType.SelectedIndex - 1), NationalCallType)
+                Else
+                    Return CType(theSystem.CurrentLocation.City.Country.NationalCallTypes(cboNationalCallType.SelectedIndex - 1), NationalCallType)
+                End If
             Else
                 Return Nothing
             End If
