@@ -76,7 +76,7 @@ Public Class frmNationalServicePrefix
 
         If CurrentMode = Mode.Add Then
             ' ValidateEntry has already ensured a service is selected in Add mode.
-            theSystem.CurrentLocation.City.Country.AddNationalServicePrifix(SelectedNationalService.NationalServiceID, txtPrefix.Text.Trim, txtName.Text)
+            theSystem.CurrentLocation.City.Country.AddNationalServicePrifix(SelectedNationalService.NationalServiceID, txtPrefix.Text.Trim, txtName.Text.Trim)
         Else
             ' Only the name changes; the prefix and national service stay as they were.
             MyNationalServicePrefix.Name = txtName.Text.Trim
@@ -87,11 +87,11 @@ Public Class frmNationalServicePrefix
 
     End Sub
     ''' <summary>
-    ''' KeyPress fires before the typed character reaches Text, so this checks the text as it was
-    ''' before the key. It only sets the status message and never blocks the key.
+    ''' KeyUp fires after the typed character reaches Text, so this checks the text as it is
+    ''' after the key. It only sets the status message and never blocks the key.
     ''' </summary>
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
-        If IsNumeric(txtPrefix.Text.Trim) = False Then
+    Private Sub txtPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPrefix.KeyUp
+        If txtPrefix.Text.Trim.Length > 0 AndAlso IsNumeric(txtPrefix.Text.Trim) = False Then
             tssNationalServicePrefix.Text = "Prefix must be numberic"
             txtPrefix.SelectAll()
             txtPrefix.Focus()
