@@ -68,10 +68,10 @@ Public Class frmObretroPrefix
     End Sub
 
     ''' <summary>
-    ''' KeyPress fires before the typed character reaches Text, so this checks the prefix as it
-    ''' stood before the key.
+    ''' KeyUp fires after the typed character reaches Text, so this checks the prefix as it
+    ''' stands after the key.
     ''' </summary>
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
+    Private Sub txtPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPrefix.KeyUp
         If Not CheckPrefix(txtPrefix.Text.Trim) Then
             tssObretroPrefix.Text = "Prefix must be numberic or * or # only"
             txtPrefix.SelectAll()
