@@ -200,6 +200,12 @@ Public Class frmRegionPrefix
             End If
         End If
 
+        If Me.SelectedISOCountry Is Nothing Then
+            Me.tssRegionPrefix.Text = "Please Select Country"
+            Me.cboISOCountry.Focus()
+            Return False
+        End If
+
         Return True
     End Function
 #End Region
