@@ -134,6 +134,7 @@ Public Class frmSelectCallCharge
         If cboClient.Items.Count > 0 Then
             If MyClient Is Nothing = False Then
                 cboClient.SelectedItem = MyClient.CompanyName
+                If cboClient.SelectedIndex < 0 Then cboClient.SelectedIndex = 0
             Else
                 cboClient.SelectedIndex = 0
             End If
@@ -153,6 +154,7 @@ Public Class frmSelectCallCharge
 
             If MyExtension Is Nothing = False Then
                 cboExtension.SelectedItem = MyExtension
+                If cboExtension.SelectedIndex < 0 Then cboExtension.SelectedIndex = 0
             Else
                 cboExtension.SelectedIndex = 0
             End If
