@@ -128,8 +128,8 @@ Public Class frmSelectClientLocationServiceRate
         LoadLocationService()
         LoadObretroPrefix()
         LoadTimeBandType()
-        LoadDataView()
         tssSelectClientLocationServiceRate.Text = String.Empty
+        LoadDataView()
         ' Handlers are attached only after every list is filled and reset to index 0. Otherwise
         ' each reset would rebuild the grid, and a site change would fire during loading.
         AddHandler cboSite.SelectedIndexChanged, AddressOf cboSite_SelectedIndexChanged
