@@ -105,7 +105,8 @@ Public Class frmSelectExtensionCallCharge
         If cboClient.Items.Count > 0 Then
             If MyClient IsNot Nothing Then
                 cboClient.SelectedItem = MyClient.CompanyName
-            Else
+            End If
+            If cboClient.SelectedIndex < 0 Then
                 cboClient.SelectedIndex = 0
             End If
         End If
