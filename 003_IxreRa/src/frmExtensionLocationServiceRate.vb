@@ -393,14 +393,6 @@ Public Class frmExtensionLocationServiceRate
     Private Function ValidateEntry() As Boolean
 
         If CurrentMode = Mode.Add Then
-            ' SelectedExtension is Nothing whenever the site or client is unselected, so this
-            ' message appears before the site and client messages.
-            If Me.SelectedExtension Is Nothing Then
-                Me.tssExtensionLocationServiceRate.Text = "Please select Extension"
-                cboExtension.SelectAll()
-                cboExtension.Focus()
-                Return False
-            End If
             If Me.SelectedSite Is Nothing Then
                 Me.tssExtensionLocationServiceRate.Text = "Please select Site"
                 cboSite.SelectAll()
@@ -411,6 +403,12 @@ Public Class frmExtensionLocationServiceRate
                 Me.tssExtensionLocationServiceRate.Text = "Please select Client"
                 cboClient.SelectAll()
                 cboClient.Focus()
+                Return False
+            End If
+            If Me.SelectedExtension Is Nothing Then
+                Me.tssExtensionLocationServiceRate.Text = "Please select Extension"
+                cboExtension.SelectAll()
+                cboExtension.Focus()
                 Return False
             End If
             If Me.SelectedLocationService Is Nothing Then

@@ -365,16 +365,6 @@ Public Class frmExtensionNationalRate
 
     Private Function ValidateEntry() As Boolean
         If CurrentMode = Mode.Add Then
-            ' SelectedExtension is Nothing whenever site or client is unset, so this check is
-            ' reached first in those cases too.
-            If SelectedExtension Is Nothing Then
-                tssExtensionNationalRate.Text = "Please select Extension"
-                cboExtension.SelectAll()
-                cboExtension.Focus()
-
-                Return False
-            End If
-
             If SelectedSite Is Nothing Then
                 tssExtensionNationalRate.Text = "Please select Site"
                 cboSite.SelectAll()
@@ -387,6 +377,14 @@ Public Class frmExtensionNationalRate
                 tssExtensionNationalRate.Text = "Please select Client"
                 cboClient.SelectAll()
                 cboClient.Focus()
+
+                Return False
+            End If
+
+            If SelectedExtension Is Nothing Then
+                tssExtensionNationalRate.Text = "Please select Extension"
+                cboExtension.SelectAll()
+                cboExtension.Focus()
 
                 Return False
             End If
