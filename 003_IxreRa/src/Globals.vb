@@ -267,6 +267,17 @@ Module Globals
         Return True
     End Function
 
+    Public Function FitsInteger(ByVal Value As String) As Boolean
+        ' A whole number that passes IsNumeric, such as "3000000000", can still be too big for
+        ' CInt; it returns False here instead of throwing OverflowException when it is saved.
+        Try
+            Dim Converted As Integer = CInt(Value)
+            Return True
+        Catch ex As OverflowException
+            Return False
+        End Try
+    End Function
+
     Public Function CheckNumeric(ByVal inputString As String) As Boolean
         Dim tmpStr As String = String.Empty
         ' Every hyphen is removed, so "555-1234" gives "5551234" and returns True, and "-" alone

@@ -391,6 +391,11 @@ Public Class frmAreaRate
             Me.txtUnit.SelectAll()
             Me.txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(Me.txtUnit.Text.Trim) Then
+            Me.tssAreaRate.Text = "Unit is out of range"
+            Me.txtUnit.SelectAll()
+            Me.txtUnit.Focus()
+            Return False
         End If
 
         Return True

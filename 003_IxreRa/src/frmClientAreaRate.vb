@@ -516,6 +516,11 @@ Public Class frmClientAreaRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssAreaRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
         Else
             Return True
         End If

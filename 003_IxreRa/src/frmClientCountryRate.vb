@@ -387,6 +387,11 @@ Public Class frmClientCountryRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssClientCountryRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
         End If
 
         Return True

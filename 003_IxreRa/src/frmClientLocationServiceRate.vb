@@ -408,6 +408,11 @@ Public Class frmClientLocationServiceRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssClientLocationServiceRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
         End If
 
         ' Rate and connection fee are required, unlike the cap.

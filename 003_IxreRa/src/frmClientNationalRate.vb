@@ -376,6 +376,11 @@ Public Class frmClientNationalRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssClientNationalRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
         Else
             Return True
         End If

@@ -395,6 +395,11 @@ Public Class frmClientNationalServiceRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssClientNationalServiceRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
         End If
 
         If txtRate.Text.Trim.Length <= 0 Then

@@ -1019,14 +1019,5 @@ Public Class frmCustomRate
 
     End Function
 
-    Private Function FitsInteger(ByVal Value As String) As Boolean
-        Try
-            Dim Converted As Integer = CInt(Value)
-            Return True
-        Catch ex As OverflowException
-            Return False
-        End Try
-    End Function
-
 #End Region
 End Class

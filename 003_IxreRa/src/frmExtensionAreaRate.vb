@@ -593,6 +593,11 @@ Public Class frmExtensionAreaRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return Nothing
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssAreaRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return Nothing
         End If
 
         Return True

@@ -461,6 +461,11 @@ Public Class frmExtensionLocationServiceRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            Me.tssExtensionLocationServiceRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
         ElseIf txtRate.Text.Trim.Length <= 0 Then
             Me.tssExtensionLocationServiceRate.Text = "Rate cannot be blank"
             txtRate.SelectAll()

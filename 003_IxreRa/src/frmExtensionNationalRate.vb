@@ -491,6 +491,12 @@ Public Class frmExtensionNationalRate
             txtUnit.Focus()
 
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssExtensionNationalRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+
+            Return False
         End If
 
         Return True

@@ -470,6 +470,11 @@ Public Class frmExtensionNationalServiceRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssExtensionNationalServiceRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
         End If
 
         ' Rate

@@ -305,6 +305,11 @@ Public Class frmLocationServiceRate
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssLocationServiceRate.Text = "Unit is out of range"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
         End If
 
         If txtConnectionFee.Text.Trim.Length <= 0 Then

@@ -354,6 +354,11 @@ Public Class frmNationalRate
             Me.txtUnit.SelectAll()
             Me.txtUnit.Focus()
             Return False
+        ElseIf Not FitsInteger(Me.txtUnit.Text.Trim) Then
+            Me.tssNationalRate.Text = "Unit is out of range"
+            Me.txtUnit.SelectAll()
+            Me.txtUnit.Focus()
+            Return False
         End If
 
         Return True
