@@ -197,7 +197,7 @@ Public Class frmAreaPrefix
 
         frmSelectRegionPrefix.Dispose()
     End Sub
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
+    Private Sub txtPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPrefix.KeyUp
         If Not CheckPrefix(txtPrefix.Text.Trim) Then
             Me.tssAreaPrefix.Text = "Prefix must be numberic or * or # only"
             txtPrefix.SelectAll()

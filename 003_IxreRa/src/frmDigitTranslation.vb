@@ -64,10 +64,10 @@ Public Class frmDigitTranslation
     End Sub
 
     ''' <summary>
-    ''' KeyPress fires before the typed character reaches Text, so this checks the text as it stood
-    ''' before the key; the full value is checked again in ValidateEntry.
+    ''' KeyUp fires after the typed character reaches Text, so this checks the text as it stands
+    ''' after the key; the full value is checked again in ValidateEntry.
     ''' </summary>
-    Private Sub txtDigitFrom_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDigitFrom.KeyPress
+    Private Sub txtDigitFrom_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDigitFrom.KeyUp
         If Not CheckPrefix(txtDigitFrom.Text.Trim) Then
             tssDigitTranslation.Text = "Digit From must be numberic or * or # only"
             txtDigitFrom.SelectAll()
@@ -77,7 +77,7 @@ Public Class frmDigitTranslation
         End If
     End Sub
 
-    Private Sub txtDigitTo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDigitTo.KeyPress
+    Private Sub txtDigitTo_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDigitTo.KeyUp
         If Not CheckPrefix(txtDigitTo.Text.Trim) Then
             tssDigitTranslation.Text = "Digit To must be numberic or * or # only"
             txtDigitTo.SelectAll()

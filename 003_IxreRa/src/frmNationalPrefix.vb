@@ -117,9 +117,9 @@ Public Class frmNationalPrefix
         Me.Dispose()
     End Sub
 
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
-        ' KeyPress runs before the typed character reaches the box, so this checks the text as it
-        ' was before the keystroke. The key itself is never blocked; only a message is shown.
+    Private Sub txtPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPrefix.KeyUp
+        ' KeyUp runs after the typed character reaches the box, so this checks the text as it
+        ' is after the keystroke. The key itself is never blocked; only a message is shown.
         If Not CheckPrefix(txtPrefix.Text.Trim) Then
             Me.tssNationalPrefix.Text = "Prefix must be numberic or * or # only"
             txtPrefix.SelectAll()

@@ -153,7 +153,7 @@ Public Class frmRegionPrefix
         Me.Close()
         Me.Dispose()
     End Sub
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
+    Private Sub txtPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPrefix.KeyUp
         ' This only sets the status message; the key is still accepted, and ValidateEntry repeats
         ' the check on OK.
         If Not Globals.CheckPrefix(Me.txtPrefix.Text.Trim) Then
