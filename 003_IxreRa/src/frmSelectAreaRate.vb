@@ -25,6 +25,7 @@ Public Class frmSelectAreaRate
         LoadISOCountry()
         LoadObretroPrefix()
         LoadTimeBandType()
+        tssSelectAreaRate.Text = String.Empty
         LoadDataView()
 
         AddHandler cboISOCountry.SelectedIndexChanged, AddressOf cboISOCountry_SelectedIndexChanged
@@ -33,8 +34,6 @@ Public Class frmSelectAreaRate
         AddHandler cboArea.SelectedIndexChanged, AddressOf cboArea_SelectedIndexChanged
         AddHandler cboObretroPrefix.SelectedIndexChanged, AddressOf cboObretroPrefix_SelectedIndexChanged
         AddHandler cboTimeBandType.SelectedIndexChanged, AddressOf cboTimeBandType_SelectedIndexChanged
-
-        tssSelectAreaRate.Text = String.Empty
 
         Me.Show()
     End Sub

@@ -84,8 +84,8 @@ Public Class frmSelectClientBillingTypeMarkUp
         LoadBillingType()
         LoadObretroPrefix()
         cboSearchBy.SelectedIndex = 0
-        LoadDataView()
         tssSelectClientBillingTypeMarkUp.Text = String.Empty
+        LoadDataView()
 
         ' The handlers are attached only after the combos are filled and reset to index 0. This
         ' way the initial loading does not trigger a LoadDataView per combo, and the grid is

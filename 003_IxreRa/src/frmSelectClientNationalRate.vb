@@ -93,8 +93,8 @@ Public Class frmSelectClientNationalRate
         LoadNationalCallType()
         LoadObretroPrefix()
         LoadTimeBandType()
-        LoadDataView()
         tssSelectClientNationalRate.Text = String.Empty
+        LoadDataView()
 
         ' The handlers are attached after the combos are filled and set to index 0. Otherwise each
         ' load would trigger its own refresh of the view.
