@@ -54,6 +54,14 @@ Public Class ExtensionAllocationView
         _OriginalTable = MyZALDEZOData.tblExtensionAllocation
         Call LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are copied into the view table.
     ''' </summary>
@@ -63,6 +71,14 @@ Public Class ExtensionAllocationView
         ElseIf e.Action = DataRowAction.Change Then
             Call UpdateRow(e.Row)
         End If
+    End Sub
+    ''' <summary>
+    ''' A deleted allocation (Reload extension allocation deletes them all) leaves the view table.
+    ''' </summary>
+    Private Sub _OriginalTable_tblExtensionAllocationRowDeleting(ByVal sender As Object, ByVal e As LordaNor.CBSDataSet.tblExtensionAllocationRowChangeEvent) Handles _OriginalTable.tblExtensionAllocationRowDeleting
+        For Each nRow As CBSDataSetView.tblExtensionAllocationViewRow In _SourceTable.Select
+            If nRow.REfNo = e.Row.RefNo Then _SourceTable.Rows.Remove(nRow)
+        Next
     End Sub
     ''' <summary>
     ''' A parent client allocation row, with its site row, must exist because SiteName, ClientCode
