@@ -179,12 +179,12 @@ Partial Public Class CBSDataSetView
             Me.columnPackageName = New Global.System.Data.DataColumn("PackageName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPackageName)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnBillingTypeID, Me.columnObretroPrefix}, true))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnPackageID}, false))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnPackageID, Me.columnLocationCode, Me.columnBillingTypeID, Me.columnObretroPrefix}, false))
             Me.columnLocationCode.AllowDBNull = false
             Me.columnBillingTypeID.AllowDBNull = false
             Me.columnObretroPrefix.AllowDBNull = false
             Me.columnPackageID.AllowDBNull = false
-            Me.columnPackageID.Unique = true
+            Me.columnPackageID.Unique = false
             Me.columnPackageName.AllowDBNull = false
             Me.columnPackageName.MaxLength = 100
         End Sub

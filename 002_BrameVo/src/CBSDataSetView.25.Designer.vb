@@ -114,7 +114,7 @@ Partial Public Class CBSDataSetView
             Me.columnCapAmount = New Global.System.Data.DataColumn("CapAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCapAmount)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnDialNumber, Me.columnTimeBandTypeID, Me.columnObretroPrefix}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint111", New Global.System.Data.DataColumn() {Me.columnPackageID}, false))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint111", New Global.System.Data.DataColumn() {Me.columnPackageID, Me.columnLocationCode, Me.columnDialNumber, Me.columnTimeBandTypeID, Me.columnObretroPrefix}, false))
             Me.columnConnectionFee.AllowDBNull = false
             Me.columnLocationServiceName.Caption = "NationalCallTypeName"
             Me.columnLocationCode.AllowDBNull = false
@@ -127,7 +127,7 @@ Partial Public Class CBSDataSetView
             Me.columnUnit.AllowDBNull = false
             Me.columnRate.AllowDBNull = false
             Me.columnPackageID.AllowDBNull = false
-            Me.columnPackageID.Unique = true
+            Me.columnPackageID.Unique = false
             Me.columnPackageName.AllowDBNull = false
             Me.columnPackageName.MaxLength = 100
         End Sub

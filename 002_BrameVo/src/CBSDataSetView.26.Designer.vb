@@ -39,7 +39,6 @@ Partial Public Class CBSDataSetView
             MyBase.Columns.Add(Me.columnAreaID)
             Me.columnAreaName = New Global.System.Data.DataColumn("AreaName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAreaName)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint111", New Global.System.Data.DataColumn() {Me.columnPackageID}, false))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnPackageID, Me.columnObretroPrefix, Me.columnTimeBandTypeID, Me.columnAreaID}, true))
             Me.columnLocationCode.AllowDBNull = false
             Me.columnLocationCode.MaxLength = 3
@@ -50,7 +49,7 @@ Partial Public Class CBSDataSetView
             Me.columnObretroPrefix.MaxLength = 5
             Me.columnTimeBandTypeID.AllowDBNull = false
             Me.columnPackageID.AllowDBNull = false
-            Me.columnPackageID.Unique = true
+            Me.columnPackageID.Unique = false
             Me.columnPackageName.AllowDBNull = false
             Me.columnPackageName.MaxLength = 100
             Me.columnAreaID.AllowDBNull = false
@@ -460,7 +459,7 @@ Partial Public Class CBSDataSetView
             MyBase.Columns.Add(Me.columnPackageName)
             Me.columnCapAmount = New Global.System.Data.DataColumn("CapAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCapAmount)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint111", New Global.System.Data.DataColumn() {Me.columnPackageID}, false))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint111", New Global.System.Data.DataColumn() {Me.columnPackageID, Me.columnLocationCode, Me.columnNationalServiceID, Me.columnTimeBandTypeID, Me.columnObretroPrefix}, false))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnTimeBandTypeID, Me.columnObretroPrefix}, false))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint11", New Global.System.Data.DataColumn() {Me.columnNationalServiceID}, false))
             Me.columnNationalServiceID.AutoIncrement = true
@@ -476,7 +475,7 @@ Partial Public Class CBSDataSetView
             Me.columnLocationCode.AllowDBNull = false
             Me.columnLocationCode.MaxLength = 3
             Me.columnPackageID.AllowDBNull = false
-            Me.columnPackageID.Unique = true
+            Me.columnPackageID.Unique = false
             Me.columnPackageName.AllowDBNull = false
             Me.columnPackageName.MaxLength = 100
         End Sub
