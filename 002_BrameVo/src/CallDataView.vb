@@ -23,6 +23,13 @@ Public Class CallDataView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are acted on. Any other action leaves the view table as it is.
     ''' </summary>

@@ -418,6 +418,14 @@ Public Class ClientAreaRateView
         _OriginalTable = MyZALDEZOData.tblClientAreaRate
         LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change are copied into the view. Any other row action leaves the view rows
     ''' as they are.

@@ -92,6 +92,14 @@ Public Class ClientBillingTypeMarkUpView
         _OriginalTable = MyZALDEZOData.tblClientBillingTypeMarkup
         LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblClientBillingTypeMarkupRowChanged( _
         ByVal sender As Object, ByVal e As CBSDataSet.tblClientBillingTypeMarkupRowChangeEvent) _
         Handles _OriginalTable.tblClientBillingTypeMarkupRowChanged

@@ -70,6 +70,14 @@ Public Class ClientCallCapPlanView
         _OriginalTable = MyZALDEZOData.tblClientCallCapPlan
         LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblClientCallCapPlanRowChanged( _
         ByVal sender As Object, ByVal e As CBSDataSet.tblClientCallCapPlanRowChangeEvent) _
         Handles _OriginalTable.tblClientCallCapPlanRowChanged

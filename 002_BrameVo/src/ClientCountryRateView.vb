@@ -105,6 +105,13 @@ Public Class ClientCountryRateView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #Region "OriginalTable Event Handles"
     Private Sub _OriginalTable_tblClientCountryRateRowChanged(ByVal sender As Object, ByVal e As tblClientCountryRateRowChangeEvent) Handles _OriginalTable.tblClientCountryRateRowChanged
         ' Only Add and Change are mirrored. Any other row action leaves the view rows as they are.

@@ -71,6 +71,13 @@ Public Class ClientGroupDiscountView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #Region "OriginalTable Event Handles"
     Private Sub _OriginalTable_tblClientGroupDiscountRowChanged(ByVal sender As Object, ByVal e As tblClientGroupDiscountRowChangeEvent) Handles _OriginalTable.tblClientGroupDiscountRowChanged
         ' Only Add and Change are mirrored into the view.

@@ -115,6 +115,13 @@ Public Class ClientLocationServiceRateView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions reach the view table. Delete, commit and rollback fall through
     ''' both branches.

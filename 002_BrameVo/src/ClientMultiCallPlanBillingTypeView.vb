@@ -79,6 +79,13 @@ Public Class ClientMultiCallPlanBillingTypeView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are passed on. Delete, commit and rollback fall through both
     ''' branches.

@@ -46,6 +46,14 @@ Public Class CountryRateView
         _OriginalTable = MyZALDEZOData.tblCountryRate
         Call LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are copied into the view table. Every other action leaves it as
     ''' it is.

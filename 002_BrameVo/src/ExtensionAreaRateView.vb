@@ -104,6 +104,14 @@ Public Class ExtensionAreaRateView
 
         LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblExtensionAreaRateRowChanged(ByVal sender As Object, ByVal e As tblExtensionAreaRateRowChangeEvent) Handles _OriginalTable.tblExtensionAreaRateRowChanged
 
         ' Any other action, such as Delete, Commit or Rollback, leaves the copy untouched.

@@ -85,6 +85,14 @@ Public Class ExtensionBillingTypeMarkUpView
 
         LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblExtensionBillingTypeMarkupRowChanged(ByVal sender As Object, ByVal e As tblExtensionBillingTypeMarkupRowChangeEvent) Handles _OriginalTable.tblExtensionBillingTypeMarkupRowChanged
 
         ' Other row actions, including Delete, are not mirrored into the copy.

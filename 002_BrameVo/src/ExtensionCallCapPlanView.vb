@@ -45,6 +45,13 @@ Public Class ExtensionCallCapPlanView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are mirrored. Any other action, such as Delete, leaves the
     ''' view table as it is.

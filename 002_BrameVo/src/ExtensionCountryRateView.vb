@@ -120,6 +120,13 @@ Public Class ExtensionCountryRateView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change are mirrored into the view table; other actions leave it unchanged.
     ''' </summary>

@@ -133,6 +133,14 @@ Public Class ExtensionLocationServiceRateView
         Me._OriginalTable = Globals.MyZALDEZOData.tblExtensionLocationServiceRate
         Call Me.LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region " Events "

@@ -90,6 +90,14 @@ Public Class ExtensionMultiCallPlanBillingTypeView
         Me._OriginalTable = Globals.MyZALDEZOData.tblExtensionMultiCallPlanBillingType
         Call Me.LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region " Events "

@@ -111,6 +111,13 @@ Public Class ExtensionNationalRateView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions reach the copy. Every other action is ignored here.
     ''' </summary>

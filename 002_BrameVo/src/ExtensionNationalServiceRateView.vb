@@ -121,6 +121,13 @@ Public Class ExtensionNationalServiceRateView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblExtensionNationalServiceRateRowChanged(ByVal sender As System.Object, ByVal e As LordaNor.CBSDataSet.tblExtensionNationalServiceRateRowChangeEvent) Handles _OriginalTable.tblExtensionNationalServiceRateRowChanged
 
         ' Only added and changed source rows are copied across. Other actions leave the view table

@@ -82,6 +82,14 @@ Public Class InternationalCountryPrefixView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTableRegionPrefix = Nothing
+            _OriginalTableAreaPrefix = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblRegionPrefixRowChanged(ByVal sender As System.Object, ByVal e As LordaNor.CBSDataSet.tblRegionPrefixRowChangeEvent) Handles _OriginalTableRegionPrefix.tblRegionPrefixRowChanged
         ' Only added and changed region prefixes are copied across.
         If e.Action = DataRowAction.Add Then

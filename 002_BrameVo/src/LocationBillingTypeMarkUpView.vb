@@ -70,6 +70,13 @@ Public Class LocationBillingTypeMarkUpView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 
     Private Sub _OriginalTable_tblLocationBillingTypeMarkupRowChanged(ByVal sender As Object, ByVal e As tblLocationBillingTypeMarkupRowChangeEvent) Handles _OriginalTable.tblLocationBillingTypeMarkupRowChanged
 

@@ -33,6 +33,13 @@ Public Class LocationGlobalDialDiscountView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblGlobalDialDiscountRowChanged(ByVal sender As Object, ByVal e As tblGlobalDialDiscountRowChangeEvent) Handles _OriginalTable.tblGlobalDialDiscountRowChanged
 
         ' Only additions and changes are mirrored; other row actions leave the copy unchanged.

@@ -40,6 +40,13 @@ Public Class LocationMinimumCallChargeView
         Call LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are mirrored; any other action leaves the copy as it is.
     ''' </summary>

@@ -60,6 +60,13 @@ Public Class MELDATIXClientView
         Me.LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 
     ''' <summary>
     ''' Every client row needs its client type parent row, or reading Description fails.

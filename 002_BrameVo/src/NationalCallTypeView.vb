@@ -55,6 +55,12 @@ Public Class NationalCallTypeView
         _OriginalTable = MyZALDEZOData.tblNationalCallType
         Me.LoadTable()
     End Sub
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
 #Region "Table Event Handlers"
     Private Sub _OriginalTable_tblNationalCallTypeRowChanged(ByVal sender As Object, ByVal e As CBSDataSet.tblNationalCallTypeRowChangeEvent) Handles _OriginalTable.tblNationalCallTypeRowChanged
         ' Only Add and Change are mirrored. Other actions, such as the Commit raised by

@@ -50,6 +50,12 @@ Public Class NationalPrefixView
         _OriginalTable = MyZALDEZOData.tblNationalPrefix
         Me.LoadTable()
     End Sub
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
 #Region "Table Event Handlers"
     Private Sub _OriginalTable_tblNationalPrefixRowChanged(ByVal sender As Object, ByVal e As CBSDataSet.tblNationalPrefixRowChangeEvent) Handles _OriginalTable.tblNationalPrefixRowChanged
         ' Only Add and Change are mirrored; other actions leave the list as it is.

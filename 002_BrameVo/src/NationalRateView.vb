@@ -52,6 +52,13 @@ Public Class NationalRateView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblNationalRateRowChanged(ByVal sender As System.Object, ByVal e As LordaNor.CBSDataSet.tblNationalRateRowChangeEvent) Handles _OriginalTable.tblNationalRateRowChanged
         ' Only added and changed master rows are mirrored. Any other action leaves the copy as it
         ' is.

@@ -64,6 +64,13 @@ Public Class NationalServicePrefixView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblNationalServicePrefixRowChanged(ByVal sender As System.Object, ByVal e As LordaNor.CBSDataSet.tblNationalServicePrefixRowChangeEvent) Handles _OriginalTable.tblNationalServicePrefixRowChanged
         If e.Action = DataRowAction.Add Then
             AddNewRow(e.Row)

@@ -49,6 +49,13 @@ Public Class NationalServiceRateView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblNationalServiceRateRowChanged(ByVal sender As System.Object, ByVal e As LordaNor.CBSDataSet.tblNationalServiceRateRowChangeEvent) Handles _OriginalTable.tblNationalServiceRateRowChanged
         ' Only added and changed master rows are mirrored. Other actions leave the copy unchanged.
         If e.Action = DataRowAction.Add Then

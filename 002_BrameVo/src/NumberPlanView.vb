@@ -94,6 +94,17 @@ Public Class NumberPlanView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTableRegionPrefix = Nothing
+            _OriginalTableAreaPrefix = Nothing
+            _OriginalTableNationalPrefix = Nothing
+            _OriginalTableNationalServicePrefix = Nothing
+            _OriginalTableLocationService = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblRegionPrefixRowChanged(ByVal sender As Object, ByVal e As LordaNor.CBSDataSet.tblRegionPrefixRowChangeEvent) Handles _OriginalTableRegionPrefix.tblRegionPrefixRowChanged
         ' Only Add and Change are mirrored. Deletes, rollbacks, commits and other actions
         ' leave the view's rows as they are. The other four handlers follow the same rule.

@@ -98,6 +98,12 @@ Public Class PackageBillingTypeMarkUpView
         _OriginalTable = MyZALDEZOData.tblPackageBillingTypeMarkup
         Me.LoadTable()
     End Sub
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
     ''' <summary>
     ''' Only Add and Change reach the copy, and other row actions leave it as it is.
     ''' </summary>

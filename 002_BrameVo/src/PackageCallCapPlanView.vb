@@ -86,6 +86,13 @@ Public Class PackageCallCapPlanView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblPackageCallCapPlanRowChanged(ByVal sender As Object, ByVal e As CBSDataSet.tblPackageCallCapPlanRowChangeEvent) Handles _OriginalTable.tblPackageCallCapPlanRowChanged
         ' Only additions and edits are mirrored. Any other action leaves the view table as it is.
         If e.Action = DataRowAction.Add Then

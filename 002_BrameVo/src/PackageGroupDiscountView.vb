@@ -86,6 +86,13 @@ Public Class PackageGroupDiscountView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblPackageGroupDiscountRowChanged(ByVal sender As Object, ByVal e As CBSDataSet.tblPackageGroupDiscountRowChangeEvent) Handles _OriginalTable.tblPackageGroupDiscountRowChanged
         ' Only additions and edits are mirrored. Any other action leaves the view table as it is.
         If e.Action = DataRowAction.Add Then

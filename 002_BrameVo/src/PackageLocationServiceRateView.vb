@@ -98,6 +98,13 @@ Public Class PackageLocationServiceRateView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblPackageLocationServiceRateRowChanged(ByVal sender As Object, ByVal e As CBSDataSet.tblPackageLocationServiceRateRowChangeEvent) Handles _OriginalTable.tblPackageLocationServiceRateRowChanged
         ' Only additions and edits are mirrored. Any other action leaves the view table as it is.
         If e.Action = DataRowAction.Add Then

@@ -124,6 +124,13 @@ Public Class PackageMultiCallPlanBillingTypeView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region " Private Event "

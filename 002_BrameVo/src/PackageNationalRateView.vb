@@ -114,6 +114,13 @@ Public Class PackageNationalRateView
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region " Private Event "

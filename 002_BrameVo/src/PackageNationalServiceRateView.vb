@@ -96,6 +96,13 @@ Public Class PackageNationalServiceRateView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblPackageNationalServiceRateRowChanged(ByVal sender As Object, ByVal e As LordaNor.CBSDataSet.tblPackageNationalServiceRateRowChangeEvent) Handles _OriginalTable.tblPackageNationalServiceRateRowChanged
         ' Only Add and Change are mirrored. AcceptChanges on the source raises RowChanged with
         ' Commit, and ignoring it keeps rows from being added twice.

@@ -71,6 +71,13 @@ Public Class RegionPrefixView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblRegionPrefixRowChanged(ByVal sender As Object, ByVal e As LordaNor.CBSDataSet.tblRegionPrefixRowChangeEvent) Handles _OriginalTable.tblRegionPrefixRowChanged
         ' Only Add and Change are mirrored. Commit events raised by AcceptChanges on the source
         ' are ignored, so rows are not added twice.

@@ -77,6 +77,13 @@ Public Class TimeBandView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub _OriginalTable_tblTimeBandRowChanged(ByVal sender As Object, ByVal e As LordaNor.CBSDataSet.tblTimeBandRowChangeEvent) Handles _OriginalTable.tblTimeBandRowChanged
         ' Only Add and Change are mirrored. Commit events from AcceptChanges on the source are
         ' ignored so rows are not duplicated.
