@@ -50,6 +50,23 @@ Public Class CallChargeJobsTests
     End Sub
 
     <Fact>
+    Public Sub ParseWithNoPilotPointBillsEveryCall()
+        Dim theSystem As New ZALDEZOSystem("admin")
+        Dim setting As LocationParseSetting = theSystem.CurrentLocation.GetLocationParseSetting
+        Dim pilotPoint As String = setting.PilotPoint
+        setting.PilotPoint = ""
+        Try
+            theSystem.ParseCallData()
+            Dim calls As CallDataView = theSystem.GetAllCallData
+            calls.RefreshFilter()
+            ' No record has a last redirect number, so none is held back as a pilot point call.
+            Assert.Equal(11, calls.Count)
+        Finally
+            setting.PilotPoint = pilotPoint
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CalculatePricesACallByItsExtensionRateTimeBandAndMarkup()
         Dim theSystem As ZALDEZOSystem = Calculated()
         ' Record 2: extension 2002 dials mobile 0412345678 on Wednesday 14:00 for 65 s. Peak band
@@ -191,9 +208,19 @@ Public Class CallChargeJobsTests
             Assert.Equal(3.097D, CDec(client.lblTotalAmount.Text))
             client.btnShow.PerformClick()
             Assert.Equal("No of Call Charge: 4", Opened(Of IxreRa.frmSelectCallCharge)().tssSelectCallCharge.Text)
+            ' Another site: Acme is not among its clients, so the client falls back to all and the grid follows the site.
+            Dim charges As IxreRa.frmSelectCallCharge = Opened(Of IxreRa.frmSelectCallCharge)()
+            Pick(charges.cboSite, "North Sydney Level 11")
+            Assert.Equal(0, charges.cboClient.SelectedIndex)
+            Assert.Equal("No of Call Charge: 2", charges.tssSelectCallCharge.Text)
             client.btnShowAllExtensionCallCharges.PerformClick()
             Dim extensions As IxreRa.frmSelectExtensionCallCharge = Opened(Of IxreRa.frmSelectExtensionCallCharge)()
             Assert.Equal("No of Extension Call Charge: 2", extensions.tssSelectExtensionCallCharge.Text)
+            ' Another site: Acme is not among its clients, so the client falls back to all and the list follows the site.
+            Pick(extensions.cboSite, "North Sydney Level 11")
+            Assert.Equal(0, extensions.cboClient.SelectedIndex)
+            Assert.Equal(1, extensions.cboExtension.Items.Count)
+            Assert.Equal("No of Extension Call Charge: 1", extensions.tssSelectExtensionCallCharge.Text)
             extensions.dgExtensionCallCharge.CurrentCell = extensions.dgExtensionCallCharge.Rows(0).Cells("Extension")
             extensions.btnSelect.PerformClick()
             Assert.Equal(CStr(extensions.dgExtensionCallCharge.CurrentRow.Cells("Extension").Value), Opened(Of IxreRa.frmExtensionCallCharge)().lblExtension.Text)

@@ -287,6 +287,9 @@ Public Class LocationSettingsJobsTests
 
         Dim edit As frmLocationMinimumCallDuration = SelectRow(Of frmLocationMinimumCallDuration)(list.dgLocationMinimumCallDuration, FindRow(list.dgLocationMinimumCallDuration, "ObretroPrefix", prefix.Prefix), list.btnSelect)
         Assert.Equal("10", edit.txtMinCallDuration.Text)
+        edit.txtMinCallDuration.Text = "2.5"
+        edit.btnOK.PerformClick()
+        Assert.Equal("Min. Call Duration must be a whole number", edit.tssLocationMinimumCallDuration.Text)
         edit.txtMinCallDuration.Text = "12"
         edit.btnOK.PerformClick()
 

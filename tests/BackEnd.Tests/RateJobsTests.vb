@@ -254,6 +254,10 @@ Public Class RateJobsTests
         add.btnOK.PerformClick()
         Assert.Equal(count + 1, list.bsExtensionAreaRate.Count)
         Assert.Equal(0.16D, c.GetExtensionAreaRate(key(0), key(1), key(3), key(2)).Rate)
+        ' The added rate shows its country, and a country picked in the list keeps only its rates.
+        Assert.Contains(list.bsExtensionAreaRate.Cast(Of DataRowView), Function(r) CDec(r("Rate")) = 0.16D AndAlso r("ISOCountryName").ToString = key(1).ISOCountry.CountryName)
+        Pick(list.cboISOCountry, "United States")
+        Assert.All(list.bsExtensionAreaRate.Cast(Of DataRowView), Sub(r) Assert.Equal("US", r("ISOCountryCode").ToString))
         list.Close()
     End Sub
 
@@ -387,6 +391,7 @@ Public Class RateJobsTests
         Dim list As New frmSelectClientLocationServiceRate
         list.ShowAddClientLocationServiceRate()
         Dim count As Integer = list.bsClientLocationServiceRate.Count
+        Assert.Equal("No of Area Rates: " & count, list.tssSelectClientLocationServiceRate.Text)
         Assert.True(count >= 1)
 
         SelectFirst(list.dgClientLocationServiceRate, list.btnSelect)
@@ -448,6 +453,11 @@ Public Class RateJobsTests
         list.ShowAddClientAreaRate()
         Dim count As Integer = list.bsClientAreaRate.Count
         Assert.True(count >= 1)
+        ' A country picked in the list keeps only its rates (the seed rate is a United Kingdom one).
+        Pick(list.cboISOCountry, "United States")
+        Assert.All(list.bsClientAreaRate.Cast(Of DataRowView), Sub(r) Assert.Equal("US", CStr(r("ISOCountryCode"))))
+        Assert.True(list.bsClientAreaRate.Count < count)
+        Pick(list.cboISOCountry, "-- Select All --")
 
         SelectFirst(list.dgClientAreaRate, list.btnSelect)
         Dim edit As frmClientAreaRate = Opened(Of frmClientAreaRate)()
@@ -460,6 +470,12 @@ Public Class RateJobsTests
         list.btnAdd.PerformClick()
         Dim add As frmClientAreaRate = Opened(Of frmClientAreaRate)()
         PickOwner(add.cboSite, add.cboClient, Nothing, c, Nothing)
+        ' A country with no areas empties the area list, and OK asks for an area.
+        Pick(add.cboISOCountry, "United Kingdom")
+        Pick(add.cboArea, "London")
+        Pick(add.cboISOCountry, "Worldwide")
+        add.btnOK.PerformClick()
+        Assert.Equal("Please select Area", add.tssAreaRate.Text)
         Pick(add.cboISOCountry, key(0).ISOCountry.CountryName)
         Pick(add.cboArea, key(0).Name)
         Pick(add.cboObretroPrefix, key(1).Name)
@@ -531,6 +547,18 @@ Public Class RateJobsTests
     End Sub
 
     <Fact>
+    Public Sub ExtensionNationalServiceRateListsOnlyItsOwnExtensionsTiers()
+        ' MLV's seed rate of extension 3001 (national service 1, band 1, no prefix) has one tier.
+        Dim c As Client = SeedClient()
+        Dim seed As ExtensionNationalServiceRate = c.GetExtensionNationalServiceRate("3001", 1, 1, "")
+        Assert.Equal(1, seed.GetAllExtensionNationalServiceCustomRate().Count)
+        c.AddExtensionAllocation("3002", New Date(2009, 7, 1), New Date(2009, 7, 1), True)
+        Dim other As ExtensionAllocation = c.DistinctExtensions.Cast(Of ExtensionAllocation).First(Function(x) x.Extension = "3002")
+        c.AddExtensionNationalServiceRate(other, seed.NationalService, seed.ObretroPrefix, seed.TimeBandType, String.Empty, 0D, 0.8D, 60)
+        Assert.Equal(0, c.GetExtensionNationalServiceRate("3002", 1, 1, "").GetAllExtensionNationalServiceCustomRate().Count)
+    End Sub
+
+    <Fact>
     Public Sub CustomTiersAddedToARateAreSavedAndReadBackInOrder()
         Dim c As Client = SeedClient()
         Dim key() As Object = FreeKey(Function(k) c.GetClientNationalRate(k(0), k(2), k(1)) Is Nothing, Globals.theSystem.CurrentLocation.City.Country.NationalCallTypes, ObretroPrefixes, TimeBandTypes)
@@ -574,7 +602,9 @@ Public Class RateJobsTests
                 New String() {"txtUnit", "", "Unit cannot be blank"},
                 New String() {"txtUnit", "7.5", "Unit cannot be a decimal number"},
                 New String() {"txtRate", "abc", "Rate must be numeric"},
-                New String() {"txtInterval", "x", "Interval must be numeric"}}
+                New String() {"txtInterval", "x", "Interval must be numeric"},
+                New String() {"txtUnit", "99999999999", "Unit is out of range"},
+                New String() {"txtInterval", "99999999999", "Interval is out of range"}}
             Dim box As TextBox = DirectCast(form.Controls.Find(entry(0), True)(0), TextBox)
             Dim good As String = box.Text
             If entry(0) <> "txtSequence" Then form.txtSequence.Text = "9"
@@ -630,6 +660,9 @@ Public Class RateJobsTests
         edit.btnOK.PerformClick()
         Assert.Equal("Unit cannot be a decimal number", edit.tssClientNationalRate.Text)
         Assert.Equal(unit, rates.GetClientNationalRate(rates(0)).Unit)
+        edit.txtUnit.Text = "99999999999"
+        edit.btnOK.PerformClick()
+        Assert.Equal("Unit is out of range", edit.tssClientNationalRate.Text)
         edit.Close()
     End Sub
 

@@ -268,6 +268,9 @@ Public Class ToolsJobsTests
         list.btnSelect.PerformClick()
         detail = Opened(Of frmAreaPrefix)()
         Assert.Equal(prefix, detail.lblPrefix.Text)
+        detail.cboArea.SelectedIndex = 0
+        detail.btnOK.PerformClick()
+        Assert.Equal("Area cannot be blank", detail.tssAreaPrefix.Text)
         detail.cboArea.SelectedItem = "London"
         detail.btnOK.PerformClick()
         SelectRow(list.dgAreaPrefix, "AreaPrefix", prefix)
@@ -529,9 +532,15 @@ Public Class ToolsJobsTests
         Dim site As Site = theSystem.CurrentLocation.GetSite("NSM01")
         site.GetClientAllocation("CLI0001").AddExtensionAllocation("2004", New Date(2010, 1, 1), Nothing, True)
 
+        main.ViewExtensionAllocationToolStripMenuItem.PerformClick()
+        Dim open As frmSelectExtensionAllocation = Opened(Of frmSelectExtensionAllocation)()
         _Confirm = "Do you want to reload ExtensionAllocation from MELDATIX?"
         main.ReLoadMELDATIXExtensionAllocationToolStripMenuItem.PerformClick()
         Assert.Null(_Confirm)
+        ' The list left open shows the reloaded allocations only, not the deleted ones beside them.
+        Dim shown As List(Of String) = Column(open.dgExtensionAllocation, "Extension")
+        shown.Sort()
+        Assert.Equal({"2001", "2002", "2003", "2100"}, shown)
         SaveAndRevisit(main, "MLV")
 
         main.ViewExtensionAllocationToolStripMenuItem.PerformClick()
@@ -612,6 +621,8 @@ Public Class ToolsJobsTests
         AssertRefused(region, region.btnOK, region.tssRegionPrefix, "Prefix must be numberic or * or # only")
         region.txtPrefix.Text = "64"
         AssertRefused(region, region.btnOK, region.tssRegionPrefix, "This Region Prefix is already existed")
+        region.txtPrefix.Text = TestHelpers.Digits(6)
+        AssertRefused(region, region.btnOK, region.tssRegionPrefix, "Please Select Country")
 
         Dim national As New frmNationalPrefix
         national.ShowAdd(Nothing)
@@ -641,6 +652,11 @@ Public Class ToolsJobsTests
         AssertRefused(country, country.btnOK, country.tssInternationalCountryPrefix, "Prefix must be numberic or * or # only")
         country.txtCountryPrefix.Text = "44"
         AssertRefused(country, country.btnOK, country.tssInternationalCountryPrefix, "This Region Prefix is already existed")
+        country.cboBillingType.SelectedItem = "International"
+        country.txtCountryPrefix.Text = TestHelpers.Digits(6)
+        AssertRefused(country, country.btnOK, country.tssInternationalCountryPrefix, "Please Select ISO Country")
+        country.txtCityPrefix.Text = "1"
+        AssertRefused(country, country.btnOK, country.tssInternationalCountryPrefix, "This Region Prefix does not exist")
 
         Dim digits As New frmDigitTranslation
         digits.ShowAdd()
