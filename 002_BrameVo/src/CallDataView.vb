@@ -23,6 +23,13 @@ Public Class CallDataView
         LoadTable()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change actions are acted on. Any other action leaves the view table as it is.
     ''' </summary>
@@ -46,7 +53,7 @@ Public Class CallDataView
             If NewRow.pkid = Row.pkid Then
                 With NewRow
                     .NumberDialed = Row.NumberDialed
-                    .AccountCode = Row.AccountCode
+                    .Item("AccountCode") = Row.Item("AccountCode")
                     .isBillable = Row.isBillable
                 End With
             End If
@@ -65,7 +72,7 @@ Public Class CallDataView
                 .DateTimeOrigination = row.DateTimeOrigination
                 .Duration = row.Duration
                 .NumberDialed = row.NumberDialed
-                .AccountCode = row.AccountCode
+                .Item("AccountCode") = row.Item("AccountCode")
                 ' The date and time are formatted with the current culture's short date and long
                 ' time patterns.
                 .DateOrigination = FormatDateTime(row.DateTimeOrigination, DateFormat.ShortDate)

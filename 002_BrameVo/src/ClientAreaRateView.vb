@@ -418,6 +418,14 @@ Public Class ClientAreaRateView
         _OriginalTable = MyZALDEZOData.tblClientAreaRate
         LoadTable()
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            _OriginalTable = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Only Add and Change are copied into the view. Any other row action leaves the view rows
     ''' as they are.
@@ -595,6 +603,9 @@ Public Class ClientAreaRateView
         End If
         If Not Client Is Nothing Then
             SrchQuery.addEqual("ClientID", Client.ClientID)
+        End If
+        If Not ISOCountry Is Nothing Then
+            SrchQuery.addEqual("ISOCountryCode", ISOCountry.ISOCountryCode)
         End If
         If Not Area Is Nothing Then
             SrchQuery.addEqual("AreaID", Area.AreaID)

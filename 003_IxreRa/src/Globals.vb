@@ -77,10 +77,14 @@ Module Globals
         Dim theProcess As Process
         For Each theProcess In otherProcesses
             ' Ignore this process.
-            If theProcess.Id <> currentProcess.Id AndAlso _
-                theProcess.MainModule.FileName = currentProcess.MainModule.FileName Then
-                Return theProcess
-            End If
+            Try
+                If theProcess.Id <> currentProcess.Id AndAlso _
+                    theProcess.MainModule.FileName = currentProcess.MainModule.FileName Then
+                    Return theProcess
+                End If
+            Catch ex As System.ComponentModel.Win32Exception
+                ' A process whose module cannot be read is not counted as an instance.
+            End Try
         Next
 
         Return Nothing
@@ -261,6 +265,17 @@ Module Globals
             Return IsNumeric(tmpStr)
         End If
         Return True
+    End Function
+
+    Public Function FitsInteger(ByVal Value As String) As Boolean
+        ' A whole number that passes IsNumeric, such as "3000000000", can still be too big for
+        ' CInt; it returns False here instead of throwing OverflowException when it is saved.
+        Try
+            Dim Converted As Integer = CInt(Value)
+            Return True
+        Catch ex As OverflowException
+            Return False
+        End Try
     End Function
 
     Public Function CheckNumeric(ByVal inputString As String) As Boolean

@@ -294,12 +294,13 @@ Public Class frmClientAreaRate
     Private Sub cboISOCountry_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         ' Picking the placeholder leaves the area list as it is; a country with no areas is
-        ' reported and the area list is not rebuilt.
+        ' reported and the area list is reset to its placeholder.
         If Not SelectedISOCountry Is Nothing Then
             If SelectedISOCountry.Areas.Count > 0 Then
                 LoadArea()
                 tssAreaRate.Text = String.Empty
             Else
+                LoadArea()
                 tssAreaRate.Text = "There is no Area in this ISO Country. Please select another ISO Country."
                 cboISOCountry.SelectAll()
                 cboISOCountry.Focus()
@@ -512,6 +513,11 @@ Public Class frmClientAreaRate
             Return False
         ElseIf InStr(txtUnit.Text, ".") <> 0 Then
             tssAreaRate.Text = "Unit cannot be a decimal number"
+            txtUnit.SelectAll()
+            txtUnit.Focus()
+            Return False
+        ElseIf Not FitsInteger(txtUnit.Text.Trim) Then
+            tssAreaRate.Text = "Unit is out of range"
             txtUnit.SelectAll()
             txtUnit.Focus()
             Return False

@@ -18,7 +18,11 @@ Public Class frmNationalPrefix
             If cboNationalCallType.SelectedIndex > 0 Then
                 ' Item 0 is the "- Please Select -" placeholder, so combo index 1 maps to list
                 ' index 0.
-                Return CType(theSystem.NationalCallTypes(cboNationalCallType.SelectedIndex - 1), NationalCallType)
+                If Me.CurrentMode = frmNationalPrefix.Mode.Edit Then
+                    Return CType(MyNationalPrefix.Location.City.Country.NationalCallTypes(cboNationalCallType.SelectedIndex - 1), NationalCallType)
+                Else
+                    Return CType(theSystem.CurrentLocation.City.Country.NationalCallTypes(cboNationalCallType.SelectedIndex - 1), NationalCallType)
+                End If
             Else
                 Return Nothing
             End If
@@ -113,9 +117,9 @@ Public Class frmNationalPrefix
         Me.Dispose()
     End Sub
 
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
-        ' KeyPress runs before the typed character reaches the box, so this checks the text as it
-        ' was before the keystroke. The key itself is never blocked; only a message is shown.
+    Private Sub txtPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPrefix.KeyUp
+        ' KeyUp runs after the typed character reaches the box, so this checks the text as it
+        ' is after the keystroke. The key itself is never blocked; only a message is shown.
         If Not CheckPrefix(txtPrefix.Text.Trim) Then
             Me.tssNationalPrefix.Text = "Prefix must be numberic or * or # only"
             txtPrefix.SelectAll()

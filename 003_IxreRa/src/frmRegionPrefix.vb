@@ -153,7 +153,7 @@ Public Class frmRegionPrefix
         Me.Close()
         Me.Dispose()
     End Sub
-    Private Sub txtPrefix_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrefix.KeyPress
+    Private Sub txtPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPrefix.KeyUp
         ' This only sets the status message; the key is still accepted, and ValidateEntry repeats
         ' the check on OK.
         If Not Globals.CheckPrefix(Me.txtPrefix.Text.Trim) Then
@@ -198,6 +198,12 @@ Public Class frmRegionPrefix
                 Me.txtPrefix.Focus()
                 Return False
             End If
+        End If
+
+        If Me.SelectedISOCountry Is Nothing Then
+            Me.tssRegionPrefix.Text = "Please Select Country"
+            Me.cboISOCountry.Focus()
+            Return False
         End If
 
         Return True
