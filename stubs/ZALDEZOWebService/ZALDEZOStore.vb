@@ -1,4 +1,4 @@
-' Stands in for ZALDEZODB (001_LordaNor/src/ZALDEZODB.vb), the billing web service's data layer
+' Stands in for ZALDEZODB (LordaNor/ZALDEZODB.vb), the billing web service's data layer
 ' over SQL Server, which these machines lack. The data lives in memory in LordaNor's typed
 ' datasets, loaded at start from the seed XML files, and each operation reads or writes it the
 ' way ZALDEZODB's queries and updates do.
