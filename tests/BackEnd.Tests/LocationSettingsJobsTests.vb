@@ -3,7 +3,7 @@ Imports BrameVo
 Imports IxreRa
 
 ''' <summary>
-''' The Location settings menu (issue #8): each job through its list form and its add / edit form,
+''' The Location settings menu: each job through its list form and its add / edit form,
 ''' as frmMain's menu handlers open them.
 ''' </summary>
 <Collection("Service")>

@@ -3,7 +3,7 @@ Imports BrameVo
 Imports IxreRa
 
 ''' <summary>
-''' The Extension and Clients menu jobs (issue #7): each list opens with the seed rows, Select opens
+''' The Extension and Clients menu jobs: each list opens with the seed rows, Select opens
 ''' the rate form to edit, Add opens it to add, and OK writes the rate, as frmMain's menu items do.
 ''' Each test works at Melbourne (MLV), whose rates no call charge test prices calls with, and goes
 ''' back to North Sydney (NSM) 201001 at its end.

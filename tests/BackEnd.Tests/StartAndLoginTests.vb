@@ -1,7 +1,7 @@
 Imports System.IO
 Imports BrameVo
 
-''' <summary>Start, login and change of location (issue 5), as frmLogin and frmSelectLocation join them.</summary>
+''' <summary>Start, login and change of location, as frmLogin and frmSelectLocation join them.</summary>
 <Collection("Service")>
 Public Class StartAndLoginTests
 

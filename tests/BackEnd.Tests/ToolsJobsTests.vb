@@ -3,7 +3,7 @@ Imports BrameVo
 Imports IxreRa
 
 ''' <summary>
-''' The Tools menu jobs (issue #6): each list form as frmMain's menu handler opens it, its Add and
+''' The Tools menu jobs: each list form as frmMain's menu handler opens it, its Add and
 ''' Select buttons opening the detail form, and the detail form's OK.
 ''' </summary>
 <Collection("Service")>
