@@ -487,7 +487,7 @@ Public Class CallCharge
 
     Private Function GetDefaultTimeBandTypeStamp() As TimeBandTypeStamp
         For Each TempRow As CBSCallDataSet.tblTimeBandTypeStampRow In MyZALDEZOCallData.tblTimeBandTypeStamp.Select()
-            If TempRow.TimeBandTypeID = 1 Then
+            If TempRow.TimeBandTypeID = enumTimeBandType.Flat Then
                 Return New TimeBandTypeStamp(TempRow)
             End If
         Next

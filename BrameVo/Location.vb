@@ -1251,7 +1251,7 @@ Public Class Location
         '          Find MinimumCallDuration, 
         '          Find MinimumCallCharge,
         '          Find DefaultBillingTypeMarkup,
-        If aCallCharge.ResultCode = 0 Then
+        If aCallCharge.ResultCode = enumCalculateResultCode.NotBeenProcessed Then
             ' These lookups only run when FindDestination succeeded, since they are keyed on the
             ' BillingTypeID it sets.
             FindMinimumCallDuration(aCallCharge)
@@ -1503,12 +1503,12 @@ Public Class Location
                                 ' A region match with a known country is billable without an area.
                                 ' It is priced at country level.
                                 If aCallCharge.ISOCountryCode = String.Empty Then
-                                    aCallCharge.ResultCode = 5
+                                    aCallCharge.ResultCode = enumCalculateResultCode.DestinationNotFoundError
                                 End If
                                 Exit Sub
                             End If
                         Next
-                        aCallCharge.ResultCode = 5
+                        aCallCharge.ResultCode = enumCalculateResultCode.DestinationNotFoundError
                         Exit Sub
 
                     End If
@@ -1525,7 +1525,7 @@ Public Class Location
                 Next
                 ' No destination matched, so the call is marked 5 and skips the minimum, markup
                 ' and rate steps.
-                aCallCharge.ResultCode = 5
+                aCallCharge.ResultCode = enumCalculateResultCode.DestinationNotFoundError
             End If
         End If
     End Sub
@@ -1653,7 +1653,7 @@ Public Class Location
 
             ' No location rate exists for this service, time band type and prefix, so ResultCode 6
             ' keeps the call out of allocation and pricing.
-            aCallCharge.ResultCode = 6
+            aCallCharge.ResultCode = enumCalculateResultCode.RateNotFoundError
         End If
     End Sub
 
@@ -1696,7 +1696,7 @@ Public Class Location
                 aCallCharge.CreateCuatomRateStamp(aCountryCustomRate.Sequence, aCountryCustomRate.Unit, aCountryCustomRate.Rate, aCountryCustomRate.Interval)
             Next
         Else
-            aCallCharge.ResultCode = 6
+            aCallCharge.ResultCode = enumCalculateResultCode.RateNotFoundError
         End If
 
     End Sub
@@ -1766,7 +1766,7 @@ Public Class Location
                 Next
             Else
                 'System error, we need to rectify MELDATIX country
-                aCallCharge.ResultCode = 6
+                aCallCharge.ResultCode = enumCalculateResultCode.RateNotFoundError
             End If
         End If
     End Sub
@@ -1866,7 +1866,7 @@ Public Class Location
                 aCallCharge.CreateCuatomRateStamp(aNationalCustomRate.Sequence, aNationalCustomRate.Unit, aNationalCustomRate.Rate, aNationalCustomRate.Interval)
             Next
         Else
-            aCallCharge.ResultCode = 6
+            aCallCharge.ResultCode = enumCalculateResultCode.RateNotFoundError
         End If
     End Sub
 
@@ -1947,15 +1947,15 @@ Public Class Location
                 End If
                 ' Only a fully allocated call becomes 1. Calls at 3, 4, 7 and 8 keep their code,
                 ' are priced, and are not totalled per extension.
-                If aCallCharge.ResultCode = 0 Then
-                    aCallCharge.ResultCode = 1
+                If aCallCharge.ResultCode = enumCalculateResultCode.NotBeenProcessed Then
+                    aCallCharge.ResultCode = enumCalculateResultCode.processed
                 End If
 
             End If
 
             ' Only calls at ResultCode 1 with an extension allocation are rolled into the
             ' extension totals.
-            If aCallCharge.ResultCode = 1 AndAlso Not aCallCharge.ExtensionAllocation Is Nothing Then
+            If aCallCharge.ResultCode = enumCalculateResultCode.processed AndAlso Not aCallCharge.ExtensionAllocation Is Nothing Then
                 Dim aExtensionCallCharge As ExtensionCallCharge = aCallCharge.GetExtensionCallCharge()
                 aExtensionCallCharge.ChargeAmount += aCallCharge.ChargeAmount
             End If
@@ -2119,11 +2119,11 @@ Public Class Location
         'IF originalCallTerminationOnBehalfOf = 10
         '   AND destCallTerminationOnBehalfOf = 10
         '   AND LastRedirectReason = 0
-        If aRow.origCallTerminationOnBehalfOf = 10 Then
+        If aRow.origCallTerminationOnBehalfOf = enumOnBehalfOfLengend.Transfer Then
             ' The three tests must all pass. A record that already has a buffered transfer parent
             ' is treated as a child, not as a new parent.
-            If aRow.destCallTerminationOnBehalfOf = 10 Then
-                If aRow.lastRedirectRedirectOnBehalfOf = 0 Then
+            If aRow.destCallTerminationOnBehalfOf = enumOnBehalfOfLengend.Transfer Then
+                If aRow.lastRedirectRedirectOnBehalfOf = enumOnBehalfOfLengend.Unknown Then
                     'AND has no parent call
                     If HasParentTransferCall(aRow) Then Return False
                     'Then this is a transfer OR pick-up call
@@ -2141,9 +2141,9 @@ Public Class Location
         If IsConfBridgeCall(aRow) Then Return False
         ' Conference bridge legs were excluded above, so a bridge leg with these values is never
         ' buffered as a host.
-        If aRow.origCallTerminationOnBehalfOf = 4 Then
-            If aRow.destCallTerminationOnBehalfOf = 4 Then
-                If aRow.lastRedirectRedirectOnBehalfOf = 0 Then
+        If aRow.origCallTerminationOnBehalfOf = enumOnBehalfOfLengend.Conference Then
+            If aRow.destCallTerminationOnBehalfOf = enumOnBehalfOfLengend.Conference Then
+                If aRow.lastRedirectRedirectOnBehalfOf = enumOnBehalfOfLengend.Unknown Then
                     Return True
                 End If
             End If
@@ -2279,7 +2279,7 @@ Public Class Location
         aCallData.AccountCode = String.Empty
         ' Cost routing rows are kept as type 9 and marked not billable. They skip
         ' isBillableCallData, and CalcualateAllCallCharge never prices them.
-        aCallData.CallDataTypeID = 9
+        aCallData.CallDataTypeID = enumCallDetaType.ListCostRouting
         aCallData.isBillable = False
 
         MyZALDEZOCallData.tblCallData.AddtblCallDataRow(aCallData.Row)
@@ -2295,7 +2295,7 @@ Public Class Location
         aCallData.AccountCode = String.Empty
         ' The type IDs written by this file are 1 normal, 2 pilot point, 3 transfer, 4 conference,
         ' 5 voice mail and 9 cost routing.
-        aCallData.CallDataTypeID = 5
+        aCallData.CallDataTypeID = enumCallDetaType.VoiceMailCall
         aCallData.isBillable = True
 
         If isBillableCallData(aCallData) Then MyZALDEZOCallData.tblCallData.AddtblCallDataRow(aCallData.Row)
@@ -2324,7 +2324,7 @@ Public Class Location
 
         ' The account code comes from the parent's original called number, not from this leg.
         aCallData.AccountCode = ExtractAccountCode(aParentCallDetailRecord.originalCalledPartyNumber)
-        aCallData.CallDataTypeID = 2
+        aCallData.CallDataTypeID = enumCallDetaType.PilitPointCall
         aCallData.isBillable = True
 
 
@@ -2350,7 +2350,7 @@ Public Class Location
         aCallData.pkid = aRow.pkid
 
         aCallData.AccountCode = ExtractTransferCallAccountCode(aRow, aTransferRow)
-        aCallData.CallDataTypeID = 3
+        aCallData.CallDataTypeID = enumCallDetaType.TransferCall
         aCallData.isBillable = True
 
         UpdateExtAndAccountCodeAndDialedNumber(aCallData, aRow.originalCalledPartyNumber)
@@ -2373,7 +2373,7 @@ Public Class Location
         aCallData.pkid = aRow.pkid
 
         aCallData.AccountCode = ExtractConfCallAccountCode(aRow, aHostConfRow)
-        aCallData.CallDataTypeID = 4
+        aCallData.CallDataTypeID = enumCallDetaType.ConferenceCall
         aCallData.isBillable = True
 
         UpdateExtAndAccountCodeAndDialedNumber(aCallData, aRow.originalCalledPartyNumber)
@@ -2393,7 +2393,7 @@ Public Class Location
         aCallData.NumberDialed = aRow.finalCalledPartyNumber
         aCallData.pkid = aRow.pkid
         aCallData.AccountCode = String.Empty
-        aCallData.CallDataTypeID = 1
+        aCallData.CallDataTypeID = enumCallDetaType.NormalCall
         aCallData.isBillable = True
         'Update Extension/AccountCode/Dialled Number 
         UpdateExtAndAccountCodeAndDialedNumber(aCallData, aRow.originalCalledPartyNumber)
