@@ -1553,7 +1553,7 @@ Public Class ZALDEZODB
         Catch ex As Exception
             ' Undoes every write made since BeginTransaction, so the database is left as it was
             ' before the save.
-            RollBackTransaction(trans, ex)
+            RollBackTransaction(trans, ex, False)
             LogErr(ex.ToString)
             Return False
         End Try
@@ -1654,7 +1654,7 @@ Public Class ZALDEZODB
             MyTransactor.Commit()
             Return True
         Catch ex As Exception
-            RollBackTransaction(trans, ex)
+            RollBackTransaction(trans, ex, False)
             LogErr(ex.ToString)
             Return False
         End Try
@@ -1850,7 +1850,7 @@ Public Class ZALDEZODB
     End Sub
     ''' <summary>
     ''' Rolls back through the transactor, then throws e again unless ThrowOriginalException is
-    ''' False. Every caller in this class uses the default.
+    ''' False. Both save methods pass False, so they log e and return False.
     ''' </summary>
     Private Sub RollBackTransaction(ByVal Trans As SqlTransaction, ByVal e As Exception, Optional ByVal ThrowOriginalException As Boolean = True)
         Try

@@ -156,45 +156,51 @@ Public Class ZALDEZOStore
     ''' stored tables in one go, or not at all. New rows of tables with an identity key get the
     ''' next free number, as the database would give them (the client numbers them 0, -1, ...);
     ''' rows that refer to them follow through the dataset's cascading relations. A save the data
-    ''' can't take (a broken key, a changed row no longer stored) changes nothing and throws, as
-    ''' ZALDEZODB's rollback rethrows; the caller gets a SOAP fault.
+    ''' can't take (a broken key, a changed row no longer stored) changes nothing and, as
+    ''' ZALDEZODB logs the error and returns False after its rollback, is written to the error
+    ''' output and returns False.
     ''' </summary>
     Public Function SaveCBSData(ByVal theDS As DataSet) As Boolean
         If theDS Is Nothing Then Throw New ArgumentNullException("baseDS")
-        Dim work As CBSDataSet = CType(_CBS.Copy(), CBSDataSet)
-        Dim added As New List(Of DataRow)
-        work.EnforceConstraints = False
-        ' Deletions first, then updates, then inserts, so that a row deleted and added again under
-        ' the same key (as ImportExtensionAllocation does) replaces the stored one.
-        For Each state As DataRowState In {DataRowState.Deleted, DataRowState.Modified, DataRowState.Added}
-            For Each changes As DataTable In theDS.Tables
-                Dim target As DataTable = work.Tables(changes.TableName)
-                If target Is Nothing Then Throw New InvalidOperationException("Unknown table " & changes.TableName)
-                For Each row As DataRow In changes.Rows
-                    If row.RowState <> state Then Continue For
-                    Select Case state
-                        Case DataRowState.Deleted
-                            ' A row already gone (say, by a cascading delete of its parent) stays gone.
-                            Dim stored As DataRow = FindStored(target, row)
-                            If stored IsNot Nothing Then stored.Delete()
-                        Case DataRowState.Modified
-                            Dim stored As DataRow = FindStored(target, row)
-                            If stored Is Nothing Then Throw New DBConcurrencyException("A changed row of " & target.TableName & " is not stored.")
-                            CopyValues(row, DataRowVersion.Current, stored)
-                        Case DataRowState.Added
-                            Dim newRow As DataRow = target.NewRow()
-                            CopyValues(row, DataRowVersion.Current, newRow)
-                            target.Rows.Add(newRow)
-                            added.Add(newRow)
-                    End Select
+        Try
+            Dim work As CBSDataSet = CType(_CBS.Copy(), CBSDataSet)
+            Dim added As New List(Of DataRow)
+            work.EnforceConstraints = False
+            ' Deletions first, then updates, then inserts, so that a row deleted and added again
+            ' under the same key (as ImportExtensionAllocation does) replaces the stored one.
+            For Each state As DataRowState In {DataRowState.Deleted, DataRowState.Modified, DataRowState.Added}
+                For Each changes As DataTable In theDS.Tables
+                    Dim target As DataTable = work.Tables(changes.TableName)
+                    If target Is Nothing Then Throw New InvalidOperationException("Unknown table " & changes.TableName)
+                    For Each row As DataRow In changes.Rows
+                        If row.RowState <> state Then Continue For
+                        Select Case state
+                            Case DataRowState.Deleted
+                                ' A row already gone (say, by a cascading delete of its parent) stays gone.
+                                Dim stored As DataRow = FindStored(target, row)
+                                If stored IsNot Nothing Then stored.Delete()
+                            Case DataRowState.Modified
+                                Dim stored As DataRow = FindStored(target, row)
+                                If stored Is Nothing Then Throw New DBConcurrencyException("A changed row of " & target.TableName & " is not stored.")
+                                CopyValues(row, DataRowVersion.Current, stored)
+                            Case DataRowState.Added
+                                Dim newRow As DataRow = target.NewRow()
+                                CopyValues(row, DataRowVersion.Current, newRow)
+                                target.Rows.Add(newRow)
+                                added.Add(newRow)
+                        End Select
+                    Next
                 Next
             Next
-        Next
-        work.EnforceConstraints = True
-        NumberNewIdentities(added)
-        work.AcceptChanges()
-        _CBS = work
-        Return True
+            work.EnforceConstraints = True
+            NumberNewIdentities(added)
+            work.AcceptChanges()
+            _CBS = work
+            Return True
+        Catch ex As Exception
+            Console.Error.WriteLine("SaveCBSData failed: " & ex.ToString)
+            Return False
+        End Try
     End Function
 
     ''' <summary>
@@ -202,36 +208,41 @@ Public Class ZALDEZOStore
     ''' location and period is replaced by theDS's rows; when tblCallCharge has changes, so are
     ''' all stamps and charges of the location and period (stamps without location and period
     ''' through their call charge). Rows are stored with their own LocationCode and PeriodCode.
-    ''' As with SaveCBSData, a save that breaks a constraint changes nothing and throws.
+    ''' As with SaveCBSData, a save that breaks a constraint changes nothing and returns False.
     ''' </summary>
     Public Function SaveCallData(ByVal theDS As DataSet, ByVal LocationCode As String, ByVal PeriodCode As String) As Boolean
         If theDS Is Nothing Then Throw New ArgumentNullException("baseDS")
         Dim ds As New CBSCallDataSet
         ds.Merge(theDS)
-        Dim work As CBSCallDataSet = CType(_Call.Copy(), CBSCallDataSet)
-        work.EnforceConstraints = False
-        If ds.tblCallData.GetChanges() IsNot Nothing Then
-            RemoveRows(work.tblCallData, Function(r) InLocationAndPeriod(r, LocationCode, PeriodCode))
-            CopyRows(ds.tblCallData, work.tblCallData, Function(r) r.RowState <> DataRowState.Deleted)
-        End If
-        If ds.tblCallCharge.GetChanges() IsNot Nothing Then
-            Dim charges As HashSet(Of Guid) = ChargeIds(work, LocationCode, PeriodCode)
-            For Each name As String In ChargeTables
-                Dim target As DataTable = work.Tables(name)
-                If target.Columns.Contains("LocationCode") AndAlso target.Columns.Contains("PeriodCode") Then
-                    RemoveRows(target, Function(r) InLocationAndPeriod(r, LocationCode, PeriodCode))
-                Else
-                    RemoveRows(target, Function(r) charges.Contains(CType(r("pkid"), Guid)))
-                End If
-            Next
-            For Each name As String In ChargeTables
-                CopyRows(ds.Tables(name), work.Tables(name), Function(r) r.RowState <> DataRowState.Deleted)
-            Next
-        End If
-        work.EnforceConstraints = True
-        work.AcceptChanges()
-        _Call = work
-        Return True
+        Try
+            Dim work As CBSCallDataSet = CType(_Call.Copy(), CBSCallDataSet)
+            work.EnforceConstraints = False
+            If ds.tblCallData.GetChanges() IsNot Nothing Then
+                RemoveRows(work.tblCallData, Function(r) InLocationAndPeriod(r, LocationCode, PeriodCode))
+                CopyRows(ds.tblCallData, work.tblCallData, Function(r) r.RowState <> DataRowState.Deleted)
+            End If
+            If ds.tblCallCharge.GetChanges() IsNot Nothing Then
+                Dim charges As HashSet(Of Guid) = ChargeIds(work, LocationCode, PeriodCode)
+                For Each name As String In ChargeTables
+                    Dim target As DataTable = work.Tables(name)
+                    If target.Columns.Contains("LocationCode") AndAlso target.Columns.Contains("PeriodCode") Then
+                        RemoveRows(target, Function(r) InLocationAndPeriod(r, LocationCode, PeriodCode))
+                    Else
+                        RemoveRows(target, Function(r) charges.Contains(CType(r("pkid"), Guid)))
+                    End If
+                Next
+                For Each name As String In ChargeTables
+                    CopyRows(ds.Tables(name), work.Tables(name), Function(r) r.RowState <> DataRowState.Deleted)
+                Next
+            End If
+            work.EnforceConstraints = True
+            work.AcceptChanges()
+            _Call = work
+            Return True
+        Catch ex As Exception
+            Console.Error.WriteLine("SaveCallData failed: " & ex.ToString)
+            Return False
+        End Try
     End Function
 #End Region
 
