@@ -1630,9 +1630,16 @@ Public Class ZALDEZODB
                 staClientCallChargeAdapter.DeleteByLocationAndPeriod(LocationCode, PeriodCode)
                 staExtensionCallChargeAdapter.DeleteByLocationAndPeriod(LocationCode, PeriodCode)
 
-                ' Update sends only rows that have a pending RowState. After the deletes above,
-                ' Added rows become new records. Unchanged rows are not sent, so this call does
-                ' not restore them.
+                ' Update sends only rows that have a pending RowState. AcceptChanges drops the rows
+                ' the caller deleted, and SetAdded then marks every current row of this local copy
+                ' Added, changed or not. Each Update below therefore inserts every current row, as
+                ' the call-data block above does, so unchanged rows are written back as well.
+                ds.AcceptChanges()
+                For Each table As DataTable In ds.Tables
+                    For Each current As DataRow In table.Rows
+                        current.SetAdded()
+                    Next
+                Next
                 staGlobalDialDiscountStampAdapter.Update(ds.tblGlobalDialDiscountStamp)
                 staBillingTypeMarkUpStampAdapter.Update(ds.tblBillingTypeMarkupStamp)
                 staRateStampAdapter.Update(ds.tblRateStamp)
