@@ -929,8 +929,9 @@ Public Class ZALDEZOSystem
             ' GetChanges sends only the added, modified and deleted rows of the reference data,
             ' not the whole DataSet.
             success = MyWebService.SaveCBSData(MyZALDEZOData.GetChanges)
-            ' The flush and AcceptChanges run before success is examined, so they happen whether
-            ' the save succeeded or not.
+            ' success is examined before the flush and AcceptChanges, so a save that returns False
+            ' leaves the edits pending in the local data.
+            If success = False Then Return success
             Globals.FlushMyZALDEZOData()
             MyZALDEZOData.AcceptChanges()
             ' The current location is taken again from the refetched data, so that its own rows
@@ -938,12 +939,12 @@ Public Class ZALDEZOSystem
             For Each row As CBSDataSet.view_CYRETRAStblLocationRow In MyZALDEZOData.view_CYRETRAStblLocation.Select("LocationCode = '" & CurrentLocation.LocationCode & "'")
                 CurrentLocation = New Location(row)
             Next
-            If success = False Then Return success
         End If
         If MyZALDEZOCallData IsNot Nothing AndAlso MyZALDEZOCallData.HasChanges Then
             ' The whole call DataSet is sent, together with the current location and billing
             ' period codes, so both must be set before saving.
             success = MyWebService.SaveCallData(MyZALDEZOCallData, CurrentLocation.LocationCode, CurrentBillingPeriod.PeriodCode)
+            If success = False Then Return success
             Globals.FlushMyZALDEZOCallData()
             MyZALDEZOCallData.AcceptChanges()
         End If

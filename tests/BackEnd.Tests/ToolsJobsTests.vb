@@ -113,6 +113,20 @@ Public Class ToolsJobsTests
         SelectRow(list.dgBillingType, "Name", name)
         Assert.Equal("edited", Cell(list.dgBillingType, "Description"))
         Assert.True(CInt(CType(list.dgBillingType.CurrentRow.DataBoundItem, DataRowView)("BillingTypeID")) > 0)
+
+        ' Another user deletes it; this client's edit of it is then refused, and kept pending.
+        Dim other As New BrameVo.ZALDEZOWebService.ZALDEZOWebService With {.Url = ZALDEZOSystem.WebServiceDisco}
+        Dim stored As DataSet = other.GetCBSDataSet("NSM")
+        stored.Tables("tblBillingType").Select("Name = '" & name & "'")(0).Delete()
+        Assert.True(other.SaveCBSData(stored.GetChanges))
+        list.btnSelect.PerformClick()
+        detail = Opened(Of frmBillingType)()
+        detail.txtDescription.Text = "kept"
+        detail.btnOK.PerformClick()
+        Assert.False(theSystem.saveCBSdata())
+        Dim kept As DataRowView = theSystem.GetAllBillingType.Cast(Of DataRowView).Single(Function(r) r("Name").ToString = name)
+        Assert.Equal("kept", kept("Description").ToString)
+        Assert.Equal(DataRowState.Modified, kept.Row.RowState)
     End Sub
 
     <Fact>
