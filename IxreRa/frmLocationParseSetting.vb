@@ -179,8 +179,10 @@ Public Class frmLocationParseSetting
                 End With
             End If
         Catch ex As Exception
-            ' Any exception is reported, and the form still closes below, so the entries are lost.
+            ' Any exception is reported, and the form stays open with the entries, as after a
+            ' failed check.
             CBSMessageBox.Show("Error:" + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Return
         End Try
         Me.Close()
         Me.Dispose()

@@ -441,6 +441,22 @@ Public Class LocationSettingsJobsTests
         parseSetting.btnOK.PerformClick()
         Assert.Equal("CCM Location Code cannot be blank", parseSetting.tssSelectLocationParseSetting.Text)
         Assert.Equal("NSM", location.GetLocationParseSetting.CCMLocationCode)
+        ' An Extension Length over 255 is refused with an error box (closed here once it shows),
+        ' and the form stays open with the entries.
+        Dim closeError As New Timer With {.Interval = 50}
+        AddHandler closeError.Tick, Sub(sender, e)
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToList()
+                                            f.Close()
+                                        Next
+                                    End Sub
+        closeError.Start()
+        parseSetting.txtCCMLocationCode.Text = "NSX"
+        parseSetting.txtExtensionLength.Text = "256"
+        parseSetting.btnOK.PerformClick()
+        closeError.Dispose()
+        Assert.False(parseSetting.IsDisposed)
+        Assert.Equal("NSX", parseSetting.txtCCMLocationCode.Text)
+        Assert.Equal("NSM", location.GetLocationParseSetting.CCMLocationCode)
         parseSetting.Close()
     End Sub
 
