@@ -133,7 +133,9 @@ Public Class frmExtensionAllocation
             With MyExtensionAllocation
                 .StartDate = CDate(dtpStartDay.Text)
                 If Not chkContinuous.Checked Then
-                    .EndDate = CDate(dtpEndDate.Text)
+                    ' Read from Value, not the text: a picker opened blank (no end date) has no
+                    ' date text. Date drops the time of day, as parsing the text does.
+                    .EndDate = dtpEndDate.Value.Date
 
                 Else
                     .SetCapAmountNull()

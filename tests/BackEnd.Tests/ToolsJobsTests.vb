@@ -511,6 +511,14 @@ Public Class ToolsJobsTests
         Assert.Equal(New Date(2010, 1, 5), CDate(row("StartDate")))
         Assert.Equal(DBNull.Value, row("EndDate"))
 
+        ' Unticking Continuous with the blank end picker left alone ends it on the picker's date.
+        list.btnSelect.PerformClick()
+        detail = Opened(Of frmExtensionAllocation)()
+        detail.chkContinuous.Checked = False
+        detail.btnOK.PerformClick()
+        row = CType(list.dgExtensionAllocation.CurrentRow.DataBoundItem, DataRowView)
+        Assert.Equal(Date.Today, CDate(row("EndDate")))
+
         list.btnSelect.PerformClick()
         detail = Opened(Of frmExtensionAllocation)()
         detail.dtpStartDay.Value = New Date(2010, 1, 11)
