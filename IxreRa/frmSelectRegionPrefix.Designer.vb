@@ -174,7 +174,7 @@ Partial Class frmSelectRegionPrefix
         'btnSelect
         '
         Me.btnSelect.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnSelect.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.btnSelect.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnSelect.Location = New System.Drawing.Point(337, 225)
         Me.btnSelect.Name = "btnSelect"
         Me.btnSelect.Size = New System.Drawing.Size(88, 24)

@@ -252,11 +252,20 @@ Public Class ToolsJobsTests
         Assert.Contains("212", Column(list.dgAreaPrefix, "AreaPrefix"))
         list.btnAdd.PerformClick()
         Dim detail As frmAreaPrefix = Opened(Of frmAreaPrefix)()
+        ' Select on a search that found nothing keeps the picker open with its message.
+        Dim refused As String = Nothing
         WhenShown(Of frmSelectRegionPrefix)(Sub(picker)
+                                                picker.txtKeyword.Text = "99999"
+                                                picker.btnSearch.PerformClick()
+                                                picker.btnSelect.PerformClick()
+                                                refused = picker.DialogResult.ToString & " " & picker.tssSelectRegionPrefix.Text
+                                                picker.txtKeyword.Text = ""
+                                                picker.btnSearch.PerformClick()
                                                 SelectRow(picker.dgRegionPrefix, "Prefix", "44")
                                                 picker.btnSelect.PerformClick()
                                             End Sub)
         detail.btnSearch.PerformClick()
+        Assert.Equal("None Invalid selection. Data Not Found", refused)
         Assert.Equal("44", detail.lblRegionPrefix.Text)
         Assert.Equal("United Kingdom", detail.lblISOCountry.Text)
         detail.cboArea.SelectedItem = "United Kingdom Mobile"
@@ -484,16 +493,31 @@ Public Class ToolsJobsTests
         list.btnAdd.PerformClick()
         Dim detail As frmExtensionAllocation = Opened(Of frmExtensionAllocation)()
         detail.cboSite.SelectedItem = "North Sydney Level 11"
+        ' Select on a search that found nothing keeps each picker open with its message.
+        Dim refused As New List(Of String)
         WhenShown(Of frmSelectMELDATIXClient)(Sub(picker)
+                                                  picker.txtKeyword.Text = "ZZZ999"
+                                                  picker.btnSearch.PerformClick()
+                                                  picker.btnSelect.PerformClick()
+                                                  refused.Add(picker.DialogResult.ToString & " " & picker.tssSelectMELDATIXClient.Text)
+                                                  picker.txtKeyword.Text = ""
+                                                  picker.btnSearch.PerformClick()
                                                   SelectRow(picker.dgMELDATIXClient, "ClientCode", "BLU001")
                                                   picker.btnSelect.PerformClick()
                                               End Sub)
         detail.btnSearchClient.PerformClick()
         WhenShown(Of frmSelectExtension)(Sub(picker)
+                                             ' The list a search that finds nothing leaves (under Mono the BindingSource drops
+                                             ' the keyword filter of the view it is given, so the list is emptied through it).
+                                             picker.bsExtension.Filter = "ExtensionNo = '99999'"
+                                             picker.btnSelect.PerformClick()
+                                             refused.Add(picker.DialogResult.ToString & " " & picker.tssSelectMELDATIXClient.Text)
+                                             picker.bsExtension.RemoveFilter()
                                              SelectRow(picker.dgExtension, "ExtensionNo", "2005")
                                              picker.btnSelect.PerformClick()
                                          End Sub)
         detail.btnSearchExtension.PerformClick()
+        Assert.Equal({"None Invalid selection. Data Not Found", "None Invalid selection. Data Not Found"}, refused)
         Assert.Equal("Blue Sky Consulting", detail.lblClient.Text)
         Assert.Equal("2005", detail.lblExtension.Text)
         detail.dtpStartDay.Value = New Date(2010, 1, 4)
