@@ -295,15 +295,14 @@ Partial Public Class CBSDataSetView
             MyBase.Columns.Add(Me.columnClientID)
             Me.columnPackageName = New Global.System.Data.DataColumn("PackageName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPackageName)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnPackageID}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint12111", New Global.System.Data.DataColumn() {Me.columnSiteID}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint111", New Global.System.Data.DataColumn() {Me.columnClientID}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1311", New Global.System.Data.DataColumn() {Me.columnExtension}, false))
+            ' A plan is keyed, as in tblExtensionMultiCallPlan, on location, site, client and
+            ' extension, so a client or a site may have several plans. The plan table holds no
+            ' package, so PackageID and PackageName stay null.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLocationCode, Me.columnSiteID, Me.columnClientID, Me.columnExtension}, false))
             Me.columnLocationCode.AllowDBNull = false
             Me.columnLocationCode.MaxLength = 3
-            Me.columnPackageID.AllowDBNull = false
+            Me.columnPackageID.AllowDBNull = true
             Me.columnExtension.AllowDBNull = false
-            Me.columnExtension.Unique = true
             Me.columnExtension.MaxLength = 4
             Me.columnChargeAmount.AllowDBNull = false
             Me.columnDuration.AllowDBNull = false
@@ -311,12 +310,10 @@ Partial Public Class CBSDataSetView
             Me.columnSiteName.MaxLength = 50
             Me.columnCompanyName.MaxLength = 100
             Me.columnSiteID.AllowDBNull = false
-            Me.columnSiteID.Unique = true
             Me.columnSiteID.MaxLength = 5
             Me.columnClientID.AllowDBNull = false
-            Me.columnClientID.Unique = true
             Me.columnClientID.MaxLength = 20
-            Me.columnPackageName.AllowDBNull = false
+            Me.columnPackageName.AllowDBNull = true
             Me.columnPackageName.MaxLength = 100
         End Sub
         

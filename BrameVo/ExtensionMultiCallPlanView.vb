@@ -2,8 +2,8 @@ Imports LordaNor
 Imports LordaNor.CBSDataSet
 ''' <summary>
 ''' DataView over a private copy of tblExtensionMultiCallPlan. The copy is filled once in LoadTable
-''' and then kept current by the source table's RowChanged event, so callers bind to this view and
-''' never to the shared table.
+''' and then kept current by the source table's RowChanging, RowChanged and RowDeleting events, so
+''' callers bind to this view and never to the shared table.
 ''' </summary>
 Public Class ExtensionMultiCallPlanView
     Inherits DataView
@@ -75,7 +75,8 @@ Public Class ExtensionMultiCallPlanView
     End Sub
 
     ''' <summary>
-    ''' Only Add and Change actions reach the copy. Every other action is ignored here.
+    ''' Only Add and Change actions are copied here, and every other action is ignored; a delete
+    ''' reaches the copy through RowDeleting, and a key edit through RowChanging first.
     ''' </summary>
     Private Sub _OriginalTable_tblExtensionMultiCallPlanRowChanged(ByVal sender As Object, ByVal e As CBSDataSet.tblExtensionMultiCallPlanRowChangeEvent) Handles _OriginalTable.tblExtensionMultiCallPlanRowChanged
         If e.Action = DataRowAction.Add Then
@@ -85,7 +86,33 @@ Public Class ExtensionMultiCallPlanView
         End If
     End Sub
     ''' <summary>
-    ''' The new copy row is not accepted, so it stays in the Added state.
+    ''' Runs before a change is made, while the Current version still holds the old keys and the
+    ''' row reads as the proposed values: a key edit (the plan's Extension setter) is carried to
+    ''' the copy row here, so UpdateRow then finds it by the new keys.
+    ''' </summary>
+    Private Sub _OriginalTable_tblExtensionMultiCallPlanRowChanging(ByVal sender As Object, ByVal e As CBSDataSet.tblExtensionMultiCallPlanRowChangeEvent) Handles _OriginalTable.tblExtensionMultiCallPlanRowChanging
+        If e.Action <> DataRowAction.Change Then Exit Sub
+        For Each SourceTableRow As CBSDataSetView.tblExtensionMultiCallPlanViewRow In _SourceTable.Select
+            If SourceTableRow.LocationCode = e.Row("LocationCode", DataRowVersion.Current) AndAlso _
+            SourceTableRow.SiteID = e.Row("SiteID", DataRowVersion.Current) AndAlso _
+            SourceTableRow.ClientID = e.Row("ClientID", DataRowVersion.Current) AndAlso _
+            SourceTableRow.Extension = e.Row("Extension", DataRowVersion.Current) Then SourceTableRow.Extension = e.Row.Extension
+        Next
+    End Sub
+    ''' <summary>
+    ''' A deleted plan leaves the copy, matched on the four key columns.
+    ''' </summary>
+    Private Sub _OriginalTable_tblExtensionMultiCallPlanRowDeleting(ByVal sender As Object, ByVal e As CBSDataSet.tblExtensionMultiCallPlanRowChangeEvent) Handles _OriginalTable.tblExtensionMultiCallPlanRowDeleting
+        For Each SourceTableRow As CBSDataSetView.tblExtensionMultiCallPlanViewRow In _SourceTable.Select
+            If SourceTableRow.LocationCode = e.Row.LocationCode AndAlso _
+            SourceTableRow.SiteID = e.Row.SiteID AndAlso _
+            SourceTableRow.ClientID = e.Row.ClientID AndAlso _
+            SourceTableRow.Extension = e.Row.Extension Then _SourceTable.Rows.Remove(SourceTableRow)
+        Next
+    End Sub
+    ''' <summary>
+    ''' The new copy row is not accepted, so it stays in the Added state. Site and company names are
+    ''' looked up from the current location's client when the row is added.
     ''' </summary>
     Public Sub AddNewRow(ByVal aRow As tblExtensionMultiCallPlanRow)
         With aRow
@@ -93,6 +120,8 @@ Public Class ExtensionMultiCallPlanView
             SourceTableRow.LocationCode = .LocationCode
             SourceTableRow.SiteID = .SiteID
             SourceTableRow.ClientID = .ClientID
+            SourceTableRow.SiteName = CurrentLocation.GetClient(.ClientID).Site.SiteName
+            SourceTableRow.CompanyName = CurrentLocation.GetClient(.ClientID).CompanyName
             SourceTableRow.Extension = .Extension
             SourceTableRow.Duration = .Duration
             SourceTableRow.ChargeAmount = .ChargeAmount
@@ -126,6 +155,8 @@ Public Class ExtensionMultiCallPlanView
             SourceTableRow.LocationCode = TableRow.LocationCode
             SourceTableRow.SiteID = TableRow.SiteID
             SourceTableRow.ClientID = TableRow.ClientID
+            SourceTableRow.SiteName = CurrentLocation.GetClient(TableRow.ClientID).Site.SiteName
+            SourceTableRow.CompanyName = CurrentLocation.GetClient(TableRow.ClientID).CompanyName
             SourceTableRow.Extension = TableRow.Extension
             SourceTableRow.Duration = TableRow.Duration
             SourceTableRow.ChargeAmount = TableRow.ChargeAmount

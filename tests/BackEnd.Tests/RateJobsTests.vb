@@ -558,6 +558,31 @@ Public Class RateJobsTests
         Assert.Equal(0, c.GetExtensionNationalServiceRate("3002", 1, 1, "").GetAllExtensionNationalServiceCustomRate().Count)
     End Sub
 
+    ''' <summary>
+    ''' Two multi-call plans of one client show in a list opened before they were added and in one
+    ''' opened after; once the extension of one is changed, both lists show it under the new
+    ''' extension and its row gives the plan.
+    ''' </summary>
+    <Fact>
+    Public Sub ExtensionMultiCallPlanListShowsPlansAndFollowsAChangedExtension()
+        Dim c As Client = SeedClient()
+        Dim second As String = "8" & Digits(3)
+        c.AddExtensionAllocation(second, New Date(2010, 1, 1), Nothing, True)
+        Dim open As New ExtensionMultiCallPlanView
+        For Each ext As ExtensionAllocation In c.DistinctExtensions
+            ext.AddExtensionMultiCallPlan(Nothing, 60, 1D)
+        Next
+        Dim moved As String = "9" & Digits(3)
+        CType(c.DistinctExtensions(0), ExtensionAllocation).GetExtensionMultiCallPlan().Extension = moved
+        For Each list As ExtensionMultiCallPlanView In {open, New ExtensionMultiCallPlanView}
+            Dim rows As List(Of DataRowView) = list.Cast(Of DataRowView).Where(Function(r) CStr(r("ClientID")) = c.ClientID).ToList
+            Assert.Equal(c.DistinctExtensions.Count, rows.Count)
+            Assert.Contains(second, rows.Select(Function(r) CStr(r("Extension"))))
+            Dim row As DataRowView = rows.Single(Function(r) CStr(r("Extension")) = moved)
+            Assert.Equal(moved, list.GetExtensionMultiCallPlan(row).Extension)
+        Next
+    End Sub
+
     <Fact>
     Public Sub CustomTiersAddedToARateAreSavedAndReadBackInOrder()
         Dim c As Client = SeedClient()
