@@ -2,8 +2,8 @@ Imports ObretroLib
 
 ''' <summary>
 ''' Filterable view over a flattened copy of tblExtensionNationalServiceRate. Site, client, service,
-''' time band and prefix names are looked up once per row. The source table's RowChanged event keeps
-''' the copy in step.
+''' time band and prefix names are looked up once per row. The source table's RowChanged and
+''' RowDeleting events keep the copy in step.
 ''' </summary>
 Public Class ExtensionNationalServiceRateView
     Inherits DataView
@@ -131,12 +131,21 @@ Public Class ExtensionNationalServiceRateView
     Private Sub _OriginalTable_tblExtensionNationalServiceRateRowChanged(ByVal sender As System.Object, ByVal e As LordaNor.CBSDataSet.tblExtensionNationalServiceRateRowChangeEvent) Handles _OriginalTable.tblExtensionNationalServiceRateRowChanged
 
         ' Only added and changed source rows are copied across. Other actions leave the view table
-        ' as it is.
+        ' as it is here; a deleted source row leaves it through RowDeleting.
         If e.Action = DataRowAction.Add Then
             AddNewRow(e.Row)
         ElseIf e.Action = DataRowAction.Change Then
             UpdateRow(e.Row)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' A deleted source rate leaves the view table, matched on all seven key columns.
+    ''' </summary>
+    Private Sub _OriginalTable_tblExtensionNationalServiceRateRowDeleting(ByVal sender As System.Object, ByVal e As LordaNor.CBSDataSet.tblExtensionNationalServiceRateRowChangeEvent) Handles _OriginalTable.tblExtensionNationalServiceRateRowDeleting
+        For Each aRow As CBSDataSetView.tblExtensionNationalServiceRateViewRow In _SourceTable.Select
+            If aRow.LocationCode = e.Row.LocationCode AndAlso aRow.SiteID = e.Row.SiteID AndAlso aRow.ClientID = e.Row.ClientID AndAlso aRow.Extension = e.Row.Extension AndAlso aRow.NationalServiceID = e.Row.NationalServiceID AndAlso aRow.TimeBandTypeID = e.Row.TimeBandTypeID AndAlso aRow.ObretroPrefix = e.Row.ObretroPrefix Then _SourceTable.Rows.Remove(aRow)
+        Next
     End Sub
 
     ''' <summary>
