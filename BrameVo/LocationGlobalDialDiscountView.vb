@@ -134,10 +134,11 @@ Public Class LocationGlobalDialDiscountView
 
     ''' <summary>
     ''' RowFilter is not overridden here, so a filter set on this view applies at once. This call
-    ''' replaces it with the expression of a SearchQuery that has no criteria added.
+    ''' replaces it with a filter on Prefix when one is set, and with no condition otherwise.
     ''' </summary>
     Public Sub RefreshFilter()
         Dim sb As ObretroLib.SearchQuery = New ObretroLib.SearchQuery()
+        If Not Prefix Is Nothing Then sb.addEqual("Prefix", Prefix)
         MyBase.RowFilter = sb.GetString
     End Sub
 End Class

@@ -249,6 +249,10 @@ Public Class LocationSettingsJobsTests
 
         Assert.Equal(0.25D, CDec(BoundRow(list.dgGlobalDialDiscount, "Prefix", prefix)("Rate")))
         Assert.Equal(0.75D, theSystem.CurrentLocation.GetGlobalDialDiscount(prefix).Rate)
+        Dim discounts As LocationGlobalDialDiscountView = theSystem.GetAllLocationGlobalDialDiscount
+        discounts.Prefix = prefix
+        discounts.RefreshFilter()
+        Assert.Equal({prefix}, discounts.Cast(Of DataRowView).Select(Function(r) CStr(r("Prefix"))))
         list.Close()
     End Sub
 
