@@ -122,6 +122,8 @@ Public Class PackageBillingTypeMarkUpView
         With aRow
             Dim newrow As CBSDataSetView.tblPackageBillingTypeMarkUpViewRow = _SourceTable.NewtblPackageBillingTypeMarkUpViewRow()
             newrow.LocationDesc = .view_CYRETRAStblLocationRow.Description
+            newrow("CityCode") = .view_CYRETRAStblLocationRow.CityCode
+            newrow("CountryCode") = .view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             newrow.LocationCode = .LocationCode
             newrow.PackageName = .tblPackageRow.PackageName
             newrow.PackageID = .PackageID
@@ -156,10 +158,15 @@ Public Class PackageBillingTypeMarkUpView
     ''' </summary>
     Private Sub LoadTable()
         _SourceTable = New CBSDataSetView.tblPackageBillingTypeMarkUpViewDataTable
+        ' The Country and City filters match on these two columns, which the typed table lacks.
+        _SourceTable.Columns.Add("CityCode", GetType(String))
+        _SourceTable.Columns.Add("CountryCode", GetType(String))
         For Each row As tblPackageBillingTypeMarkupRow In MyZALDEZOData.tblPackageBillingTypeMarkup.Select
             Dim newrow As CBSDataSetView.tblPackageBillingTypeMarkUpViewRow = _SourceTable.NewtblPackageBillingTypeMarkUpViewRow()
             newrow.LocationCode = row.LocationCode
             newrow.LocationDesc = row.view_CYRETRAStblLocationRow.Description
+            newrow("CityCode") = row.view_CYRETRAStblLocationRow.CityCode
+            newrow("CountryCode") = row.view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             newrow.PackageID = row.PackageID
             newrow.PackageName = row.tblPackageRow.PackageName
             newrow.BillingTypeID = row.BillingTypeID

@@ -107,6 +107,8 @@ Public Class PackageCallCapPlanView
             Dim NewRow As CBSDataSetView.tblPackageCallCapPlanViewRow
             NewRow = _SourceTable.NewtblPackageCallCapPlanViewRow
             NewRow.LocationDesc = .view_CYRETRAStblLocationRow.Description
+            NewRow("CityCode") = .view_CYRETRAStblLocationRow.CityCode
+            NewRow("CountryCode") = .view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             NewRow.LocationCode = .LocationCode
             NewRow.PackageName = .tblPackageRow.PackageName
             NewRow.PackageID = .PackageID
@@ -144,11 +146,16 @@ Public Class PackageCallCapPlanView
     ''' </summary>
     Private Sub LoadTable()
         _SourceTable = New CBSDataSetView.tblPackageCallCapPlanViewDataTable
+        ' The Country and City filters match on these two columns, which the typed table lacks.
+        _SourceTable.Columns.Add("CityCode", GetType(String))
+        _SourceTable.Columns.Add("CountryCode", GetType(String))
         For Each aOriginalRow As CBSDataSet.tblPackageCallCapPlanRow In Globals.MyZALDEZOData.tblPackageCallCapPlan.Select
             Dim NewRow As CBSDataSetView.tblPackageCallCapPlanViewRow
             NewRow = _SourceTable.NewtblPackageCallCapPlanViewRow
             NewRow.LocationCode = aOriginalRow.LocationCode
             NewRow.LocationDesc = aOriginalRow.view_CYRETRAStblLocationRow.Description
+            NewRow("CityCode") = aOriginalRow.view_CYRETRAStblLocationRow.CityCode
+            NewRow("CountryCode") = aOriginalRow.view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             NewRow.PackageID = aOriginalRow.PackageID
             NewRow.PackageName = aOriginalRow.tblPackageRow.PackageName
             NewRow.FreeAmount = aOriginalRow.FreeAmount

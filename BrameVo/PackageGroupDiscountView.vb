@@ -107,6 +107,8 @@ Public Class PackageGroupDiscountView
             Dim NewRow As CBSDataSetView.tblPackageGroupDiscountViewRow
             NewRow = _SourceTable.NewtblPackageGroupDiscountViewRow
             NewRow.LocationDesc = .view_CYRETRAStblLocationRow.Description
+            NewRow("CityCode") = .view_CYRETRAStblLocationRow.CityCode
+            NewRow("CountryCode") = .view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             NewRow.LocationCode = .LocationCode
             NewRow.PackageName = .tblPackageRow.PackageName
             NewRow.PackageID = .PackageID
@@ -144,11 +146,16 @@ Public Class PackageGroupDiscountView
     ''' </summary>
     Private Sub LoadTable()
         _SourceTable = New CBSDataSetView.tblPackageGroupDiscountViewDataTable
+        ' The Country and City filters match on these two columns, which the typed table lacks.
+        _SourceTable.Columns.Add("CityCode", GetType(String))
+        _SourceTable.Columns.Add("CountryCode", GetType(String))
         For Each aOriginalRow As CBSDataSet.tblPackageGroupDiscountRow In Globals.MyZALDEZOData.tblPackageGroupDiscount.Select
             Dim NewRow As CBSDataSetView.tblPackageGroupDiscountViewRow
             NewRow = _SourceTable.NewtblPackageGroupDiscountViewRow
             NewRow.LocationCode = aOriginalRow.LocationCode
             NewRow.LocationDesc = aOriginalRow.view_CYRETRAStblLocationRow.Description
+            NewRow("CityCode") = aOriginalRow.view_CYRETRAStblLocationRow.CityCode
+            NewRow("CountryCode") = aOriginalRow.view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             NewRow.PackageID = aOriginalRow.PackageID
             NewRow.PackageName = aOriginalRow.tblPackageRow.PackageName
             NewRow.Rate = aOriginalRow.Rate

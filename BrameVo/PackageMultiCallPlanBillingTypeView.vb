@@ -166,6 +166,8 @@ Public Class PackageMultiCallPlanBillingTypeView
             ' Location and package are reached through the parent plan row. A row with no parent
             ' plan, or a plan with no location or package row, throws here.
             Row.LocationDesc = .tblPackageMultiCallPlanRowParent.view_CYRETRAStblLocationRow.Description
+            Row("CityCode") = .tblPackageMultiCallPlanRowParent.view_CYRETRAStblLocationRow.CityCode
+            Row("CountryCode") = .tblPackageMultiCallPlanRowParent.view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             Row.LocationCode = .LocationCode
             Row.PackageName = .tblPackageMultiCallPlanRowParent.tblPackageRow.PackageName
             Row.PackageID = .PackageID
@@ -186,6 +188,9 @@ Public Class PackageMultiCallPlanBillingTypeView
     Private Sub LoadTable()
 
         _SourceTable = New CBSDataSetView.tblPackageMultiCallPlanBillingTypeViewDataTable
+        ' The Country and City filters match on these two columns, which the typed table lacks.
+        _SourceTable.Columns.Add("CityCode", GetType(String))
+        _SourceTable.Columns.Add("CountryCode", GetType(String))
 
         Dim CBSRows As DataRow()
         Dim Row As CBSDataSetView.tblPackageMultiCallPlanBillingTypeViewRow
@@ -199,6 +204,8 @@ Public Class PackageMultiCallPlanBillingTypeView
             Row = _SourceTable.NewtblPackageMultiCallPlanBillingTypeViewRow
             Row.LocationCode = datarowCBSRow.LocationCode
             Row.LocationDesc = datarowCBSRow.tblPackageMultiCallPlanRowParent.view_CYRETRAStblLocationRow.Description
+            Row("CityCode") = datarowCBSRow.tblPackageMultiCallPlanRowParent.view_CYRETRAStblLocationRow.CityCode
+            Row("CountryCode") = datarowCBSRow.tblPackageMultiCallPlanRowParent.view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             Row.BillingTypeID = datarowCBSRow.BillingTypeID
             Row.BillingTypeName = datarowCBSRow.tblBillingTypeRow.Name
             Row.PackageID = datarowCBSRow.PackageID

@@ -2,8 +2,9 @@ Imports LordaNor
 Imports ObretroLib.clsCommon
 Imports ObretroLib.DateFunctions
 ''' <summary>
-''' DataView over a private copy of the multi-call plan table. Each row adds location description
-''' and package name to the key, Duration and ChargeAmount, and is kept in step with the live table.
+''' DataView over a private copy of the multi-call plan table. Each row adds location description,
+''' package name and the location's city and country codes to the key, Duration and ChargeAmount,
+''' and is kept in step with the live table.
 ''' </summary>
 Public Class PackageMultiCallPlanView
     Inherits DataView
@@ -148,6 +149,8 @@ Public Class PackageMultiCallPlanView
 
             ' Needs the plan's location and package parent rows. Without them this line throws.
             Row.LocationDesc = .view_CYRETRAStblLocationRow.Description
+            Row("CityCode") = .view_CYRETRAStblLocationRow.CityCode
+            Row("CountryCode") = .view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             Row.LocationCode = .LocationCode
             Row.PackageName = .tblPackageRow.PackageName
             Row.PackageID = .PackageID
@@ -179,6 +182,9 @@ Public Class PackageMultiCallPlanView
     Private Sub LoadTable()
 
         _SourceTable = New CBSDataSetView.tblPackageMultiCallPlanViewDataTable
+        ' The Country and City filters match on these two columns, which the typed table lacks.
+        _SourceTable.Columns.Add("CityCode", GetType(String))
+        _SourceTable.Columns.Add("CountryCode", GetType(String))
 
         Dim CBSRows As DataRow()
         Dim Row As CBSDataSetView.tblPackageMultiCallPlanViewRow
@@ -190,6 +196,8 @@ Public Class PackageMultiCallPlanView
             Row = _SourceTable.NewtblPackageMultiCallPlanViewRow
             Row.LocationCode = datarowCBSRow.LocationCode
             Row.LocationDesc = datarowCBSRow.view_CYRETRAStblLocationRow.Description
+            Row("CityCode") = datarowCBSRow.view_CYRETRAStblLocationRow.CityCode
+            Row("CountryCode") = datarowCBSRow.view_CYRETRAStblLocationRow.view_CYRETRAStblCityRow.CountryCode
             Row.PackageID = datarowCBSRow.PackageID
             Row.PackageName = datarowCBSRow.tblPackageRow.PackageName
             Row.Duration = datarowCBSRow.Duration

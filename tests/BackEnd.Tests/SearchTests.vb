@@ -30,4 +30,16 @@ Public Class SearchTests
         view.ISOCountry = Nothing
         Assert.Equal(all, view.Count)
     End Sub
+
+    ''' <summary>The package lists take a country and a city to filter on.</summary>
+    <Fact>
+    Public Sub PackageViewsFilterByCountryAndCity()
+        Dim theSystem As New ZALDEZOSystem("admin")
+        Dim city As City = CType(theSystem.Locations(0), Location).City
+        For Each view As Object In New DataView() {New PackageMultiCallPlanView, New PackageMultiCallPlanBillingTypeView, New PackageCallCapPlanView, New PackageGroupDiscountView, New PackageBillingTypeMarkUpView}
+            view.Country = city.Country
+            view.City = city
+            Assert.Empty(CType(view, DataView))
+        Next
+    End Sub
 End Class
